@@ -1,0 +1,2154 @@
+Partial Public Class FrmUnit
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Loads the capacity tables, works out the per-unit compressor capacity, picks up to two
+    ''' evaporators from each of four families (or fixed lists for RBtnTun), and then fills and
+    ''' shows FrmJavab. Every table is written again on each click before anything reads it. The
+    ''' arrays must therefore already be sized before this runs; these assignments only write into
+    ''' them.
+    ''' </summary>
+    Private Sub BtnEvap_Evap_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEvap_Evap.Click
+        If RBtnTun.Checked Then
+            ' RBtnTun needs the count as well, because its fixed result lists are keyed on
+            ' CmbxCmpNo.SelectedIndex; the other uses only need the model at this point. The
+            ' checks test the Text of the combos, not a selected index.
+            If CmbxCmpMdl_Evap.Text = "" Or CmbxCmpNo.Text = "" Then
+                MsgBox("لطفاً ابتدا نوع و تعداد کمپرسور را انتخاب نمایید", MsgBoxStyle.MsgBoxRight, "انتخاب کمپرسور")
+                Exit Sub
+            End If
+        Else
+            If CmbxCmpMdl_Evap.Text = "" Then
+                MsgBox("لطفاً ابتدا کمپرسور مورد نظر را انتخاب نمایید", MsgBoxStyle.MsgBoxRight, "انتخاب کمپرسور")
+                Exit Sub
+            End If
+        End If
+        ' --------------------------------------- MT 380V 50Hz -------------------------------------------
+        ' -----________ OP - 50Hz, Tc=38, Tdis=32  ________-----
+        ' Model ____ Power ____ No of cyl ____ Fan diamet____ No of fans ____ Capacities (KW) ____ 
+        ' *** Tc=38 *** HCA-XXX ___________________________________________________________
+        ArrEvap(0, 0, 0) = 2.8 : TxtEvap(0, 0, 0, 0) = "HCA-310" : TxtEvap(0, 0, 0, 1) = "2.8" : TxtEvap(0, 0, 0, 2) = "9" : TxtEvap(0, 0, 0, 3) = "35 cm" : TxtEvap(0, 0, 0, 4) = "1" : TxtEvap(0, 0, 0, 5) = "2310"
+        ' ArrEvap(set, family, row) is the number the search compares. TxtEvap(set, family, row,
+        ' field) is the matching text: field 0 model, 1 capacity text, 3 fan diameter, 4 fan
+        ' count, and 2 and 5 further figures. Set 0 serves RBtnDai, set 1 serves RBtnFru, RBtnMee
+        ' and RBtnPish, and set 2 serves RBtnIce. Family 0 holds rows 0 to 5, families 1 and 3
+        ' rows 0 to 7, and family 2 rows 0 to 9. The search loops are written for exactly these
+        ' counts. Within a family each row must be larger than the one before, because the search
+        ' takes the first fit.
+        ArrEvap(0, 0, 1) = 3.4 : TxtEvap(0, 0, 1, 0) = "HCA-311" : TxtEvap(0, 0, 1, 1) = "3.4" : TxtEvap(0, 0, 1, 2) = "12" : TxtEvap(0, 0, 1, 3) = "35 cm" : TxtEvap(0, 0, 1, 4) = "1" : TxtEvap(0, 0, 1, 5) = "2175"
+        ArrEvap(0, 0, 2) = 5.7 : TxtEvap(0, 0, 2, 0) = "HCA-320" : TxtEvap(0, 0, 2, 1) = "5.7" : TxtEvap(0, 0, 2, 2) = "18" : TxtEvap(0, 0, 2, 3) = "35 cm" : TxtEvap(0, 0, 2, 4) = "2" : TxtEvap(0, 0, 2, 5) = "4620"
+        ArrEvap(0, 0, 3) = 6.9 : TxtEvap(0, 0, 3, 0) = "HCA-321" : TxtEvap(0, 0, 3, 1) = "6.9" : TxtEvap(0, 0, 3, 2) = "24" : TxtEvap(0, 0, 3, 3) = "35 cm" : TxtEvap(0, 0, 3, 4) = "2" : TxtEvap(0, 0, 3, 5) = "4350"
+        ArrEvap(0, 0, 4) = 8.3 : TxtEvap(0, 0, 4, 0) = "HCA-330" : TxtEvap(0, 0, 4, 1) = "8.3" : TxtEvap(0, 0, 4, 2) = "27" : TxtEvap(0, 0, 4, 3) = "35 cm" : TxtEvap(0, 0, 4, 4) = "3" : TxtEvap(0, 0, 4, 5) = "6930"
+        ArrEvap(0, 0, 5) = 10.1 : TxtEvap(0, 0, 5, 0) = "HCA-331" : TxtEvap(0, 0, 5, 1) = "10.1" : TxtEvap(0, 0, 5, 2) = "36" : TxtEvap(0, 0, 5, 3) = "35 cm" : TxtEvap(0, 0, 5, 4) = "3" : TxtEvap(0, 0, 5, 5) = "6525"
+        ' *** Tc=38 *** HCA-XXX __________________________________________________________
+        ArrEvap(0, 1, 0) = 4.1 : TxtEvap(0, 1, 0, 0) = "HCA-413" : TxtEvap(0, 1, 0, 1) = "4.1" : TxtEvap(0, 1, 0, 2) = "14" : TxtEvap(0, 1, 0, 3) = "42 cm" : TxtEvap(0, 1, 0, 4) = "1" : TxtEvap(0, 1, 0, 5) = "3410"
+        ArrEvap(0, 1, 1) = 4.9 : TxtEvap(0, 1, 1, 0) = "HCA-414" : TxtEvap(0, 1, 1, 1) = "4.9" : TxtEvap(0, 1, 1, 2) = "19" : TxtEvap(0, 1, 1, 3) = "42 cm" : TxtEvap(0, 1, 1, 4) = "1" : TxtEvap(0, 1, 1, 5) = "3190"
+        ArrEvap(0, 1, 2) = 6.1 : TxtEvap(0, 1, 2, 0) = "HCA-415" : TxtEvap(0, 1, 2, 1) = "6.1" : TxtEvap(0, 1, 2, 2) = "28" : TxtEvap(0, 1, 2, 3) = "42 cm" : TxtEvap(0, 1, 2, 4) = "1" : TxtEvap(0, 1, 2, 5) = "2970"
+        ' The search compares ArrEvap, not field 1. Here 8.4 is compared while "8" is the text,
+        ' and other rows differ the same way (10.3 and "9.7", 62.0 and "58.6"). Changing one does
+        ' not change the other.
+        ArrEvap(0, 1, 3) = 8.4 : TxtEvap(0, 1, 3, 0) = "HCA-423" : TxtEvap(0, 1, 3, 1) = "8" : TxtEvap(0, 1, 3, 2) = "28" : TxtEvap(0, 1, 3, 3) = "42 cm" : TxtEvap(0, 1, 3, 4) = "2" : TxtEvap(0, 1, 3, 5) = "6820"
+        ArrEvap(0, 1, 4) = 10.3 : TxtEvap(0, 1, 4, 0) = "HCA-424" : TxtEvap(0, 1, 4, 1) = "9.7" : TxtEvap(0, 1, 4, 2) = "38" : TxtEvap(0, 1, 4, 3) = "42 cm" : TxtEvap(0, 1, 4, 4) = "2" : TxtEvap(0, 1, 4, 5) = "6380"
+        ArrEvap(0, 1, 5) = 12.3 : TxtEvap(0, 1, 5, 0) = "HCA-425" : TxtEvap(0, 1, 5, 1) = "12.3" : TxtEvap(0, 1, 5, 2) = "56" : TxtEvap(0, 1, 5, 3) = "42 cm" : TxtEvap(0, 1, 5, 4) = "2" : TxtEvap(0, 1, 5, 5) = "5940"
+        ArrEvap(0, 1, 6) = 14.7 : TxtEvap(0, 1, 6, 0) = "HCA-434" : TxtEvap(0, 1, 6, 1) = "14.7" : TxtEvap(0, 1, 6, 2) = "56" : TxtEvap(0, 1, 6, 3) = "42 cm" : TxtEvap(0, 1, 6, 4) = "3" : TxtEvap(0, 1, 6, 5) = "9570"
+        ArrEvap(0, 1, 7) = 18.4 : TxtEvap(0, 1, 7, 0) = "HCA-435" : TxtEvap(0, 1, 7, 1) = "18.4" : TxtEvap(0, 1, 7, 2) = "84" : TxtEvap(0, 1, 7, 3) = "42 cm" : TxtEvap(0, 1, 7, 4) = "3" : TxtEvap(0, 1, 7, 5) = "8910"
+        ' *** Tc=38 *** HCA-XXX __________________________________________________________
+        ArrEvap(0, 2, 0) = 11.8 : TxtEvap(0, 2, 0, 0) = "HCA-518" : TxtEvap(0, 2, 0, 1) = "11.8" : TxtEvap(0, 2, 0, 2) = "46" : TxtEvap(0, 2, 0, 3) = "50 cm" : TxtEvap(0, 2, 0, 4) = "1" : TxtEvap(0, 2, 0, 5) = "6600"
+        ArrEvap(0, 2, 1) = 14.3 : TxtEvap(0, 2, 1, 0) = "HCA-519" : TxtEvap(0, 2, 1, 1) = "14.3" : TxtEvap(0, 2, 1, 2) = "62" : TxtEvap(0, 2, 1, 3) = "50 cm" : TxtEvap(0, 2, 1, 4) = "1" : TxtEvap(0, 2, 1, 5) = "6150"
+        ArrEvap(0, 2, 2) = 18.0 : TxtEvap(0, 2, 2, 0) = "HCA-527" : TxtEvap(0, 2, 2, 1) = "18" : TxtEvap(0, 2, 2, 2) = "62" : TxtEvap(0, 2, 2, 3) = "50 cm" : TxtEvap(0, 2, 2, 4) = "2" : TxtEvap(0, 2, 2, 5) = "14500"
+        ArrEvap(0, 2, 3) = 24.0 : TxtEvap(0, 2, 3, 0) = "HCA-528" : TxtEvap(0, 2, 3, 1) = "24" : TxtEvap(0, 2, 3, 2) = "92" : TxtEvap(0, 2, 3, 3) = "50 cm" : TxtEvap(0, 2, 3, 4) = "2" : TxtEvap(0, 2, 3, 5) = "13200"
+        ArrEvap(0, 2, 4) = 28.7 : TxtEvap(0, 2, 4, 0) = "HCA-529" : TxtEvap(0, 2, 4, 1) = "28.7" : TxtEvap(0, 2, 4, 2) = "123" : TxtEvap(0, 2, 4, 3) = "50 cm" : TxtEvap(0, 2, 4, 4) = "2" : TxtEvap(0, 2, 4, 5) = "12300"
+        ArrEvap(0, 2, 5) = 33.0 : TxtEvap(0, 2, 5, 0) = "HCA-535" : TxtEvap(0, 2, 5, 1) = "33" : TxtEvap(0, 2, 5, 2) = "112" : TxtEvap(0, 2, 5, 3) = "50 cm" : TxtEvap(0, 2, 5, 4) = "3" : TxtEvap(0, 2, 5, 5) = "18150"
+        ArrEvap(0, 2, 6) = 36.3 : TxtEvap(0, 2, 6, 0) = "HCA-538" : TxtEvap(0, 2, 6, 1) = "36.3" : TxtEvap(0, 2, 6, 2) = "140" : TxtEvap(0, 2, 6, 3) = "50 cm" : TxtEvap(0, 2, 6, 4) = "3" : TxtEvap(0, 2, 6, 5) = "19800"
+        ArrEvap(0, 2, 7) = 43.8 : TxtEvap(0, 2, 7, 0) = "HCA-539" : TxtEvap(0, 2, 7, 1) = "43.8" : TxtEvap(0, 2, 7, 2) = "185" : TxtEvap(0, 2, 7, 3) = "50 cm" : TxtEvap(0, 2, 7, 4) = "3" : TxtEvap(0, 2, 7, 5) = "18500"
+        ArrEvap(0, 2, 8) = 48.7 : TxtEvap(0, 2, 8, 0) = "HCA-548" : TxtEvap(0, 2, 8, 1) = "48.7" : TxtEvap(0, 2, 8, 2) = "187" : TxtEvap(0, 2, 8, 3) = "50 cm" : TxtEvap(0, 2, 8, 4) = "4" : TxtEvap(0, 2, 8, 5) = "35200"
+        ArrEvap(0, 2, 9) = 62.0 : TxtEvap(0, 2, 9, 0) = "HCA-549" : TxtEvap(0, 2, 9, 1) = "58.6" : TxtEvap(0, 2, 9, 2) = "246" : TxtEvap(0, 2, 9, 3) = "50 cm" : TxtEvap(0, 2, 9, 4) = "4" : TxtEvap(0, 2, 9, 5) = "24650"
+        ' *** Tc=38 *** HCA-XXX __________________________________________________________
+        ArrEvap(0, 3, 0) = 22.8 : TxtEvap(0, 3, 0, 0) = "HCA-6110" : TxtEvap(0, 3, 0, 1) = "22.8" : TxtEvap(0, 3, 0, 2) = "86" : TxtEvap(0, 3, 0, 3) = "63 cm" : TxtEvap(0, 3, 0, 4) = "1" : TxtEvap(0, 3, 0, 5) = "13800"
+        ArrEvap(0, 3, 1) = 27.8 : TxtEvap(0, 3, 1, 0) = "HCA-6111" : TxtEvap(0, 3, 1, 1) = "27.8" : TxtEvap(0, 3, 1, 2) = "115" : TxtEvap(0, 3, 1, 3) = "63 cm" : TxtEvap(0, 3, 1, 4) = "1" : TxtEvap(0, 3, 1, 5) = "13100"
+        ArrEvap(0, 3, 2) = 47.0 : TxtEvap(0, 3, 2, 0) = "HCA-6210" : TxtEvap(0, 3, 2, 1) = "47" : TxtEvap(0, 3, 2, 2) = "173" : TxtEvap(0, 3, 2, 3) = "63 cm" : TxtEvap(0, 3, 2, 4) = "2" : TxtEvap(0, 3, 2, 5) = "27600"
+        ArrEvap(0, 3, 3) = 56.2 : TxtEvap(0, 3, 3, 0) = "HCA-6211" : TxtEvap(0, 3, 3, 1) = "56.2" : TxtEvap(0, 3, 3, 2) = "231" : TxtEvap(0, 3, 3, 3) = "63 cm" : TxtEvap(0, 3, 3, 4) = "2" : TxtEvap(0, 3, 3, 5) = "26200"
+        ArrEvap(0, 3, 4) = 71.0 : TxtEvap(0, 3, 4, 0) = "HCA-6310" : TxtEvap(0, 3, 4, 1) = "71" : TxtEvap(0, 3, 4, 2) = "260" : TxtEvap(0, 3, 4, 3) = "63 cm" : TxtEvap(0, 3, 4, 4) = "3" : TxtEvap(0, 3, 4, 5) = "41400"
+        ArrEvap(0, 3, 5) = 85.4 : TxtEvap(0, 3, 5, 0) = "HCA-6311" : TxtEvap(0, 3, 5, 1) = "85.4" : TxtEvap(0, 3, 5, 2) = "346" : TxtEvap(0, 3, 5, 3) = "63 cm" : TxtEvap(0, 3, 5, 4) = "3" : TxtEvap(0, 3, 5, 5) = "39300"
+        ArrEvap(0, 3, 6) = 95.0 : TxtEvap(0, 3, 6, 0) = "HCA-6410" : TxtEvap(0, 3, 6, 1) = "95" : TxtEvap(0, 3, 6, 2) = "346" : TxtEvap(0, 3, 6, 3) = "63 cm" : TxtEvap(0, 3, 6, 4) = "4" : TxtEvap(0, 3, 6, 5) = "55200"
+        ArrEvap(0, 3, 7) = 114.0 : TxtEvap(0, 3, 7, 0) = "HCA-6411" : TxtEvap(0, 3, 7, 1) = "114" : TxtEvap(0, 3, 7, 2) = "461" : TxtEvap(0, 3, 7, 3) = "63 cm" : TxtEvap(0, 3, 7, 4) = "4" : TxtEvap(0, 3, 7, 5) = "52400"
+        ' -----________ MP - 50Hz, Tc=38, Tdis=48  ________-----
+        ' *** Tc=38 *** HCE-XXX ___________________________________________________________
+        ArrEvap(1, 0, 0) = 2.3 : TxtEvap(1, 0, 0, 0) = "HCE-310" : TxtEvap(1, 0, 0, 1) = "2.3" : TxtEvap(1, 0, 0, 2) = "6" : TxtEvap(1, 0, 0, 3) = "35 cm" : TxtEvap(1, 0, 0, 4) = "1" : TxtEvap(1, 0, 0, 5) = "2475"
+        ArrEvap(1, 0, 1) = 2.9 : TxtEvap(1, 0, 1, 0) = "HCE-311" : TxtEvap(1, 0, 1, 1) = "2.9" : TxtEvap(1, 0, 1, 2) = "9" : TxtEvap(1, 0, 1, 3) = "35 cm" : TxtEvap(1, 0, 1, 4) = "1" : TxtEvap(1, 0, 1, 5) = "2340"
+        ArrEvap(1, 0, 2) = 4.8 : TxtEvap(1, 0, 2, 0) = "HCE-320" : TxtEvap(1, 0, 2, 1) = "4.8" : TxtEvap(1, 0, 2, 2) = "13" : TxtEvap(1, 0, 2, 3) = "35 cm" : TxtEvap(1, 0, 2, 4) = "2" : TxtEvap(1, 0, 2, 5) = "4950"
+        ArrEvap(1, 0, 3) = 5.9 : TxtEvap(1, 0, 3, 0) = "HCE-321" : TxtEvap(1, 0, 3, 1) = "5.9" : TxtEvap(1, 0, 3, 2) = "17" : TxtEvap(1, 0, 3, 3) = "35 cm" : TxtEvap(1, 0, 3, 4) = "2" : TxtEvap(1, 0, 3, 5) = "4675"
+        ArrEvap(1, 0, 4) = 7.1 : TxtEvap(1, 0, 4, 0) = "HCE-330" : TxtEvap(1, 0, 4, 1) = "7.1" : TxtEvap(1, 0, 4, 2) = "19" : TxtEvap(1, 0, 4, 3) = "35 cm" : TxtEvap(1, 0, 4, 4) = "3" : TxtEvap(1, 0, 4, 5) = "7425"
+        ArrEvap(1, 0, 5) = 8.8 : TxtEvap(1, 0, 5, 0) = "HCE-331" : TxtEvap(1, 0, 5, 1) = "8.8" : TxtEvap(1, 0, 5, 2) = "26" : TxtEvap(1, 0, 5, 3) = "35 cm" : TxtEvap(1, 0, 5, 4) = "3" : TxtEvap(1, 0, 5, 5) = "7020"
+        ' *** Tc=38 *** HCE-XXX -F __________________________________________________________
+        ArrEvap(1, 1, 0) = 3.5 : TxtEvap(1, 1, 0, 0) = "HCE-413" : TxtEvap(1, 1, 0, 1) = "3.5" : TxtEvap(1, 1, 0, 2) = "10" : TxtEvap(1, 1, 0, 3) = "42 cm" : TxtEvap(1, 1, 0, 4) = "1" : TxtEvap(1, 1, 0, 5) = "3630"
+        ArrEvap(1, 1, 1) = 4.1 : TxtEvap(1, 1, 1, 0) = "HCE-414" : TxtEvap(1, 1, 1, 1) = "4.1" : TxtEvap(1, 1, 1, 2) = "13" : TxtEvap(1, 1, 1, 3) = "42 cm" : TxtEvap(1, 1, 1, 4) = "1" : TxtEvap(1, 1, 1, 5) = "3410"
+        ArrEvap(1, 1, 2) = 5.5 : TxtEvap(1, 1, 2, 0) = "HCE-415" : TxtEvap(1, 1, 2, 1) = "5.5" : TxtEvap(1, 1, 2, 2) = "20" : TxtEvap(1, 1, 2, 3) = "42 cm" : TxtEvap(1, 1, 2, 4) = "1" : TxtEvap(1, 1, 2, 5) = "3190"
+        ArrEvap(1, 1, 3) = 7.0 : TxtEvap(1, 1, 3, 0) = "HCE-423" : TxtEvap(1, 1, 3, 1) = "7" : TxtEvap(1, 1, 3, 2) = "20" : TxtEvap(1, 1, 3, 3) = "42 cm" : TxtEvap(1, 1, 3, 4) = "2" : TxtEvap(1, 1, 3, 5) = "7260"
+        ArrEvap(1, 1, 4) = 8.8 : TxtEvap(1, 1, 4, 0) = "HCE-424" : TxtEvap(1, 1, 4, 1) = "8.5" : TxtEvap(1, 1, 4, 2) = "27" : TxtEvap(1, 1, 4, 3) = "42 cm" : TxtEvap(1, 1, 4, 4) = "2" : TxtEvap(1, 1, 4, 5) = "6820"
+        ArrEvap(1, 1, 5) = 11.0 : TxtEvap(1, 1, 5, 0) = "HCE-425" : TxtEvap(1, 1, 5, 1) = "11" : TxtEvap(1, 1, 5, 2) = "40" : TxtEvap(1, 1, 5, 3) = "42 cm" : TxtEvap(1, 1, 5, 4) = "2" : TxtEvap(1, 1, 5, 5) = "6380"
+        ArrEvap(1, 1, 6) = 12.8 : TxtEvap(1, 1, 6, 0) = "HCE-434" : TxtEvap(1, 1, 6, 1) = "12.8" : TxtEvap(1, 1, 6, 2) = "40" : TxtEvap(1, 1, 6, 3) = "42 cm" : TxtEvap(1, 1, 6, 4) = "3" : TxtEvap(1, 1, 6, 5) = "10230"
+        ArrEvap(1, 1, 7) = 16.2 : TxtEvap(1, 1, 7, 0) = "HCE-435" : TxtEvap(1, 1, 7, 1) = "16.2" : TxtEvap(1, 1, 7, 2) = "60" : TxtEvap(1, 1, 7, 3) = "42 cm" : TxtEvap(1, 1, 7, 4) = "3" : TxtEvap(1, 1, 7, 5) = "9570"
+        ' *** Tc=38 *** HCE-XXX -F __________________________________________________________
+        ArrEvap(1, 2, 0) = 10.5 : TxtEvap(1, 2, 0, 0) = "HCE-518" : TxtEvap(1, 2, 0, 1) = "10.5" : TxtEvap(1, 2, 0, 2) = "33" : TxtEvap(1, 2, 0, 3) = "50 cm" : TxtEvap(1, 2, 0, 4) = "1" : TxtEvap(1, 2, 0, 5) = "7150"
+        ArrEvap(1, 2, 1) = 12.9 : TxtEvap(1, 2, 1, 0) = "HCE-519" : TxtEvap(1, 2, 1, 1) = "12.9" : TxtEvap(1, 2, 1, 2) = "44" : TxtEvap(1, 2, 1, 3) = "50 cm" : TxtEvap(1, 2, 1, 4) = "1" : TxtEvap(1, 2, 1, 5) = "6700"
+        ArrEvap(1, 2, 2) = 15.6 : TxtEvap(1, 2, 2, 0) = "HCE-527" : TxtEvap(1, 2, 2, 1) = "15.6" : TxtEvap(1, 2, 2, 2) = "44" : TxtEvap(1, 2, 2, 3) = "50 cm" : TxtEvap(1, 2, 2, 4) = "2" : TxtEvap(1, 2, 2, 5) = "15200"
+        ArrEvap(1, 2, 3) = 20.8 : TxtEvap(1, 2, 3, 0) = "HCE-528" : TxtEvap(1, 2, 3, 1) = "21.4" : TxtEvap(1, 2, 3, 2) = "66" : TxtEvap(1, 2, 3, 3) = "50 cm" : TxtEvap(1, 2, 3, 4) = "2" : TxtEvap(1, 2, 3, 5) = "14300"
+        ArrEvap(1, 2, 4) = 25.9 : TxtEvap(1, 2, 4, 0) = "HCE-529" : TxtEvap(1, 2, 4, 1) = "25.9" : TxtEvap(1, 2, 4, 2) = "88" : TxtEvap(1, 2, 4, 3) = "50 cm" : TxtEvap(1, 2, 4, 4) = "2" : TxtEvap(1, 2, 4, 5) = "13400"
+        ArrEvap(1, 2, 5) = 27.0 : TxtEvap(1, 2, 5, 0) = "HCE-535" : TxtEvap(1, 2, 5, 1) = "29.2" : TxtEvap(1, 2, 5, 2) = "80" : TxtEvap(1, 2, 5, 3) = "50 cm" : TxtEvap(1, 2, 5, 4) = "3" : TxtEvap(1, 2, 5, 5) = "18900"
+        ArrEvap(1, 2, 6) = 32.0 : TxtEvap(1, 2, 6, 0) = "HCE-538" : TxtEvap(1, 2, 6, 1) = "32.5" : TxtEvap(1, 2, 6, 2) = "100" : TxtEvap(1, 2, 6, 3) = "50 cm" : TxtEvap(1, 2, 6, 4) = "3" : TxtEvap(1, 2, 6, 5) = "21500"
+        ArrEvap(1, 2, 7) = 39.5 : TxtEvap(1, 2, 7, 0) = "HCE-539" : TxtEvap(1, 2, 7, 1) = "39.5" : TxtEvap(1, 2, 7, 2) = "132" : TxtEvap(1, 2, 7, 3) = "50 cm" : TxtEvap(1, 2, 7, 4) = "3" : TxtEvap(1, 2, 7, 5) = "20100"
+        ArrEvap(1, 2, 8) = 43.5 : TxtEvap(1, 2, 8, 0) = "HCE-548" : TxtEvap(1, 2, 8, 1) = "43.5" : TxtEvap(1, 2, 8, 2) = "132" : TxtEvap(1, 2, 8, 3) = "50 cm" : TxtEvap(1, 2, 8, 4) = "4" : TxtEvap(1, 2, 8, 5) = "28600"
+        ArrEvap(1, 2, 9) = 52.1 : TxtEvap(1, 2, 9, 0) = "HCE-549" : TxtEvap(1, 2, 9, 1) = "52.1" : TxtEvap(1, 2, 9, 2) = "176" : TxtEvap(1, 2, 9, 3) = "50 cm" : TxtEvap(1, 2, 9, 4) = "4" : TxtEvap(1, 2, 9, 5) = "26800"
+        ' *** Tc=38 *** HCE-XXX -F __________________________________________________________
+        ArrEvap(1, 3, 0) = 20.4 : TxtEvap(1, 3, 0, 0) = "HCE-6110" : TxtEvap(1, 3, 0, 1) = "20.4" : TxtEvap(1, 3, 0, 2) = "62" : TxtEvap(1, 3, 0, 3) = "63 cm" : TxtEvap(1, 3, 0, 4) = "1" : TxtEvap(1, 3, 0, 5) = "14500"
+        ArrEvap(1, 3, 1) = 25.0 : TxtEvap(1, 3, 1, 0) = "HCE-6111" : TxtEvap(1, 3, 1, 1) = "25" : TxtEvap(1, 3, 1, 2) = "82" : TxtEvap(1, 3, 1, 3) = "63 cm" : TxtEvap(1, 3, 1, 4) = "1" : TxtEvap(1, 3, 1, 5) = "13900"
+        ArrEvap(1, 3, 2) = 41.4 : TxtEvap(1, 3, 2, 0) = "HCE-6210" : TxtEvap(1, 3, 2, 1) = "41.4" : TxtEvap(1, 3, 2, 2) = "124" : TxtEvap(1, 3, 2, 3) = "63 cm" : TxtEvap(1, 3, 2, 4) = "2" : TxtEvap(1, 3, 2, 5) = "29000"
+        ArrEvap(1, 3, 3) = 50.2 : TxtEvap(1, 3, 3, 0) = "HCE-6211" : TxtEvap(1, 3, 3, 1) = "50.2" : TxtEvap(1, 3, 3, 2) = "165" : TxtEvap(1, 3, 3, 3) = "63 cm" : TxtEvap(1, 3, 3, 4) = "2" : TxtEvap(1, 3, 3, 5) = "27800"
+        ArrEvap(1, 3, 4) = 63.0 : TxtEvap(1, 3, 4, 0) = "HCE-6310" : TxtEvap(1, 3, 4, 1) = "63" : TxtEvap(1, 3, 4, 2) = "186" : TxtEvap(1, 3, 4, 3) = "63 cm" : TxtEvap(1, 3, 4, 4) = "3" : TxtEvap(1, 3, 4, 5) = "43500"
+        ArrEvap(1, 3, 5) = 76.1 : TxtEvap(1, 3, 5, 0) = "HCE-6311" : TxtEvap(1, 3, 5, 1) = "76.1" : TxtEvap(1, 3, 5, 2) = "247" : TxtEvap(1, 3, 5, 3) = "63 cm" : TxtEvap(1, 3, 5, 4) = "3" : TxtEvap(1, 3, 5, 5) = "41700"
+        ArrEvap(1, 3, 6) = 83.0 : TxtEvap(1, 3, 6, 0) = "HCE-6410" : TxtEvap(1, 3, 6, 1) = "83" : TxtEvap(1, 3, 6, 2) = "247" : TxtEvap(1, 3, 6, 3) = "63 cm" : TxtEvap(1, 3, 6, 4) = "4" : TxtEvap(1, 3, 6, 5) = "58000"
+        ArrEvap(1, 3, 7) = 102.0 : TxtEvap(1, 3, 7, 0) = "HCE-6411" : TxtEvap(1, 3, 7, 1) = "102" : TxtEvap(1, 3, 7, 2) = "330" : TxtEvap(1, 3, 7, 3) = "63 cm" : TxtEvap(1, 3, 7, 4) = "4" : TxtEvap(1, 3, 7, 5) = "55600"
+        ' -----________ MP - 50Hz, Tc=38, Tdis=65  ________-----
+        ' *** Tc=38 *** HCF-XXX ___________________________________________________________
+        ArrEvap(2, 1, 0) = 3.0 : TxtEvap(2, 1, 0, 0) = "HCF-413" : TxtEvap(2, 1, 0, 1) = "3" : TxtEvap(2, 1, 0, 2) = "8" : TxtEvap(2, 1, 0, 3) = "42 cm" : TxtEvap(2, 1, 0, 4) = "1" : TxtEvap(2, 1, 0, 5) = "3850"
+        ArrEvap(2, 1, 1) = 3.9 : TxtEvap(2, 1, 1, 0) = "HCF-414" : TxtEvap(2, 1, 1, 1) = "3.5" : TxtEvap(2, 1, 1, 2) = "10" : TxtEvap(2, 1, 1, 3) = "42 cm" : TxtEvap(2, 1, 1, 4) = "1" : TxtEvap(2, 1, 1, 5) = "3630"
+        ArrEvap(2, 1, 2) = 4.8 : TxtEvap(2, 1, 2, 0) = "HCF-415" : TxtEvap(2, 1, 2, 1) = "4.8" : TxtEvap(2, 1, 2, 2) = "15" : TxtEvap(2, 1, 2, 3) = "42 cm" : TxtEvap(2, 1, 2, 4) = "1" : TxtEvap(2, 1, 2, 5) = "3410"
+        ArrEvap(2, 1, 3) = 6.0 : TxtEvap(2, 1, 3, 0) = "HCF-423" : TxtEvap(2, 1, 3, 1) = "6" : TxtEvap(2, 1, 3, 2) = "15" : TxtEvap(2, 1, 3, 3) = "42 cm" : TxtEvap(2, 1, 3, 4) = "2" : TxtEvap(2, 1, 3, 5) = "7700"
+        ArrEvap(2, 1, 4) = 7.3 : TxtEvap(2, 1, 4, 0) = "HCF-424" : TxtEvap(2, 1, 4, 1) = "7" : TxtEvap(2, 1, 4, 2) = "20" : TxtEvap(2, 1, 4, 3) = "42 cm" : TxtEvap(2, 1, 4, 4) = "2" : TxtEvap(2, 1, 4, 5) = "7260"
+        ArrEvap(2, 1, 5) = 9.4 : TxtEvap(2, 1, 5, 0) = "HCF-425" : TxtEvap(2, 1, 5, 1) = "9.4" : TxtEvap(2, 1, 5, 2) = "30" : TxtEvap(2, 1, 5, 3) = "42 cm" : TxtEvap(2, 1, 5, 4) = "2" : TxtEvap(2, 1, 5, 5) = "6820"
+        ArrEvap(2, 1, 6) = 10.5 : TxtEvap(2, 1, 6, 0) = "HCF-434" : TxtEvap(2, 1, 6, 1) = "10.5" : TxtEvap(2, 1, 6, 2) = "30" : TxtEvap(2, 1, 6, 3) = "42 cm" : TxtEvap(2, 1, 6, 4) = "3" : TxtEvap(2, 1, 6, 5) = "10890"
+        ArrEvap(2, 1, 7) = 14.2 : TxtEvap(2, 1, 7, 0) = "HCF-435" : TxtEvap(2, 1, 7, 1) = "14.2" : TxtEvap(2, 1, 7, 2) = "45" : TxtEvap(2, 1, 7, 3) = "42 cm" : TxtEvap(2, 1, 7, 4) = "3" : TxtEvap(2, 1, 7, 5) = "10230"
+        ' *** Tc=38 *** HCF-XXX -F __________________________________________________________
+        ArrEvap(2, 2, 0) = 9.3 : TxtEvap(2, 2, 0, 0) = "HCF-518" : TxtEvap(2, 2, 0, 1) = "9.3" : TxtEvap(2, 2, 0, 2) = "25" : TxtEvap(2, 2, 0, 3) = "50 cm" : TxtEvap(2, 2, 0, 4) = "1" : TxtEvap(2, 2, 0, 5) = "7600"
+        ArrEvap(2, 2, 1) = 11.3 : TxtEvap(2, 2, 1, 0) = "HCF-519" : TxtEvap(2, 2, 1, 1) = "11.3" : TxtEvap(2, 2, 1, 2) = "33" : TxtEvap(2, 2, 1, 3) = "50 cm" : TxtEvap(2, 2, 1, 4) = "1" : TxtEvap(2, 2, 1, 5) = "7150"
+        ArrEvap(2, 2, 2) = 13.3 : TxtEvap(2, 2, 2, 0) = "HCF-527" : TxtEvap(2, 2, 2, 1) = "13.3" : TxtEvap(2, 2, 2, 2) = "33" : TxtEvap(2, 2, 2, 3) = "50 cm" : TxtEvap(2, 2, 2, 4) = "2" : TxtEvap(2, 2, 2, 5) = "16000"
+        ArrEvap(2, 2, 3) = 18.8 : TxtEvap(2, 2, 3, 0) = "HCF-528" : TxtEvap(2, 2, 3, 1) = "18.8" : TxtEvap(2, 2, 3, 2) = "50" : TxtEvap(2, 2, 3, 3) = "50 cm" : TxtEvap(2, 2, 3, 4) = "2" : TxtEvap(2, 2, 3, 5) = "15200"
+        ArrEvap(2, 2, 4) = 22.8 : TxtEvap(2, 2, 4, 0) = "HCF-529" : TxtEvap(2, 2, 4, 1) = "22.8" : TxtEvap(2, 2, 4, 2) = "66" : TxtEvap(2, 2, 4, 3) = "50 cm" : TxtEvap(2, 2, 4, 4) = "2" : TxtEvap(2, 2, 4, 5) = "14300"
+        ArrEvap(2, 2, 5) = 25.0 : TxtEvap(2, 2, 5, 0) = "HCF-535" : TxtEvap(2, 2, 5, 1) = "25" : TxtEvap(2, 2, 5, 2) = "60" : TxtEvap(2, 2, 5, 3) = "50 cm" : TxtEvap(2, 2, 5, 4) = "3" : TxtEvap(2, 2, 5, 5) = "19900"
+        ArrEvap(2, 2, 6) = 28.3 : TxtEvap(2, 2, 6, 0) = "HCF-538" : TxtEvap(2, 2, 6, 1) = "28.3" : TxtEvap(2, 2, 6, 2) = "74" : TxtEvap(2, 2, 6, 3) = "50 cm" : TxtEvap(2, 2, 6, 4) = "3" : TxtEvap(2, 2, 6, 5) = "22800"
+        ArrEvap(2, 2, 7) = 35.0 : TxtEvap(2, 2, 7, 0) = "HCF-539" : TxtEvap(2, 2, 7, 1) = "35" : TxtEvap(2, 2, 7, 2) = "100" : TxtEvap(2, 2, 7, 3) = "50 cm" : TxtEvap(2, 2, 7, 4) = "3" : TxtEvap(2, 2, 7, 5) = "21400"
+        ArrEvap(2, 2, 8) = 37.5 : TxtEvap(2, 2, 8, 0) = "HCF-548" : TxtEvap(2, 2, 8, 1) = "37.5" : TxtEvap(2, 2, 8, 2) = "100" : TxtEvap(2, 2, 8, 3) = "50 cm" : TxtEvap(2, 2, 8, 4) = "4" : TxtEvap(2, 2, 8, 5) = "30400"
+        ArrEvap(2, 2, 9) = 46.5 : TxtEvap(2, 2, 9, 0) = "HCF-549" : TxtEvap(2, 2, 9, 1) = "46.5" : TxtEvap(2, 2, 9, 2) = "132" : TxtEvap(2, 2, 9, 3) = "50 cm" : TxtEvap(2, 2, 9, 4) = "4" : TxtEvap(2, 2, 9, 5) = "28600"
+        ' *** Tc=38 *** HCF-XXX -F __________________________________________________________
+        ArrEvap(2, 3, 0) = 17.7 : TxtEvap(2, 3, 0, 0) = "HCF-6110" : TxtEvap(2, 3, 0, 1) = "17.7" : TxtEvap(2, 3, 0, 2) = "46" : TxtEvap(2, 3, 0, 3) = "63 cm" : TxtEvap(2, 3, 0, 4) = "1" : TxtEvap(2, 3, 0, 5) = "15250"
+        ArrEvap(2, 3, 1) = 22.0 : TxtEvap(2, 3, 1, 0) = "HCF-6111" : TxtEvap(2, 3, 1, 1) = "22" : TxtEvap(2, 3, 1, 2) = "62" : TxtEvap(2, 3, 1, 3) = "63 cm" : TxtEvap(2, 3, 1, 4) = "1" : TxtEvap(2, 3, 1, 5) = "14600"
+        ArrEvap(2, 3, 2) = 36.0 : TxtEvap(2, 3, 2, 0) = "HCF-6210" : TxtEvap(2, 3, 2, 1) = "36" : TxtEvap(2, 3, 2, 2) = "93" : TxtEvap(2, 3, 2, 3) = "63 cm" : TxtEvap(2, 3, 2, 4) = "2" : TxtEvap(2, 3, 2, 5) = "30500"
+        ArrEvap(2, 3, 3) = 44.7 : TxtEvap(2, 3, 3, 0) = "HCF-6211" : TxtEvap(2, 3, 3, 1) = "44.7" : TxtEvap(2, 3, 3, 2) = "124" : TxtEvap(2, 3, 3, 3) = "63 cm" : TxtEvap(2, 3, 3, 4) = "2" : TxtEvap(2, 3, 3, 5) = "29200"
+        ArrEvap(2, 3, 4) = 54.3 : TxtEvap(2, 3, 4, 0) = "HCF-6310" : TxtEvap(2, 3, 4, 1) = "54.3" : TxtEvap(2, 3, 4, 2) = "140" : TxtEvap(2, 3, 4, 3) = "63 cm" : TxtEvap(2, 3, 4, 4) = "3" : TxtEvap(2, 3, 4, 5) = "45750"
+        ArrEvap(2, 3, 5) = 67.8 : TxtEvap(2, 3, 5, 0) = "HCF-6110" : TxtEvap(2, 3, 5, 1) = "67.8" : TxtEvap(2, 3, 5, 2) = "185" : TxtEvap(2, 3, 5, 3) = "63 cm" : TxtEvap(2, 3, 5, 4) = "3" : TxtEvap(2, 3, 5, 5) = "43800"
+        ArrEvap(2, 3, 6) = 73.0 : TxtEvap(2, 3, 6, 0) = "HCF-6410" : TxtEvap(2, 3, 6, 1) = "73" : TxtEvap(2, 3, 6, 2) = "185" : TxtEvap(2, 3, 6, 3) = "63 cm" : TxtEvap(2, 3, 6, 4) = "4" : TxtEvap(2, 3, 6, 5) = "61000"
+        ArrEvap(2, 3, 7) = 91.0 : TxtEvap(2, 3, 7, 0) = "HCF-6411" : TxtEvap(2, 3, 7, 1) = "91" : TxtEvap(2, 3, 7, 2) = "247" : TxtEvap(2, 3, 7, 3) = "63 cm" : TxtEvap(2, 3, 7, 4) = "4" : TxtEvap(2, 3, 7, 5) = "58400"
+        ' -------********************** D W M  -  BITZER **********************-------
+        ' .................... Tc=38, To=0, Tdis=55 .................... HK
+        ArrDWM(0, 2, 0) = 1.9
+        ArrDWM(0, 2, 1) = 2.05
+        ArrDWM(0, 2, 2) = 1.6
+        ArrDWM(0, 3, 0) = 4.1
+        ArrDWM(0, 3, 1) = 3.6
+        ArrDWM(0, 3, 2) = 3.58
+        ArrDWM(0, 4, 0) = 4.6
+        ArrDWM(0, 4, 1) = 4
+        ArrDWM(0, 4, 2) = 4.32
+        ' .................... Tc=38, To=0, Tdis=65 .................... HK
+        ArrDWM(0, 1, 0) = 1.67
+        ArrDWM(0, 1, 1) = 1.35
+        ArrDWM(0, 1, 2) = 1.35
+        ArrDWM(1, 2, 0) = 2.1
+        ArrDWM(1, 2, 1) = 2.05
+        ArrDWM(1, 2, 2) = 1.8
+        ArrDWM(1, 1, 0) = 1.8
+        ArrDWM(1, 1, 1) = 1.4
+        ArrDWM(1, 1, 2) = 1.35
+        ArrDWM(2, 2, 0) = 2.5
+        ArrDWM(2, 2, 1) = 2
+        ArrDWM(2, 2, 2) = 1.8
+        ArrDWM(1, 3, 0) = 6.3
+        ArrDWM(1, 3, 1) = 5.3
+        ArrDWM(1, 3, 2) = 5.16
+        ArrDWM(1, 4, 0) = 7.1
+        ArrDWM(1, 4, 1) = 6.1
+        ArrDWM(1, 4, 2) = 5.61
+        ArrDWM(2, 1, 0) = 2.6
+        ArrDWM(2, 1, 1) = 2
+        ArrDWM(2, 1, 2) = 1.72
+        ArrDWM(3, 2, 0) = 3.6
+        ArrDWM(3, 2, 1) = 2.9
+        ArrDWM(3, 2, 2) = 2.51
+        ArrDWM(3, 1, 0) = 3.2
+        ArrDWM(3, 1, 1) = 2.64
+        ArrDWM(3, 1, 2) = 2.23
+        ArrDWM(4, 2, 0) = 4.3
+        ArrDWM(4, 2, 1) = 3.5
+        ArrDWM(4, 2, 2) = 3.43
+        ArrDWM(2, 3, 0) = 11
+        ArrDWM(2, 3, 1) = 8.6
+        ArrDWM(2, 3, 2) = 8.43
+        ArrDWM(2, 4, 0) = 11.2
+        ArrDWM(2, 4, 1) = 9.7
+        ArrDWM(2, 4, 2) = 8.7
+        ArrDWM(4, 1, 0) = 4.1
+        ArrDWM(4, 1, 1) = 3.3
+        ArrDWM(4, 1, 2) = 2.74
+        ArrDWM(5, 2, 0) = 5.5
+        ArrDWM(5, 2, 1) = 4.6
+        ArrDWM(5, 2, 2) = 4.3
+        ArrDWM(5, 1, 0) = 4.1
+        ArrDWM(5, 1, 1) = 3.3
+        ArrDWM(5, 1, 2) = 2.74
+        ArrDWM(6, 2, 0) = 5.5
+        ArrDWM(6, 2, 1) = 4.6
+        ArrDWM(6, 2, 2) = 4.3
+        ArrDWM(3, 3, 0) = 12.5
+        ArrDWM(3, 3, 1) = 10.8
+        ArrDWM(3, 3, 2) = 10.65
+        ArrDWM(3, 4, 0) = 14.0
+        ArrDWM(3, 4, 1) = 12.2
+        ArrDWM(3, 4, 2) = 10.5
+        ArrDWM(6, 1, 0) = 5.5
+        ArrDWM(6, 1, 1) = 4.8
+        ArrDWM(6, 1, 2) = 4.17
+        ArrDWM(7, 2, 0) = 7.2
+        ArrDWM(7, 2, 1) = 6.25
+        ArrDWM(7, 2, 2) = 5.08
+        ArrDWM(8, 2, 0) = 5.5
+        ArrDWM(8, 2, 1) = 4.5
+        ArrDWM(8, 2, 2) = 4.22
+        ArrDWM(4, 3, 0) = 13.7
+        ArrDWM(4, 3, 1) = 12
+        ArrDWM(4, 3, 2) = 11
+        ArrDWM(4, 4, 0) = 15.6
+        ArrDWM(4, 4, 1) = 13.7
+        ArrDWM(4, 4, 2) = 13
+        ArrDWM(7, 1, 0) = 5
+        ArrDWM(7, 1, 1) = 4.05
+        ArrDWM(7, 1, 2) = 3.43
+        ArrDWM(9, 2, 0) = 7.55
+        ArrDWM(9, 2, 1) = 5.9
+        ArrDWM(9, 2, 2) = 5.08
+        ArrDWM(10, 2, 0) = 9
+        ArrDWM(10, 2, 1) = 7.2
+        ArrDWM(10, 2, 2) = 6.5
+        ArrDWM(5, 3, 0) = 19.2
+        ArrDWM(5, 3, 1) = 16
+        ArrDWM(5, 3, 2) = 15.8
+        ArrDWM(5, 4, 0) = 21.4
+        ArrDWM(5, 4, 1) = 18
+        ArrDWM(5, 4, 2) = 16.9
+        ArrDWM(11, 2, 0) = 8.5
+        ArrDWM(11, 2, 1) = 6.6
+        ArrDWM(11, 2, 2) = 6.5
+        ArrDWM(6, 3, 0) = 19.42
+        ArrDWM(6, 3, 1) = 16.96
+        ArrDWM(6, 3, 2) = 15.8
+        ArrDWM(6, 4, 0) = 22
+        ArrDWM(6, 4, 1) = 19.3
+        ArrDWM(6, 4, 2) = 16.9
+        ArrDWM(7, 3, 0) = 23.5
+        ArrDWM(7, 3, 1) = 20.4
+        ArrDWM(7, 3, 2) = 19.4
+        ArrDWM(7, 4, 0) = 26.6
+        ArrDWM(7, 4, 1) = 23.2
+        ArrDWM(7, 4, 2) = 23.06
+        ArrDWM(8, 1, 0) = 11.3
+        ArrDWM(8, 1, 1) = 9.3
+        ArrDWM(8, 1, 2) = 8.1
+        ArrDWM(12, 2, 0) = 14.65
+        ArrDWM(12, 2, 1) = 12.3
+        ArrDWM(12, 2, 2) = 12.15
+        ArrDWM(13, 2, 0) = 14.8
+        ArrDWM(13, 2, 1) = 12.25
+        ArrDWM(13, 2, 2) = 12.15
+        ArrDWM(8, 3, 0) = 32.1
+        ArrDWM(8, 3, 1) = 28.1
+        ArrDWM(8, 3, 2) = 25.27
+        ArrDWM(8, 4, 0) = 36.1
+        ArrDWM(8, 4, 1) = 31.7
+        ArrDWM(8, 4, 2) = 31.19
+        ArrDWM(9, 3, 0) = 36.8
+        ArrDWM(9, 3, 1) = 32.2
+        ArrDWM(9, 3, 2) = 30.22
+        ArrDWM(9, 4, 0) = 41.4
+        ArrDWM(9, 4, 1) = 36.3
+        ArrDWM(9, 4, 2) = 34.74
+        ArrDWM(10, 3, 0) = 46.3
+        ArrDWM(10, 3, 1) = 41.1
+        ArrDWM(10, 3, 2) = 38.22
+        ArrDWM(10, 4, 0) = 52.2
+        ArrDWM(10, 4, 1) = 46.4
+        ArrDWM(10, 4, 2) = 41.14
+        ArrDWM(11, 3, 0) = 54.6
+        ArrDWM(11, 3, 1) = 47.9
+        ArrDWM(11, 3, 2) = 46.11
+        ArrDWM(11, 4, 0) = 61.6
+        ArrDWM(11, 4, 1) = 54.4
+        ArrDWM(11, 4, 2) = 49.74
+        ArrDWM(12, 3, 0) = 67.3
+        ArrDWM(12, 3, 1) = 59.2
+        ArrDWM(12, 3, 2) = 59.16
+        ArrDWM(12, 4, 0) = 75.6
+        ArrDWM(12, 4, 1) = 66.7
+        ArrDWM(12, 4, 2) = 65.53
+        ArrDWM(13, 3, 0) = 79.6
+        ArrDWM(13, 3, 1) = 69.4
+        ArrDWM(13, 3, 2) = 65.27
+        ArrDWM(13, 4, 0) = 81.0
+        ArrDWM(13, 4, 1) = 72.0
+        ArrDWM(13, 4, 2) = 68.0
+        ArrDWM(14, 3, 0) = 116.0
+        ArrDWM(14, 3, 1) = 101.3
+        ArrDWM(14, 3, 2) = 100.01
+        ArrDWM(14, 4, 0) = 131.0
+        ArrDWM(14, 4, 1) = 115.0
+        ArrDWM(14, 4, 2) = 100.5
+        ArrDWM(15, 3, 0) = 128.9
+        ArrDWM(15, 3, 1) = 113.2
+        ArrDWM(15, 3, 2) = 100.01
+        ArrDWM(15, 4, 0) = 146.0
+        ArrDWM(15, 4, 1) = 128.5
+        ArrDWM(15, 4, 2) = 112
+        ' . MP .
+        ArrDWM(14, 2, 0) = 5.3
+        ArrDWM(14, 2, 1) = 4.8
+        ArrDWM(14, 2, 2) = 4.22
+        ArrDWM(16, 3, 0) = 10.8
+        ArrDWM(16, 3, 1) = 9.3
+        ArrDWM(16, 3, 2) = 8.85
+        ArrDWM(16, 4, 0) = 12.3
+        ArrDWM(16, 4, 1) = 10.7
+        ArrDWM(16, 4, 2) = 10.19
+        ArrDWM(15, 2, 0) = 6.5
+        ArrDWM(15, 2, 1) = 6
+        ArrDWM(15, 2, 2) = 5.5
+        ArrDWM(17, 3, 0) = 12.5
+        ArrDWM(17, 3, 1) = 10.8
+        ArrDWM(17, 3, 2) = 9.2
+        ArrDWM(17, 4, 0) = 14.2
+        ArrDWM(17, 4, 1) = 12.4
+        ArrDWM(17, 4, 2) = 12.32
+        ArrDWM(16, 2, 0) = 8.4
+        ArrDWM(16, 2, 1) = 7.1
+        ArrDWM(16, 2, 2) = 6.8
+        ArrDWM(18, 3, 0) = 15.5
+        ArrDWM(18, 3, 1) = 13.5
+        ArrDWM(18, 3, 2) = 12.95
+        ArrDWM(18, 4, 0) = 17.5
+        ArrDWM(18, 4, 1) = 15.4
+        ArrDWM(18, 4, 2) = 12.8
+        ArrDWM(17, 2, 0) = 8.4
+        ArrDWM(17, 2, 1) = 7.1
+        ArrDWM(17, 2, 2) = 6.8
+        ArrDWM(19, 3, 0) = 18.6
+        ArrDWM(19, 3, 1) = 16.5
+        ArrDWM(19, 3, 2) = 15.48
+        ArrDWM(19, 4, 0) = 20.9
+        ArrDWM(19, 4, 1) = 18.6
+        ArrDWM(19, 4, 2) = 16.43
+        ArrDWM(18, 2, 0) = 9.4
+        ArrDWM(18, 2, 1) = 8.05
+        ArrDWM(18, 2, 2) = 7.88
+        ArrDWM(20, 3, 0) = 21.5
+        ArrDWM(20, 3, 1) = 18.9
+        ArrDWM(20, 3, 2) = 16.5
+        ArrDWM(20, 4, 0) = 24.7
+        ArrDWM(20, 4, 1) = 21.7
+        ArrDWM(20, 4, 2) = 21.32
+        ArrDWM(19, 2, 0) = 11.5
+        ArrDWM(19, 2, 1) = 9.5
+        ArrDWM(19, 2, 2) = 9.4
+        ArrDWM(21, 3, 0) = 26.0
+        ArrDWM(21, 3, 1) = 22.7
+        ArrDWM(21, 3, 2) = 19.6
+        ArrDWM(21, 4, 0) = 29.2
+        ArrDWM(21, 4, 1) = 25.7
+        ArrDWM(21, 4, 2) = 24.0
+        ArrDWM(20, 2, 0) = 15.9
+        ArrDWM(20, 2, 1) = 13.9
+        ArrDWM(20, 2, 2) = 12.9
+        ArrDWM(22, 3, 0) = 37.4
+        ArrDWM(22, 3, 1) = 33.4
+        ArrDWM(22, 3, 2) = 31.5
+        ArrDWM(22, 4, 0) = 40.4
+        ArrDWM(22, 4, 1) = 36.2
+        ArrDWM(22, 4, 2) = 34.35
+        ArrDWM(21, 2, 0) = 18.1
+        ArrDWM(21, 2, 1) = 15.7
+        ArrDWM(21, 2, 2) = 15.1
+        ArrDWM(23, 3, 0) = 39.0
+        ArrDWM(23, 3, 1) = 35.0
+        ArrDWM(23, 3, 2) = 34.74
+        ArrDWM(23, 4, 0) = 43.6
+        ArrDWM(23, 4, 1) = 38.8
+        ArrDWM(23, 4, 2) = 34.35
+        ArrDWM(22, 2, 0) = 23.3
+        ArrDWM(22, 2, 1) = 20.3
+        ArrDWM(22, 2, 2) = 19.29
+        ArrDWM(24, 3, 0) = 48.9
+        ArrDWM(24, 3, 1) = 43.5
+        ArrDWM(24, 3, 2) = 38.22
+        ArrDWM(24, 4, 0) = 54.7
+        ArrDWM(24, 4, 1) = 48.8
+        ArrDWM(24, 4, 2) = 42.8
+        ArrDWM(23, 2, 0) = 28.0
+        ArrDWM(23, 2, 1) = 24.5
+        ArrDWM(23, 2, 2) = 22.86
+        ArrDWM(25, 3, 0) = 57.4
+        ArrDWM(25, 3, 1) = 50.9
+        ArrDWM(25, 3, 2) = 46.11
+        ArrDWM(25, 4, 0) = 64.0
+        ArrDWM(25, 4, 1) = 56.9
+        ArrDWM(25, 4, 2) = 49.74
+        ArrDWM(24, 2, 0) = 34.9
+        ArrDWM(24, 2, 1) = 30.0
+        ArrDWM(24, 2, 2) = 29.58
+        ArrDWM(26, 3, 0) = 73.2
+        ArrDWM(26, 3, 1) = 65.0
+        ArrDWM(26, 3, 2) = 59.16
+        ArrDWM(26, 4, 0) = 81.9
+        ArrDWM(26, 4, 1) = 72.9
+        ArrDWM(26, 4, 2) = 65.53
+        ArrDWM(25, 2, 0) = 40.6
+        ArrDWM(25, 2, 1) = 34.2
+        ArrDWM(25, 2, 2) = 31.08
+        ArrDWM(27, 3, 0) = 86.4
+        ArrDWM(27, 3, 1) = 76.0
+        ArrDWM(27, 3, 2) = 74.74
+        ArrDWM(27, 4, 0) = 87.0
+        ArrDWM(27, 4, 1) = 77.0
+        ArrDWM(27, 4, 2) = 78.0
+        ' Tc=38, To=-10, Tdis=55
+        ArrDWM(9, 1, 0) = 8.55
+        ArrDWM(9, 1, 1) = 7.3
+        ArrDWM(9, 1, 2) = 6.45
+        ' Tc=50, To=0, Tdis=55
+        ArrDWM(10, 1, 0) = 12
+        ArrDWM(10, 1, 1) = 10.05
+        ArrDWM(10, 1, 2) = 8.45
+        ' Tc=50, To=-10, Tdis=55
+        ArrDWM(11, 1, 0) = 16
+        ArrDWM(11, 1, 1) = 14.2
+        ArrDWM(11, 1, 2) = 13
+        ' Tc=50, To=-20, Tdis=65
+        ArrDWM(12, 1, 0) = 20.4
+        ArrDWM(12, 1, 1) = 16.13
+        ArrDWM(12, 1, 2) = 15.2
+        ' Tc=50, To=-30, Tdis=65
+        ArrDWM(13, 1, 0) = 27.7
+        ArrDWM(13, 1, 1) = 21.35
+        ArrDWM(13, 1, 2) = 20.9
+        ' ............................................................ STANDARD
+        ' -------************** BITZER STANDARD **************--------
+        ' Tc=38, To=-18, Tdis=65
+        ArrBitz(0, 1, 0) = 1.47
+        ArrBitz(0, 1, 1) = 1.23
+        ArrBitz(0, 1, 2) = 1.03
+        ' Tc=38, To=-10, Tdis=55
+        ArrBitz(0, 2, 0) = 1.95
+        ArrBitz(0, 2, 1) = 1.66
+        ArrBitz(0, 2, 2) = 1.42
+        ' Tc=38, To=-18, Tdis=65
+        ArrBitz(1, 1, 0) = 1.79
+        ArrBitz(1, 1, 1) = 1.51
+        ArrBitz(1, 1, 2) = 1.27
+        ' Tc=38, To=-10, Tdis=55
+        ArrBitz(1, 2, 0) = 2.32
+        ArrBitz(1, 2, 1) = 2.01
+        ArrBitz(1, 2, 2) = 1.72
+        ' ******* Tc =38
+        ' .......... To=-18, Tdis= 65
+        ArrBitz(0, 3, 0) = 4.67
+        ArrBitz(0, 3, 1) = 4.08
+        ArrBitz(0, 3, 2) = 3.53
+        ArrBitz(0, 4, 0) = 5.26
+        ArrBitz(0, 4, 1) = 4.6
+        ArrBitz(0, 4, 2) = 3.99
+        ' .......... To=-10, Tdis= 55
+        ArrBitz(2, 2, 0) = 2.61
+        ArrBitz(2, 2, 1) = 2.2
+        ArrBitz(2, 2, 2) = 1.82
+        ' .......... To=-18, Tdis= 65
+        ArrBitz(1, 3, 0) = 5.67
+        ArrBitz(1, 3, 1) = 5.5
+        ArrBitz(1, 3, 2) = 4.26
+        ArrBitz(1, 4, 0) = 6.37
+        ArrBitz(1, 4, 1) = 5.59
+        ArrBitz(1, 4, 2) = 4.82
+        ' .......... To=-10, Tdis= 55
+        ArrBitz(3, 2, 0) = 3.67
+        ArrBitz(3, 2, 1) = 3.0
+        ArrBitz(3, 2, 2) = 2.27
+        ' .......... To=-18, Tdis= 65
+        ArrBitz(2, 3, 0) = 8.11
+        ArrBitz(2, 3, 1) = 7.06
+        ArrBitz(2, 3, 2) = 5.95
+        ArrBitz(2, 4, 0) = 9.12
+        ArrBitz(2, 4, 1) = 7.98
+        ArrBitz(2, 4, 2) = 6.78
+        ' .......... To=-10, Tdis= 55
+        ArrBitz(4, 2, 0) = 4.66
+        ArrBitz(4, 2, 1) = 3.8
+        ArrBitz(4, 2, 2) = 2.88
+        ' .......... To=-18, Tdis= 65
+        ArrBitz(3, 3, 0) = 10.12
+        ArrBitz(3, 3, 1) = 8.77
+        ArrBitz(3, 3, 2) = 7.34
+        ArrBitz(3, 4, 0) = 11.36
+        ArrBitz(3, 4, 1) = 9.89
+        ArrBitz(3, 4, 2) = 8.35
+        ' .......... To=-10, Tdis= 55
+        ArrBitz(5, 2, 0) = 5.03
+        ArrBitz(5, 2, 1) = 4.13
+        ArrBitz(5, 2, 2) = 3.22
+        ' .......... To=-18, Tdis= 65
+        ArrBitz(4, 3, 0) = 11.35
+        ArrBitz(4, 3, 1) = 9.92
+        ArrBitz(4, 3, 2) = 8.45
+        ArrBitz(4, 4, 0) = 12.78
+        ArrBitz(4, 4, 1) = 11.23
+        ArrBitz(4, 4, 2) = 9.64
+        ' .......... To=-10, Tdis= 55
+        ArrBitz(6, 2, 0) = 6.35
+        ArrBitz(6, 2, 1) = 5.21
+        ArrBitz(6, 2, 2) = 4.02
+        ' .......... To=-18, Tdis= 65
+        ArrBitz(5, 3, 0) = 14.05
+        ArrBitz(5, 3, 1) = 12.26
+        ArrBitz(5, 3, 2) = 10.4
+        ArrBitz(5, 4, 0) = 15.8
+        ArrBitz(5, 4, 1) = 13.86
+        ArrBitz(5, 4, 2) = 11.85
+        ' .......... To=-10, Tdis= 55
+        ArrBitz(7, 2, 0) = 9.34
+        ArrBitz(7, 2, 1) = 7.78
+        ArrBitz(7, 2, 2) = 6.16
+        ArrBitz(8, 2, 0) = 7.67
+        ArrBitz(8, 2, 1) = 6.34
+        ArrBitz(8, 2, 2) = 4.97
+        ' *** Tc=38
+        ' .......... To=-18, Tdis= 65
+        ArrBitz(6, 3, 0) = 17.03
+        ArrBitz(6, 3, 1) = 14.89
+        ArrBitz(6, 3, 2) = 12.73
+        ArrBitz(6, 4, 0) = 19.16
+        ArrBitz(6, 4, 1) = 16.83
+        ArrBitz(6, 4, 2) = 14.48
+        ' .......... To=-10, Tdis= 55
+        ArrBitz(9, 2, 0) = 10.22
+        ArrBitz(9, 2, 1) = 8.8
+        ArrBitz(9, 2, 2) = 7.34
+        ' .......... To=-18, Tdis= 65
+        ArrBitz(7, 3, 0) = 22.49
+        ArrBitz(7, 3, 1) = 19.77
+        ArrBitz(7, 3, 2) = 17
+        ArrBitz(7, 4, 0) = 25.25
+        ArrBitz(7, 4, 1) = 22.25
+        ArrBitz(7, 4, 2) = 19.2
+        ' ******* Tc =50
+        ' .......... To=0, Tdis= 65
+        ArrBitz(2, 1, 0) = 11.33
+        ArrBitz(2, 1, 1) = 9.5
+        ArrBitz(2, 1, 2) = 7.7
+        ' .......... To=-10, Tdis= 55
+        ArrBitz(10, 2, 0) = 14.86
+        ArrBitz(10, 2, 1) = 12.71
+        ArrBitz(10, 2, 2) = 10.51
+        ArrBitz(11, 2, 0) = 12.41
+        ArrBitz(11, 2, 1) = 10.68
+        ArrBitz(11, 2, 2) = 8.95
+        ' *** Tc=50
+        ' -----_________ HC H _________-----
+        ' .......... To=-18, Tdis= 65
+        ArrBitz(8, 3, 0) = 27.02
+        ArrBitz(8, 3, 1) = 23.83
+        ArrBitz(8, 3, 2) = 20.52
+        ArrBitz(8, 4, 0) = 30.35
+        ArrBitz(8, 4, 1) = 26.8
+        ArrBitz(8, 4, 2) = 23.15
+        ' .......... To=-10, Tdis= 55
+        ArrBitz(12, 2, 0) = 14.59
+        ArrBitz(12, 2, 1) = 12.55
+        ArrBitz(12, 2, 2) = 10.61
+        ' .......... To=-18, Tdis= 65
+        ArrBitz(9, 3, 0) = 32.16
+        ArrBitz(9, 3, 1) = 28.38
+        ArrBitz(9, 3, 2) = 24.52
+        ArrBitz(9, 4, 0) = 36.15
+        ArrBitz(9, 4, 1) = 31.95
+        ArrBitz(9, 4, 2) = 27.7
+        ' ******* Tc =65
+        ' .......... To=0, Tdis= 65
+        ArrBitz(3, 1, 0) = 16.4
+        ArrBitz(3, 1, 1) = 13.84
+        ArrBitz(3, 1, 2) = 11.5
+        ' .......... To=-10, Tdis= 55
+        ArrBitz(13, 2, 0) = 21.3
+        ArrBitz(13, 2, 1) = 18.5
+        ArrBitz(13, 2, 2) = 15.8
+        ArrBitz(14, 2, 0) = 16.98
+        ArrBitz(14, 2, 1) = 14.5
+        ArrBitz(14, 2, 2) = 12.13
+        ' *** Tc=65
+        ' -----________________________         U C 3
+        ' .......... To=-18, Tdis= 65
+        ArrBitz(10, 3, 0) = 37.31
+        ArrBitz(10, 3, 1) = 32.86
+        ArrBitz(10, 3, 2) = 28.46
+        ArrBitz(10, 4, 0) = 41.9
+        ArrBitz(10, 4, 1) = 37.0
+        ArrBitz(10, 4, 2) = 32.15
+        ' ******* Tc =65
+        ' .......... To=0, Tdis= 65
+        ArrBitz(4, 1, 0) = 18.94
+        ArrBitz(4, 1, 1) = 16.08
+        ArrBitz(4, 1, 2) = 13.39
+        ' .......... To=-10, Tdis= 55
+        ArrBitz(15, 2, 0) = 24.5
+        ArrBitz(15, 2, 1) = 21.5
+        ArrBitz(15, 2, 2) = 18.35
+        ' *** Tc=65
+        ' -----________________________         U C 2
+        ' .......... To=-18, Tdis= 65
+        ArrBitz(5, 1, 0) = 21.2
+        ArrBitz(5, 1, 1) = 17.9
+        ArrBitz(5, 1, 2) = 14.87
+        ' .......... To=-10, Tdis= 55
+        ArrBitz(16, 2, 0) = 27.8
+        ArrBitz(16, 2, 1) = 24.2
+        ArrBitz(16, 2, 2) = 20.45
+        ArrBitz(17, 2, 0) = 21.4
+        ArrBitz(17, 2, 1) = 18.67
+        ArrBitz(17, 2, 2) = 16.03
+        ' *** Tc=65
+        ' -----________________________         U C 3
+        ' .......... To=-18, Tdis= 65
+        ArrBitz(11, 3, 0) = 46.81
+        ArrBitz(11, 3, 1) = 41.87
+        ArrBitz(11, 3, 2) = 37.15
+        ArrBitz(11, 4, 0) = 52.6
+        ArrBitz(11, 4, 1) = 47.15
+        ArrBitz(11, 4, 2) = 41.95
+        ' .......... To=-10, Tdis= 55
+        ArrBitz(18, 2, 0) = 24.7
+        ArrBitz(18, 2, 1) = 21.65
+        ArrBitz(18, 2, 2) = 18.81
+        ' *** Tc=65
+        ' -----________________________         U C 4
+        ' .......... To=-18, Tdis= 65
+        ArrBitz(12, 3, 0) = 53.74
+        ArrBitz(12, 3, 1) = 48.0
+        ArrBitz(12, 3, 2) = 42.64
+        ArrBitz(12, 4, 0) = 60.4
+        ArrBitz(12, 4, 1) = 54.0
+        ArrBitz(12, 4, 2) = 48.1
+        ' .......... To=-10, Tdis= 55
+        ArrBitz(6, 1, 0) = 28.4
+        ArrBitz(6, 1, 1) = 24.1
+        ArrBitz(6, 1, 2) = 20.05
+        ArrBitz(19, 2, 0) = 36.75
+        ArrBitz(19, 2, 1) = 32.2
+        ArrBitz(19, 2, 2) = 27.5
+        ArrBitz(20, 2, 0) = 32.2
+        ArrBitz(20, 2, 1) = 28.05
+        ArrBitz(20, 2, 2) = 24.05
+        ' *** Tc=65
+        ' -----________________________         U C 5
+        ' .......... To=-18, Tdis= 65
+        ArrBitz(13, 3, 0) = 70.3
+        ArrBitz(13, 3, 1) = 63.0
+        ArrBitz(13, 3, 2) = 55.8
+        ArrBitz(13, 4, 0) = 79.0
+        ArrBitz(13, 4, 1) = 70.8
+        ArrBitz(13, 4, 2) = 63.0
+        ' .......... To=-10, Tdis= 55
+        ArrBitz(21, 2, 0) = 37.1
+        ArrBitz(21, 2, 1) = 32.45
+        ArrBitz(21, 2, 2) = 28.2
+        ' *** Tc=65
+        ' -----________ C5        D4, D5          8KW
+        ' .......... To=-18, Tdis= 65
+        ArrBitz(14, 3, 0) = 80.64
+        ArrBitz(14, 3, 1) = 72.04
+        ArrBitz(14, 3, 2) = 63.98
+        ArrBitz(14, 4, 0) = 90.6
+        ArrBitz(14, 4, 1) = 81.1
+        ArrBitz(14, 4, 2) = 72.2
+        ' .......... To=-10, Tdis= 55
+        ArrBitz(7, 1, 0) = 34.0
+        ArrBitz(7, 1, 1) = 29.15
+        ArrBitz(7, 1, 2) = 24.45
+        ArrBitz(22, 2, 0) = 43.8
+        ArrBitz(22, 2, 1) = 38.7
+        ArrBitz(22, 2, 2) = 33.25
+        ArrBitz(23, 2, 0) = 44.15
+        ArrBitz(23, 2, 1) = 39.05
+        ArrBitz(23, 2, 2) = 34.25
+        ' *** Tc=65
+        ' .......... To=-18, Tdis= 65
+        ArrBitz(15, 3, 0) = 95.06
+        ArrBitz(15, 3, 1) = 85.34
+        ArrBitz(15, 3, 2) = 76.1
+        ArrBitz(15, 4, 0) = 106.1
+        ArrBitz(15, 4, 1) = 95.3
+        ArrBitz(15, 4, 2) = 85.1
+        ' .......... To=-18, Tdis= 65
+        ArrBitz(16, 3, 0) = 125.26
+        ArrBitz(16, 3, 1) = 113.54
+        ArrBitz(16, 3, 2) = 100.28
+        ArrBitz(16, 4, 0) = 139.0
+        ArrBitz(16, 4, 1) = 125.9
+        ArrBitz(16, 4, 2) = 111.2
+        ' *** Tc=38
+        ' .......... To=-18, Tdis= 65
+        ArrBitz(17, 3, 0) = 138.84
+        ArrBitz(17, 3, 1) = 123.2
+        ArrBitz(17, 3, 2) = 107.22
+        ArrBitz(17, 4, 0) = 155.4
+        ArrBitz(17, 4, 1) = 138.5
+        ArrBitz(17, 4, 2) = 121.2
+        ' -------************** BITZER NORMAL RATED **************-------
+        ' *** Tc=38
+        ' .......... To=-18, Tdis= 50
+        ArrDWM1(0, 3, 0) = 2.87
+        ArrDWM1(0, 3, 1) = 2.5
+        ArrDWM1(0, 3, 2) = 2.12
+        ArrDWM1(0, 4, 0) = 3.25
+        ArrDWM1(0, 4, 1) = 2.84
+        ArrDWM1(0, 4, 2) = 2.42
+        ArrDWM1(1, 3, 0) = 3.73
+        ArrDWM1(1, 3, 1) = 3.11
+        ArrDWM1(1, 3, 2) = 2.54
+        ArrDWM1(1, 4, 0) = 4.3
+        ArrDWM1(1, 4, 1) = 3.6
+        ArrDWM1(1, 4, 2) = 2.95
+        ArrDWM1(2, 3, 0) = 4.96
+        ArrDWM1(2, 3, 1) = 4.22
+        ArrDWM1(2, 3, 2) = 3.51
+        ArrDWM1(2, 4, 0) = 5.65
+        ArrDWM1(2, 4, 1) = 4.85
+        ArrDWM1(2, 4, 2) = 4.05
+        ArrDWM1(3, 3, 0) = 7.13
+        ArrDWM1(3, 3, 1) = 6.1
+        ArrDWM1(3, 3, 2) = 5.09
+        ArrDWM1(3, 4, 0) = 8.15
+        ArrDWM1(3, 4, 1) = 7.0
+        ArrDWM1(3, 4, 2) = 5.9
+        ArrDWM1(4, 3, 0) = 9.09
+        ArrDWM1(4, 3, 1) = 7.89
+        ArrDWM1(4, 3, 2) = 6.71
+        ArrDWM1(4, 4, 0) = 10.35
+        ArrDWM1(4, 4, 1) = 9.0
+        ArrDWM1(4, 4, 2) = 7.7
+        ArrDWM1(5, 3, 0) = 10.3
+        ArrDWM1(5, 3, 1) = 8.98
+        ArrDWM1(5, 3, 2) = 7.61
+        ArrDWM1(5, 4, 0) = 11.8
+        ArrDWM1(5, 4, 1) = 10.3
+        ArrDWM1(5, 4, 2) = 8.75
+        ArrDWM1(6, 3, 0) = 13.9
+        ArrDWM1(6, 3, 1) = 11.92
+        ArrDWM1(6, 3, 2) = 9.96
+        ArrDWM1(6, 4, 0) = 16.0
+        ArrDWM1(6, 4, 1) = 13.75
+        ArrDWM1(6, 4, 2) = 11.55
+        ArrDWM1(7, 3, 0) = 18.24
+        ArrDWM1(7, 3, 1) = 15.63
+        ArrDWM1(7, 3, 2) = 13.16
+        ArrDWM1(7, 4, 0) = 21.0
+        ArrDWM1(7, 4, 1) = 18.0
+        ArrDWM1(7, 4, 2) = 15.2
+        ArrDWM1(8, 3, 0) = 35.5
+        ArrDWM1(8, 3, 1) = 30.42
+        ArrDWM1(8, 3, 2) = 25.9
+        ArrDWM1(8, 4, 0) = 40.0
+        ArrDWM1(8, 4, 1) = 34.5
+        ArrDWM1(8, 4, 2) = 29.5
+        ' *** Tc=38
+        ' .......... To=-20, Tdis= 54
+        ArrDWM1(9, 3, 1) = 7.62
+        ArrDWM1(9, 3, 2) = 6.34
+        ArrDWM1(9, 4, 1) = 8.85
+        ArrDWM1(9, 4, 2) = 7.54
+        ArrDWM1(10, 3, 1) = 9.16
+        ArrDWM1(10, 3, 2) = 7.71
+        ArrDWM1(10, 4, 1) = 10.6
+        ArrDWM1(10, 4, 2) = 9.0
+        ArrDWM1(11, 3, 1) = 10.76
+        ArrDWM1(11, 3, 2) = 8.92
+        ArrDWM1(11, 4, 1) = 12.5
+        ArrDWM1(11, 4, 2) = 10.45
+        ArrDWM1(12, 3, 1) = 12.99
+        ArrDWM1(12, 3, 2) = 10.9
+        ArrDWM1(12, 4, 1) = 15.0
+        ArrDWM1(12, 4, 2) = 12.7
+        ' *** Tc=38
+        ' .......... To=-18, Tdis= 62
+        ArrDWM1(13, 3, 0) = 15.74
+        ArrDWM1(13, 3, 1) = 13.75
+        ArrDWM1(13, 3, 2) = 11.82
+        ArrDWM1(13, 4, 0) = 17.9
+        ArrDWM1(13, 4, 1) = 15.7
+        ArrDWM1(13, 4, 2) = 13.5
+        ArrDWM1(14, 3, 1) = 17.92
+        ArrDWM1(14, 3, 2) = 15.39
+        ArrDWM1(14, 4, 1) = 20.5
+        ArrDWM1(14, 4, 2) = 17.7
+        ArrDWM1(15, 3, 1) = 20.66
+        ArrDWM1(15, 3, 2) = 17.62
+        ArrDWM1(15, 4, 1) = 23.6
+        ArrDWM1(15, 4, 2) = 20.2
+        ArrDWM1(16, 3, 1) = 26.08
+        ArrDWM1(16, 3, 2) = 22.4
+        ArrDWM1(16, 4, 1) = 29.8
+        ArrDWM1(16, 4, 2) = 25.7
+        ArrDWM1(17, 3, 1) = 30.74
+        ArrDWM1(17, 3, 2) = 26.22
+        ArrDWM1(17, 4, 1) = 35.0
+        ArrDWM1(17, 4, 2) = 30.0
+        ArrDWM1(18, 3, 1) = 39.1
+        ArrDWM1(18, 3, 2) = 33.7
+        ArrDWM1(18, 4, 1) = 44.5
+        ArrDWM1(18, 4, 2) = 38.5
+        ArrDWM1(19, 3, 1) = 44.7
+        ArrDWM1(19, 3, 2) = 38.6
+        ArrDWM1(19, 4, 1) = 51.0
+        ArrDWM1(19, 4, 2) = 44.0
+        ' ++++++ Tcnd =38 --- Tdis= 34 ---- To= -10
+        ' *** Tc=38
+        ' .......... To=-18, Tdis= 50
+        ArrBitz1(0, 1, 0) = 0.72
+        ArrBitz1(0, 1, 1) = 0.57
+        ArrBitz1(0, 1, 2) = 0.42
+        ArrBitz1(0, 2, 0) = 1.01
+        ArrBitz1(0, 2, 1) = 0.83
+        ArrBitz1(0, 2, 2) = 0.655
+        ArrBitz1(0, 3, 0) = 2.49
+        ArrBitz1(0, 3, 1) = 2.18
+        ArrBitz1(0, 3, 2) = 1.87
+        ArrBitz1(0, 4, 0) = 2.84
+        ArrBitz1(0, 4, 1) = 2.49
+        ArrBitz1(0, 4, 2) = 2.15
+        ArrBitz1(1, 1, 0) = 0.855
+        ArrBitz1(1, 1, 1) = 0.695
+        ArrBitz1(1, 1, 2) = 0.54
+        ArrBitz1(1, 2, 0) = 1.2
+        ArrBitz1(1, 2, 1) = 1.0
+        ArrBitz1(1, 2, 2) = 0.82
+        ArrBitz1(1, 3, 0) = 2.92
+        ArrBitz1(1, 3, 1) = 2.56
+        ArrBitz1(1, 3, 2) = 2.23
+        ArrBitz1(1, 4, 0) = 3.32
+        ArrBitz1(1, 4, 1) = 2.93
+        ArrBitz1(1, 4, 2) = 2.55
+        ArrBitz1(2, 3, 0) = 3.74
+        ArrBitz1(2, 3, 1) = 3.2
+        ArrBitz1(2, 3, 2) = 2.7
+        ArrBitz1(2, 4, 0) = 4.27
+        ArrBitz1(2, 4, 1) = 3.67
+        ArrBitz1(2, 4, 2) = 3.12
+        ArrBitz1(3, 3, 0) = 5.08
+        ArrBitz1(3, 3, 1) = 4.41
+        ArrBitz1(3, 3, 2) = 3.78
+        ArrBitz1(3, 4, 0) = 5.8
+        ArrBitz1(3, 4, 1) = 5.05
+        ArrBitz1(3, 4, 2) = 4.35
+        ArrBitz1(4, 3, 0) = 6.48
+        ArrBitz1(4, 3, 1) = 5.63
+        ArrBitz1(4, 3, 2) = 4.82
+        ArrBitz1(4, 4, 0) = 7.38
+        ArrBitz1(4, 4, 1) = 6.44
+        ArrBitz1(4, 4, 2) = 5.54
+        ArrBitz1(5, 3, 0) = 6.85
+        ArrBitz1(5, 3, 1) = 5.94
+        ArrBitz1(5, 3, 2) = 5.1
+        ArrBitz1(5, 4, 0) = 7.84
+        ArrBitz1(5, 4, 1) = 6.82
+        ArrBitz1(5, 4, 2) = 5.89
+        ArrBitz1(6, 3, 0) = 8.94
+        ArrBitz1(6, 3, 1) = 7.75
+        ArrBitz1(6, 3, 2) = 6.59
+        ArrBitz1(6, 4, 0) = 10.21
+        ArrBitz1(6, 4, 1) = 8.89
+        ArrBitz1(6, 4, 2) = 7.59
+        ' UC4
+        ' .......... To=-10, Tdis= 34
+        ArrBitz1(2, 1, 0) = 3.95
+        ArrBitz1(2, 1, 1) = 3.21
+        ArrBitz1(2, 1, 2) = 2.54
+        ArrBitz1(2, 2, 0) = 5.41
+        ArrBitz1(2, 2, 1) = 4.52
+        ArrBitz1(2, 2, 2) = 3.7
+        ArrBitz1(7, 3, 0) = 10.69
+        ArrBitz1(7, 3, 1) = 9.28
+        ArrBitz1(7, 3, 2) = 7.97
+        ArrBitz1(7, 4, 0) = 12.21
+        ArrBitz1(7, 4, 1) = 10.63
+        ArrBitz1(7, 4, 2) = 9.16
+        ArrBitz1(8, 3, 0) = 13.69
+        ArrBitz1(8, 3, 1) = 11.75
+        ArrBitz1(8, 3, 2) = 9.81
+        ArrBitz1(8, 4, 0) = 15.7
+        ArrBitz1(8, 4, 1) = 13.55
+        ArrBitz1(8, 4, 2) = 11.4
+        ArrBitz1(3, 1, 0) = 5.76
+        ArrBitz1(3, 1, 1) = 4.48
+        ArrBitz1(3, 1, 2) = 3.22
+        ArrBitz1(3, 2, 0) = 8.02
+        ArrBitz1(3, 2, 1) = 6.54
+        ArrBitz1(3, 2, 2) = 5.05
+        ArrBitz1(9, 3, 0) = 16.44
+        ArrBitz1(9, 3, 1) = 14.17
+        ArrBitz1(9, 3, 2) = 11.91
+        ArrBitz1(9, 4, 0) = 18.84
+        ArrBitz1(9, 4, 1) = 16.32
+        ArrBitz1(9, 4, 2) = 13.81
+        ArrBitz1(10, 3, 0) = 19.45
+        ArrBitz1(10, 3, 1) = 16.74
+        ArrBitz1(10, 3, 2) = 14.07
+        ArrBitz1(10, 4, 0) = 22.3
+        ArrBitz1(10, 4, 1) = 19.31
+        ArrBitz1(10, 4, 2) = 16.35
+        ArrBitz1(4, 1, 0) = 8.5
+        ArrBitz1(4, 1, 1) = 7.08
+        ArrBitz1(4, 1, 2) = 5.8
+        ArrBitz1(4, 2, 0) = 11.84
+        ArrBitz1(4, 2, 1) = 10.06
+        ArrBitz1(4, 2, 2) = 8.43
+        ArrBitz1(11, 3, 0) = 22.6
+        ArrBitz1(11, 3, 1) = 19.47
+        ArrBitz1(11, 3, 2) = 16.32
+        ArrBitz1(11, 4, 0) = 25.9
+        ArrBitz1(11, 4, 1) = 22.5
+        ArrBitz1(11, 4, 2) = 18.97
+        ' *** Tc=65
+        ' -----_________ U C 2
+        ArrBitz1(5, 1, 0) = 9.77
+        ArrBitz1(5, 1, 1) = 8.19
+        ArrBitz1(5, 1, 2) = 6.77
+        ArrBitz1(5, 2, 0) = 13.56
+        ArrBitz1(5, 2, 1) = 11.57
+        ArrBitz1(5, 2, 2) = 13.43
+        ArrBitz1(6, 1, 0) = 10.89
+        ArrBitz1(6, 1, 1) = 9.16
+        ArrBitz1(6, 1, 2) = 7.49
+        ArrBitz1(6, 2, 0) = 15.18
+        ArrBitz1(6, 2, 1) = 13.0
+        ArrBitz1(6, 2, 2) = 10.92
+        ' -----________ U C 3
+        ArrBitz1(12, 3, 0) = 29.3
+        ArrBitz1(12, 3, 1) = 25.6
+        ArrBitz1(12, 3, 2) = 22.1
+        ArrBitz1(12, 4, 0) = 33.6
+        ArrBitz1(12, 4, 1) = 29.4
+        ArrBitz1(12, 4, 2) = 25.6
+        ArrBitz1(13, 3, 0) = 33.3
+        ArrBitz1(13, 3, 1) = 29.2
+        ArrBitz1(13, 3, 2) = 25.3
+        ArrBitz1(13, 4, 0) = 38.2
+        ArrBitz1(13, 4, 1) = 33.5
+        ArrBitz1(13, 4, 2) = 29.2
+        ArrBitz1(7, 1, 0) = 14.66
+        ArrBitz1(7, 1, 1) = 12.28
+        ArrBitz1(7, 1, 2) = 10.16
+        ArrBitz1(7, 2, 0) = 20.35
+        ArrBitz1(7, 2, 1) = 17.36
+        ArrBitz1(7, 2, 2) = 14.65
+        ' -----________________ C7 C8 8
+        ArrBitz1(14, 3, 0) = 43.96
+        ArrBitz1(14, 3, 1) = 38.4
+        ArrBitz1(14, 3, 2) = 33.2
+        ArrBitz1(14, 4, 0) = 50.4
+        ArrBitz1(14, 4, 1) = 44.2
+        ArrBitz1(14, 4, 2) = 38.4
+        ArrBitz1(15, 3, 0) = 50.0
+        ArrBitz1(15, 3, 1) = 43.7
+        ArrBitz1(15, 3, 2) = 38.0
+        ArrBitz1(15, 4, 0) = 57.3
+        ArrBitz1(15, 4, 1) = 50.3
+        ArrBitz1(15, 4, 2) = 43.8
+        ArrBitz1(8, 1, 0) = 17.57
+        ArrBitz1(8, 1, 1) = 14.9
+        ArrBitz1(8, 1, 2) = 12.52
+        ArrBitz1(8, 2, 0) = 24.25
+        ArrBitz1(8, 2, 1) = 20.85
+        ArrBitz1(8, 2, 2) = 17.8
+        ' -----________________ UC 6 ________
+        ArrBitz1(16, 3, 0) = 59.0
+        ArrBitz1(16, 3, 1) = 51.8
+        ArrBitz1(16, 3, 2) = 45.1
+        ArrBitz1(16, 4, 0) = 67.6
+        ArrBitz1(16, 4, 1) = 59.5
+        ArrBitz1(16, 4, 2) = 52.0
+        ArrBitz1(17, 3, 0) = 71.8
+        ArrBitz1(17, 3, 1) = 62.5
+        ArrBitz1(17, 3, 2) = 53.2
+        ArrBitz1(17, 4, 0) = 82.0
+        ArrBitz1(17, 4, 1) = 71.7
+        ArrBitz1(17, 4, 2) = 61.4
+        ArrBitz1(18, 3, 0) = 84.9
+        ArrBitz1(18, 3, 1) = 73.9
+        ArrBitz1(18, 3, 2) = 62.9
+        ArrBitz1(18, 4, 0) = 96.9
+        ArrBitz1(18, 4, 1) = 84.7
+        ArrBitz1(18, 4, 2) = 72.45
+        '******************** Dwm4 ******************** Freon R22
+        ' *** Tc=38
+        ArrDWM4(0, 2, 0) = 2.15
+        ArrDWM4(0, 2, 1) = 1.77
+        ArrDWM4(0, 2, 2) = 1.41
+        ArrDWM4(0, 3, 0) = 4.49
+        ArrDWM4(0, 3, 1) = 3.77
+        ArrDWM4(0, 3, 2) = 3.1
+        ArrDWM4(0, 4, 0) = 4.49
+        ArrDWM4(0, 4, 1) = 3.77
+        ArrDWM4(0, 4, 2) = 3.1
+        ' *** Tc=38
+        ArrDWM4(0, 1, 0) = 1.52
+        ArrDWM4(0, 1, 1) = 1.23
+        ArrDWM4(0, 1, 2) = 0.94
+        ArrDWM4(1, 2, 0) = 2.5
+        ArrDWM4(1, 2, 1) = 2.09
+        ArrDWM4(1, 2, 2) = 1.66
+        ArrDWM4(1, 1, 0) = 1.61
+        ArrDWM4(1, 1, 1) = 1.09
+        ArrDWM4(1, 1, 2) = 0.58
+        ArrDWM4(2, 2, 0) = 3.05
+        ArrDWM4(2, 2, 1) = 2.36
+        ArrDWM4(2, 2, 2) = 1.68
+        ArrDWM4(1, 3, 0) = 6.83
+        ArrDWM4(1, 3, 1) = 5.65
+        ArrDWM4(1, 3, 2) = 4.42
+        ArrDWM4(1, 4, 0) = 7.1
+        ArrDWM4(1, 4, 1) = 6.1
+        ArrDWM4(1, 4, 2) = 5.61
+        ArrDWM4(2, 1, 0) = 2.17
+        ArrDWM4(2, 1, 1) = 1.58
+        ArrDWM4(2, 1, 2) = 1.04
+        ArrDWM4(3, 2, 0) = 3.95
+        ArrDWM4(3, 2, 1) = 3.1
+        ArrDWM4(3, 2, 2) = 2.27
+        ArrDWM4(3, 1, 0) = 2.78
+        ArrDWM4(3, 1, 1) = 2.11
+        ArrDWM4(3, 1, 2) = 1.45
+        ArrDWM4(4, 2, 0) = 4.9
+        ArrDWM4(4, 2, 1) = 3.9
+        ArrDWM4(4, 2, 2) = 2.95
+        ArrDWM4(2, 3, 0) = 10.44
+        ArrDWM4(2, 3, 1) = 8.67
+        ArrDWM4(2, 3, 2) = 6.95
+        ArrDWM4(2, 4, 0) = 11.2
+        ArrDWM4(2, 4, 1) = 9.7
+        ArrDWM4(2, 4, 2) = 8.7
+        ArrDWM4(4, 1, 0) = 3.5
+        ArrDWM4(4, 1, 1) = 2.63
+        ArrDWM4(4, 1, 2) = 1.78
+        ArrDWM4(5, 2, 0) = 6.25
+        ArrDWM4(5, 2, 1) = 5.0
+        ArrDWM4(5, 2, 2) = 3.8
+        ' *** Tc=38
+        ArrDWM4(5, 1, 0) = 3.45
+        ArrDWM4(5, 1, 1) = 2.67
+        ArrDWM4(5, 1, 2) = 1.88
+        ArrDWM4(6, 2, 0) = 6.1
+        ArrDWM4(6, 2, 1) = 4.95
+        ArrDWM4(6, 2, 2) = 3.8
+        ArrDWM4(3, 3, 0) = 13.18
+        ArrDWM4(3, 3, 1) = 11.14
+        ArrDWM4(3, 3, 2) = 9.07
+        ArrDWM4(3, 4, 0) = 14.0
+        ArrDWM4(3, 4, 1) = 12.2
+        ArrDWM4(3, 4, 2) = 10.5
+        ArrDWM4(6, 1, 0) = 4.5
+        ArrDWM4(6, 1, 1) = 3.5
+        ArrDWM4(6, 1, 2) = 2.46
+        ArrDWM4(7, 2, 0) = 7.2
+        ArrDWM4(7, 2, 1) = 6.25
+        ArrDWM4(7, 2, 2) = 5.08
+        ArrDWM4(8, 2, 0) = 7.45
+        ArrDWM4(8, 2, 1) = 6.2
+        ArrDWM4(8, 2, 2) = 4.9
+        ArrDWM4(4, 3, 0) = 15.88
+        ArrDWM4(4, 3, 1) = 13.38
+        ArrDWM4(4, 3, 2) = 10.83
+        ArrDWM4(4, 4, 0) = 15.6
+        ArrDWM4(4, 4, 1) = 13.7
+        ArrDWM4(4, 4, 2) = 13.0
+        ArrDWM4(7, 1, 0) = 5.05
+        ArrDWM4(7, 1, 1) = 4.05
+        ArrDWM4(7, 1, 2) = 2.13
+        ArrDWM4(9, 2, 0) = 8.8
+        ArrDWM4(9, 2, 1) = 7.35
+        ArrDWM4(9, 2, 2) = 5.75
+        ArrDWM4(10, 2, 0) = 8.9
+        ArrDWM4(10, 2, 1) = 7.35
+        ArrDWM4(10, 2, 2) = 5.9
+        ' *** Tc=38
+        ArrDWM4(5, 3, 0) = 18.78
+        ArrDWM4(5, 3, 1) = 15.88
+        ArrDWM4(5, 3, 2) = 12.96
+        ArrDWM4(5, 4, 0) = 21.4
+        ArrDWM4(5, 4, 1) = 18.0
+        ArrDWM4(5, 4, 2) = 16.9
+        ArrDWM4(11, 2, 0) = 10.2
+        ArrDWM4(11, 2, 1) = 8.4
+        ArrDWM4(11, 2, 2) = 6.5
+        ' -----________________ UC 3
+        ArrDWM4(6, 3, 0) = 22.38
+        ArrDWM4(6, 3, 1) = 18.8
+        ArrDWM4(6, 3, 2) = 15.15
+        ArrDWM4(6, 4, 0) = 22.0
+        ArrDWM4(6, 4, 1) = 19.3
+        ArrDWM4(6, 4, 2) = 16.9
+        ArrDWM4(8, 1, 0) = 6.95
+        ArrDWM4(8, 1, 1) = 5.5
+        ArrDWM4(8, 1, 2) = 2.89
+        ArrDWM4(12, 2, 0) = 12.2
+        ArrDWM4(12, 2, 1) = 9.95
+        ArrDWM4(12, 2, 2) = 7.7
+        ArrDWM4(13, 2, 0) = 12.65
+        ArrDWM4(13, 2, 1) = 10.5
+        ArrDWM4(13, 2, 2) = 8.4
+        ' -----________________ UC 4, 3
+        ArrDWM4(7, 3, 0) = 26.82
+        ArrDWM4(7, 3, 1) = 22.7
+        ArrDWM4(7, 3, 2) = 18.52
+        ArrDWM4(7, 4, 0) = 26.6
+        ArrDWM4(7, 4, 1) = 23.2
+        ArrDWM4(7, 4, 2) = 23.06
+        ArrDWM4(9, 1, 0) = 9.95
+        ArrDWM4(9, 1, 1) = 8.15
+        ArrDWM4(9, 1, 2) = 4.8
+        ArrDWM4(14, 2, 0) = 16.6
+        ArrDWM4(14, 2, 1) = 13.95
+        ArrDWM4(14, 2, 2) = 11.35
+        ArrDWM4(15, 2, 0) = 17.5
+        ArrDWM4(15, 2, 1) = 14.65
+        ArrDWM4(15, 2, 2) = 11.9
+        ArrDWM4(8, 3, 0) = 35.8
+        ArrDWM4(8, 3, 1) = 30.78
+        ArrDWM4(8, 3, 2) = 25.44
+        ArrDWM4(8, 4, 0) = 36.1
+        ArrDWM4(8, 4, 1) = 31.7
+        ArrDWM4(8, 4, 2) = 31.19
+        ArrDWM4(16, 2, 0) = 18.2
+        ArrDWM4(16, 2, 1) = 14.95
+        ArrDWM4(16, 2, 2) = 11.8
+        ArrDWM4(9, 3, 0) = 39.2
+        ArrDWM4(9, 3, 1) = 33.1
+        ArrDWM4(9, 3, 2) = 26.96
+        ArrDWM4(9, 4, 0) = 41.4
+        ArrDWM4(9, 4, 1) = 36.3
+        ArrDWM4(9, 4, 2) = 34.74
+        ArrDWM4(17, 2, 0) = 23.1
+        ArrDWM4(17, 2, 1) = 19.2
+        ArrDWM4(17, 2, 2) = 15.4
+        ArrDWM4(10, 3, 0) = 50.0
+        ArrDWM4(10, 3, 1) = 42.1
+        ArrDWM4(10, 3, 2) = 34.3
+        ArrDWM4(10, 4, 0) = 52.2
+        ArrDWM4(10, 4, 1) = 46.4
+        ArrDWM4(10, 4, 2) = 41.14
+        ArrDWM4(18, 2, 0) = 28.6
+        ArrDWM4(18, 2, 1) = 23.6
+        ArrDWM4(18, 2, 2) = 18.8
+        ArrDWM4(11, 3, 0) = 60.6
+        ArrDWM4(11, 3, 1) = 51.0
+        ArrDWM4(11, 3, 2) = 41.9
+        ArrDWM4(11, 4, 0) = 61.6
+        ArrDWM4(11, 4, 1) = 54.4
+        ArrDWM4(11, 4, 2) = 49.74
+        ArrDWM4(19, 2, 0) = 36.0
+        ArrDWM4(19, 2, 1) = 30.0
+        ArrDWM4(19, 2, 2) = 23.9
+        ArrDWM4(12, 3, 0) = 76.2
+        ArrDWM4(12, 3, 1) = 64.7
+        ArrDWM4(12, 3, 2) = 52.96
+        ArrDWM4(12, 4, 0) = 75.6
+        ArrDWM4(12, 4, 1) = 66.7
+        ArrDWM4(12, 4, 2) = 65.53
+        ArrDWM4(20, 2, 0) = 42.0
+        ArrDWM4(20, 2, 1) = 35.0
+        ArrDWM4(20, 2, 2) = 27.8
+        ArrDWM4(13, 3, 0) = 89.5
+        ArrDWM4(13, 3, 1) = 75.5
+        ArrDWM4(13, 3, 2) = 61.0
+        ArrDWM4(13, 4, 0) = 89.9
+        ArrDWM4(13, 4, 1) = 78.8
+        ArrDWM4(13, 4, 2) = 67.8
+        ArrDWM4(21, 2, 0) = 61.0
+        ArrDWM4(21, 2, 1) = 51.0
+        ArrDWM4(21, 2, 2) = 40.5
+        ArrDWM4(14, 3, 0) = 127.7
+        ArrDWM4(14, 3, 1) = 108.3
+        ArrDWM4(14, 3, 2) = 88.2
+        ArrDWM4(14, 4, 0) = 131.0
+        ArrDWM4(14, 4, 1) = 115.0
+        ArrDWM4(14, 4, 2) = 100.5
+        ' -----________ MP - 50Hz, Tc=38, To=-20, Tdis=50   -------------------------- R404aA
+        ' *** Tc=38
+        ArrDWM4(10, 1, 0) = 2.8
+        ArrDWM4(10, 1, 1) = 2.14
+        ArrDWM4(10, 1, 2) = 1.56
+        ArrDWM4(22, 2, 0) = 5.1
+        ArrDWM4(22, 2, 1) = 4.05
+        ArrDWM4(22, 2, 2) = 3.05
+        '*** Tc=38
+        ArrDWM4(15, 3, 0) = 11.72
+        ArrDWM4(15, 3, 1) = 9.68
+        ArrDWM4(15, 3, 2) = 7.69
+        ArrDWM4(15, 4, 0) = 12.3
+        ArrDWM4(15, 4, 1) = 10.7
+        ArrDWM4(15, 4, 2) = 10.19
+        ' *** Tc=38
+        ArrDWM4(11, 1, 0) = 3.6
+        ArrDWM4(11, 1, 1) = 2.78
+        ArrDWM4(11, 1, 2) = 1.98
+        ArrDWM4(23, 2, 0) = 6.4
+        ArrDWM4(23, 2, 1) = 5.2
+        ArrDWM4(23, 2, 2) = 4.05
+        ' *** Tc=38
+        ArrDWM4(16, 3, 0) = 13.92
+        ArrDWM4(16, 3, 1) = 11.73
+        ArrDWM4(16, 3, 2) = 9.47
+        ArrDWM4(16, 4, 0) = 14.2
+        ArrDWM4(16, 4, 1) = 12.4
+        ArrDWM4(16, 4, 2) = 12.32
+        ' *** Tc=38
+        ArrDWM4(12, 1, 0) = 4.55
+        ArrDWM4(12, 1, 1) = 3.65
+        ArrDWM4(12, 1, 2) = 2.83
+        ArrDWM4(24, 2, 0) = 7.95
+        ArrDWM4(24, 2, 1) = 6.5
+        ArrDWM4(24, 2, 2) = 5.1
+        ' *** Tc=38
+        ArrDWM4(17, 3, 0) = 17.3
+        ArrDWM4(17, 3, 1) = 14.64
+        ArrDWM4(17, 3, 2) = 11.93
+        ArrDWM4(17, 4, 0) = 17.5
+        ArrDWM4(17, 4, 1) = 15.4
+        ArrDWM4(17, 4, 2) = 12.8
+        ' *** Tc=38
+        ArrDWM4(13, 1, 0) = 6.05
+        ArrDWM4(13, 1, 1) = 5.0
+        ArrDWM4(13, 1, 2) = 3.9
+        ArrDWM4(25, 2, 0) = 10.1
+        ArrDWM4(25, 2, 1) = 8.45
+        ArrDWM4(25, 2, 2) = 6.7
+        ' *** Tc=38
+        ArrDWM4(18, 3, 0) = 20.94
+        ArrDWM4(18, 3, 1) = 17.84
+        ArrDWM4(18, 3, 2) = 14.5
+        ArrDWM4(18, 4, 0) = 20.9
+        ArrDWM4(18, 4, 1) = 18.6
+        ArrDWM4(18, 4, 2) = 16.43
+        ' *** Tc=38
+        ArrDWM4(14, 1, 0) = 6.6
+        ArrDWM4(14, 1, 1) = 5.2
+        ArrDWM4(14, 1, 2) = 3.8
+        ArrDWM4(26, 2, 0) = 11.45
+        ArrDWM4(26, 2, 1) = 9.45
+        ArrDWM4(26, 2, 2) = 7.45
+        ' *** Tc=38
+        ArrDWM4(19, 3, 0) = 24.22
+        ArrDWM4(19, 3, 1) = 20.58
+        ArrDWM4(19, 3, 2) = 16.9
+        ArrDWM4(19, 4, 0) = 24.7
+        ArrDWM4(19, 4, 1) = 21.7
+        ArrDWM4(19, 4, 2) = 21.32
+        ' *** Tc=38
+        ArrDWM4(15, 1, 0) = 8.3
+        ArrDWM4(15, 1, 1) = 7.0
+        ArrDWM4(15, 1, 2) = 4.25
+        ArrDWM4(16, 1, 0) = 8.15
+        ArrDWM4(16, 1, 1) = 6.55
+        ArrDWM4(16, 1, 2) = 4.9
+        ArrDWM4(27, 2, 0) = 13.85
+        ArrDWM4(27, 2, 1) = 11.55
+        ArrDWM4(27, 2, 2) = 9.2
+        ' *** Tc=38
+        ArrDWM4(20, 3, 0) = 28.96
+        ArrDWM4(20, 3, 1) = 24.66
+        ArrDWM4(20, 3, 2) = 20.28
+        ArrDWM4(20, 4, 0) = 29.2
+        ArrDWM4(20, 4, 1) = 25.7
+        ArrDWM4(20, 4, 2) = 24.0
+        ArrDWM4(17, 1, 0) = 11.4
+        ArrDWM4(17, 1, 1) = 9.6
+        ArrDWM4(17, 1, 2) = 6.05
+        ArrDWM4(18, 1, 0) = 11.2
+        ArrDWM4(18, 1, 1) = 9.05
+        ArrDWM4(18, 1, 2) = 6.85
+        ArrDWM4(28, 2, 0) = 18.8
+        ArrDWM4(28, 2, 1) = 15.8
+        ArrDWM4(28, 2, 2) = 13.0
+        ' *** Tc=38
+        ArrDWM4(21, 3, 0) = 38.3
+        ArrDWM4(21, 3, 1) = 32.6
+        ArrDWM4(21, 3, 2) = 26.88
+        ArrDWM4(21, 4, 0) = 40.4
+        ArrDWM4(21, 4, 1) = 36.2
+        ArrDWM4(21, 4, 2) = 34.35
+        ' *** Tc=38
+        ArrDWM4(19, 1, 0) = 15.8
+        ArrDWM4(19, 1, 1) = 13.1
+        ArrDWM4(19, 1, 2) = 8.0
+        ArrDWM4(20, 1, 0) = 11.8
+        ArrDWM4(20, 1, 1) = 9.15
+        ArrDWM4(20, 1, 2) = 6.45
+        ArrDWM4(29, 2, 0) = 20.4
+        ArrDWM4(29, 2, 1) = 16.8
+        ArrDWM4(29, 2, 2) = 13.15
+        ' *** Tc=38
+        ArrDWM4(22, 3, 0) = 42.4
+        ArrDWM4(22, 3, 1) = 36.0
+        ArrDWM4(22, 3, 2) = 29.46
+        ArrDWM4(22, 4, 0) = 43.6
+        ArrDWM4(22, 4, 1) = 38.8
+        ArrDWM4(22, 4, 2) = 34.35
+        ' *** Tc=38
+        ArrDWM4(21, 1, 0) = 19.5
+        ArrDWM4(21, 1, 1) = 16.2
+        ArrDWM4(21, 1, 2) = 10.1
+        ArrDWM4(22, 1, 0) = 15.2
+        ArrDWM4(22, 1, 1) = 12.15
+        ArrDWM4(22, 1, 2) = 9.0
+        ArrDWM4(30, 2, 0) = 26.0
+        ArrDWM4(30, 2, 1) = 21.7
+        ArrDWM4(30, 2, 2) = 17.2
+        ' *** Tc=38
+        ArrDWM4(23, 3, 0) = 54.2
+        ArrDWM4(23, 3, 1) = 46.1
+        ArrDWM4(23, 3, 2) = 37.7
+        ArrDWM4(23, 4, 0) = 54.7
+        ArrDWM4(23, 4, 1) = 48.8
+        ArrDWM4(23, 4, 2) = 42.8
+        ' *** Tc=38
+        ArrDWM4(23, 1, 0) = 18.8
+        ArrDWM4(23, 1, 1) = 15.4
+        ArrDWM4(23, 1, 2) = 11.45
+        ArrDWM4(31, 2, 0) = 31.5
+        ArrDWM4(31, 2, 1) = 26.8
+        ArrDWM4(31, 2, 2) = 21.5
+        ' *** Tc=38
+        ArrDWM4(24, 3, 0) = 64.3
+        ArrDWM4(24, 3, 1) = 55.2
+        ArrDWM4(24, 3, 2) = 45.6
+        ArrDWM4(24, 4, 0) = 64.0
+        ArrDWM4(24, 4, 1) = 56.9
+        ArrDWM4(24, 4, 2) = 49.74
+        ' *** Tc=38
+        ArrDWM4(24, 1, 0) = 28.4
+        ArrDWM4(24, 1, 1) = 23.6
+        ArrDWM4(24, 1, 2) = 14.75
+        ArrDWM4(25, 1, 0) = 23.1
+        ArrDWM4(25, 1, 1) = 18.7
+        ArrDWM4(25, 1, 2) = 13.9
+        ArrDWM4(32, 2, 0) = 38.5
+        ArrDWM4(32, 2, 1) = 32.5
+        ArrDWM4(32, 2, 2) = 26.3
+        ' *** Tc=38
+        ArrDWM4(25, 3, 0) = 78.5
+        ArrDWM4(25, 3, 1) = 67.0
+        ArrDWM4(25, 3, 2) = 55.7
+        ArrDWM4(25, 4, 0) = 81.9
+        ArrDWM4(25, 4, 1) = 72.9
+        ArrDWM4(25, 4, 2) = 65.53
+        ' UC 7
+        ' *** Tc=38
+        ' .......... To=-18, Tdis= 50
+        ArrDWM4(26, 1, 0) = 27.6
+        ArrDWM4(26, 1, 1) = 22.3
+        ArrDWM4(26, 1, 2) = 17.4
+        ArrDWM4(33, 2, 0) = 46.5
+        ArrDWM4(33, 2, 1) = 39.0
+        ArrDWM4(33, 2, 2) = 31.5
+        ArrDWM4(26, 3, 0) = 94.9
+        ArrDWM4(26, 3, 1) = 81.2
+        ArrDWM4(26, 3, 2) = 66.7
+        ArrDWM4(26, 4, 0) = 96.7
+        ArrDWM4(26, 4, 1) = 85.4
+        ArrDWM4(26, 4, 2) = 85.0
+        '-------------------- Bitzer Old
+        '      Tc=38,  To=-18, Tdis= 50
+        ArrBitz4(0, 1, 0) = 1.47
+        ArrBitz4(0, 1, 1) = 1.23
+        ArrBitz4(0, 1, 2) = 1.03
+        '      Tc=38,  To=-10, Tdis= 38
+        ArrBitz4(0, 2, 0) = 2.07
+        ArrBitz4(0, 2, 1) = 1.65
+        ArrBitz4(0, 2, 2) = 1.25
+        '      Tc=38,  To=-18, Tdis= 50
+        ArrBitz4(1, 1, 0) = 1.42
+        ArrBitz4(1, 1, 1) = 1.11
+        ArrBitz4(1, 1, 2) = 0.825
+        '      Tc=38,  To=-10, Tdis= 38
+        ArrBitz4(1, 2, 0) = 2.45
+        ArrBitz4(1, 2, 1) = 1.99
+        ArrBitz4(1, 2, 2) = 1.56
+        '      Tc=38,  To=-18, Tdis= 50
+        ArrBitz4(0, 3, 0) = 5.12
+        ArrBitz4(0, 3, 1) = 4.27
+        ArrBitz4(0, 3, 2) = 3.46
+        ArrBitz4(0, 4, 0) = 5.73
+        ArrBitz4(0, 4, 1) = 4.79
+        ArrBitz4(0, 4, 2) = 3.89
+        '      Tc=38,  To=-10, Tdis= 38
+        ArrBitz4(2, 1, 0) = 1.82
+        ArrBitz4(2, 1, 1) = 1.42
+        ArrBitz4(2, 1, 2) = 1.05
+        ArrBitz4(2, 2, 0) = 3.08
+        ArrBitz4(2, 2, 1) = 2.52
+        ArrBitz4(2, 2, 2) = 1.96
+        '      Tc=38,  To=-18, Tdis= 50
+        ArrBitz4(1, 3, 0) = 6.4
+        ArrBitz4(1, 3, 1) = 5.38
+        ArrBitz4(1, 3, 2) = 4.36
+        ArrBitz4(1, 4, 0) = 7.15
+        ArrBitz4(1, 4, 1) = 6.02
+        ArrBitz4(1, 4, 2) = 4.89
+        '      Tc=38,  To=-10, Tdis= 38
+        ArrBitz4(3, 1, 0) = 2.59
+        ArrBitz4(3, 1, 1) = 2.04
+        ArrBitz4(3, 1, 2) = 1.51
+        ArrBitz4(3, 2, 0) = 4.4
+        ArrBitz4(3, 2, 1) = 3.61
+        ArrBitz4(3, 2, 2) = 2.82
+        '      Tc=38,  To=-18, Tdis= 50
+        ArrBitz4(2, 3, 0) = 9.13
+        ArrBitz4(2, 3, 1) = 7.69
+        ArrBitz4(2, 3, 2) = 6.26
+        ArrBitz4(2, 4, 0) = 10.2
+        ArrBitz4(2, 4, 1) = 8.61
+        ArrBitz4(2, 4, 2) = 7.03
+        '      Tc=38,  To=-10, Tdis= 38
+        ArrBitz4(4, 1, 0) = 3.17
+        ArrBitz4(4, 1, 1) = 2.54
+        ArrBitz4(4, 1, 2) = 1.96
+        ArrBitz4(4, 2, 0) = 5.38
+        ArrBitz4(4, 2, 1) = 4.45
+        ArrBitz4(4, 2, 2) = 3.54
+        '      Tc=65,  To=-18, Tdis= 50
+        ArrBitz4(3, 3, 0) = 11.15
+        ArrBitz4(3, 3, 1) = 9.4
+        ArrBitz4(3, 3, 2) = 7.69
+        ArrBitz4(3, 4, 0) = 12.45
+        ArrBitz4(3, 4, 1) = 10.52
+        ArrBitz4(3, 4, 2) = 8.62
+        '      Tc=38,  To=-10, Tdis= 38
+        ArrBitz4(5, 1, 0) = 3.53
+        ArrBitz4(5, 1, 1) = 2.79
+        ArrBitz4(5, 1, 2) = 2.09
+        ArrBitz4(5, 2, 0) = 5.97
+        ArrBitz4(5, 2, 1) = 4.9
+        ArrBitz4(5, 2, 2) = 3.86
+        '      Tc=65,  To=-18, Tdis= 50
+        ArrBitz4(4, 3, 0) = 12.36
+        ArrBitz4(4, 3, 1) = 10.41
+        ArrBitz4(4, 3, 2) = 8.47
+        ArrBitz4(4, 4, 0) = 13.81
+        ArrBitz4(4, 4, 1) = 11.65
+        ArrBitz4(4, 4, 2) = 9.5
+        '      Tc=38,  To=-10, Tdis= 38
+        ArrBitz4(6, 1, 0) = 4.42
+        ArrBitz4(6, 1, 1) = 3.47
+        ArrBitz4(6, 1, 2) = 2.57
+        ArrBitz4(6, 2, 0) = 7.55
+        ArrBitz4(6, 2, 1) = 6.16
+        ArrBitz4(6, 2, 2) = 4.82
+        '      Tc=65,  To=-18, Tdis= 50
+        ArrBitz4(5, 3, 0) = 15.73
+        ArrBitz4(5, 3, 1) = 13.17
+        ArrBitz4(5, 3, 2) = 10.67
+        ArrBitz4(5, 4, 0) = 17.58
+        ArrBitz4(5, 4, 1) = 14.75
+        ArrBitz4(5, 4, 2) = 11.98
+        '      Tc=65,  To=-10, Tdis= 38
+        ArrBitz4(7, 1, 0) = 6.53
+        ArrBitz4(7, 1, 1) = 5.24
+        ArrBitz4(7, 1, 2) = 4.0
+        ArrBitz4(7, 2, 0) = 10.9
+        ArrBitz4(7, 2, 1) = 9.03
+        ArrBitz4(7, 2, 2) = 7.18
+        '      Tc=50,  To=-18, Tdis= 50
+        ArrBitz4(8, 1, 0) = 5.16
+        ArrBitz4(8, 1, 1) = 4.04
+        ArrBitz4(8, 1, 2) = 3.01
+        ArrBitz4(8, 2, 0) = 8.86
+        ArrBitz4(8, 2, 1) = 7.25
+        ArrBitz4(8, 2, 2) = 5.69
+        '      Tc=65,  To=-18, Tdis= 50
+        ArrBitz4(6, 3, 0) = 18.59
+        ArrBitz4(6, 3, 1) = 15.61
+        ArrBitz4(6, 3, 2) = 12.66
+        ArrBitz4(6, 4, 0) = 20.8
+        ArrBitz4(6, 4, 1) = 17.49
+        ArrBitz4(6, 4, 2) = 14.23
+        '      Tc=38,  To=-10, Tdis= 38
+        ArrBitz4(9, 1, 0) = 6.53
+        ArrBitz4(9, 1, 1) = 5.0
+        ArrBitz4(9, 1, 2) = 3.69
+        ArrBitz4(9, 2, 0) = 11.49
+        ArrBitz4(9, 2, 1) = 9.26
+        ArrBitz4(9, 2, 2) = 7.18
+        '      Tc=38,  To=-10, Tdis= 38
+        ArrBitz4(7, 3, 0) = 24.34
+        ArrBitz4(7, 3, 1) = 20.35
+        ArrBitz4(7, 3, 2) = 16.41
+        ArrBitz4(7, 4, 0) = 27.25
+        ArrBitz4(7, 4, 1) = 22.85
+        ArrBitz4(7, 4, 2) = 18.49
+        '      Tc=65,  To=-18, Tdis= 50
+        ArrBitz4(2, 1, 0) = 9.55
+        ArrBitz4(2, 1, 1) = 7.52
+        ArrBitz4(2, 1, 2) = 5.64
+        ArrBitz4(10, 2, 0) = 16.39
+        ArrBitz4(10, 2, 1) = 13.4
+        ArrBitz4(10, 2, 2) = 10.55
+        ArrBitz4(11, 1, 0) = 7.96
+        ArrBitz4(11, 1, 1) = 6.27
+        ArrBitz4(11, 1, 2) = 4.65
+        ArrBitz4(11, 2, 0) = 13.83
+        ArrBitz4(11, 2, 1) = 11.32
+        ArrBitz4(11, 2, 2) = 8.88
+        '      Tc=38,  To=-10, Tdis= 38
+        ArrBitz4(8, 3, 0) = 29.24
+        ArrBitz4(8, 3, 1) = 24.58
+        ArrBitz4(8, 3, 2) = 19.88
+        ArrBitz4(8, 4, 0) = 32.75
+        ArrBitz4(8, 4, 1) = 27.55
+        ArrBitz4(8, 4, 2) = 22.35
+        '      Tc=65,  To=-18, Tdis= 50
+        ArrBitz4(12, 1, 0) = 9.24
+        ArrBitz4(12, 1, 1) = 7.39
+        ArrBitz4(12, 1, 2) = 5.38
+        ArrBitz4(12, 2, 0) = 16.32
+        ArrBitz4(12, 2, 1) = 13.49
+        ArrBitz4(12, 2, 2) = 10.46
+        ArrBitz4(9, 3, 0) = 34.88
+        ArrBitz4(9, 3, 1) = 29.45
+        ArrBitz4(9, 3, 2) = 23.78
+        ArrBitz4(9, 4, 0) = 39.05
+        ArrBitz4(9, 4, 1) = 33.05
+        ArrBitz4(9, 4, 2) = 26.75
+        '      Tc=38,  To=-10, Tdis= 38
+        ArrBitz4(3, 1, 0) = 15.56
+        ArrBitz4(3, 1, 1) = 12.66
+        ArrBitz4(3, 1, 2) = 9.82
+        '      Tc=65,  To=-18, Tdis= 50
+        ArrBitz4(13, 2, 0) = 25.75
+        ArrBitz4(13, 2, 1) = 21.5
+        ArrBitz4(13, 2, 2) = 17.33
+        ArrBitz4(14, 1, 0) = 10.86
+        ArrBitz4(14, 1, 1) = 8.51
+        ArrBitz4(14, 1, 2) = 6.18
+        ArrBitz4(14, 2, 0) = 19.07
+        ArrBitz4(14, 2, 1) = 15.53
+        ArrBitz4(14, 2, 2) = 12.01
+        '      Tc=65,  To=-18, Tdis= 50
+        ArrBitz4(10, 3, 0) = 40.42
+        ArrBitz4(10, 3, 1) = 34.03
+        ArrBitz4(10, 3, 2) = 27.59
+        ArrBitz4(10, 4, 0) = 45.25
+        ArrBitz4(10, 4, 1) = 38.2
+        ArrBitz4(10, 4, 2) = 31.1
+        '      Tc=50,  To=-18, Tdis= 50
+        ArrBitz4(4, 1, 0) = 17.6
+        ArrBitz4(4, 1, 1) = 14.54
+        ArrBitz4(4, 1, 2) = 11.51
+        '      Tc=65,  To=-18, Tdis= 50
+        ArrBitz4(15, 2, 0) = 29.35
+        ArrBitz4(15, 2, 1) = 24.8
+        ArrBitz4(15, 2, 2) = 20.1
+        '      Tc=38,  To=-10, Tdis= 38
+        ArrBitz4(5, 1, 0) = 19.14
+        ArrBitz4(5, 1, 1) = 15.64
+        ArrBitz4(5, 1, 2) = 12.27
+        '      Tc=65,  To=-10, Tdis= 38
+        ArrBitz4(16, 2, 0) = 32.2
+        ArrBitz4(16, 2, 1) = 27.1
+        ArrBitz4(16, 2, 2) = 22.0
+        ArrBitz4(17, 1, 0) = 14.46
+        ArrBitz4(17, 1, 1) = 11.8
+        ArrBitz4(17, 1, 2) = 9.26
+        ArrBitz4(17, 2, 0) = 24.8
+        ArrBitz4(17, 2, 1) = 20.8
+        ArrBitz4(17, 2, 2) = 16.83
+        '      Tc=38,  To=-18, Tdis= 50
+        ArrBitz4(11, 3, 0) = 51.81
+        ArrBitz4(11, 3, 1) = 44.15
+        ArrBitz4(11, 3, 2) = 36.59
+        ArrBitz4(11, 4, 0) = 57.9
+        ArrBitz4(11, 4, 1) = 49.4
+        ArrBitz4(11, 4, 2) = 41.0
+        '      Tc=65,  To=-10, Tdis= 38
+        ArrBitz4(18, 1, 0) = 17.04
+        ArrBitz4(18, 1, 1) = 13.86
+        ArrBitz4(18, 1, 2) = 10.81
+        ArrBitz4(18, 2, 0) = 28.8
+        ArrBitz4(18, 2, 1) = 24.2
+        ArrBitz4(18, 2, 2) = 19.58
+        '      Tc=38,  To=-18, Tdis= 50
+        ArrBitz4(12, 3, 0) = 59.54
+        ArrBitz4(12, 3, 1) = 51.0
+        ArrBitz4(12, 3, 2) = 42.3
+        ArrBitz4(12, 4, 0) = 66.5
+        ArrBitz4(12, 4, 1) = 57.0
+        ArrBitz4(12, 4, 2) = 47.4
+        '      Tc=50,  To=-10, Tdis= 38
+        ArrBitz4(6, 1, 0) = 25.4
+        ArrBitz4(6, 1, 1) = 21.0
+        ArrBitz4(6, 1, 2) = 16.72
+        ArrBitz4(19, 2, 0) = 42.7
+        ArrBitz4(19, 2, 1) = 36.05
+        ArrBitz4(19, 2, 2) = 29.55
+        ArrBitz4(20, 1, 0) = 21.7
+        ArrBitz4(20, 1, 1) = 17.67
+        ArrBitz4(20, 1, 2) = 14.0
+        ArrBitz4(20, 2, 0) = 37.2
+        ArrBitz4(20, 2, 1) = 31.1
+        ArrBitz4(20, 2, 2) = 25.25
+        '      Tc=38,  To=-18, Tdis= 50
+        ArrBitz4(13, 3, 0) = 77.72
+        ArrBitz4(13, 3, 1) = 66.8
+        ArrBitz4(13, 3, 2) = 54.8
+        ArrBitz4(13, 4, 0) = 86.9
+        ArrBitz4(13, 4, 1) = 74.1
+        ArrBitz4(13, 4, 2) = 61.4
+        '      Tc=38,  To=-10, Tdis= 38
+        ArrBitz4(21, 1, 0) = 25.55
+        ArrBitz4(21, 1, 1) = 20.9
+        ArrBitz4(21, 1, 2) = 16.45
+        ArrBitz4(21, 2, 0) = 43.15
+        ArrBitz4(21, 2, 1) = 36.3
+        ArrBitz4(21, 2, 2) = 29.55
+        '      Tc=38,  To=-18, Tdis= 50
+        ArrBitz4(14, 3, 0) = 89.46
+        ArrBitz4(14, 3, 1) = 76.34
+        ArrBitz4(14, 3, 2) = 63.34
+        ArrBitz4(14, 4, 0) = 99.9
+        ArrBitz4(14, 4, 1) = 85.4
+        ArrBitz4(14, 4, 2) = 70.9
+        '      Tc=38,  To=-10, Tdis= 38
+        ArrBitz4(7, 1, 0) = 30.5
+        ArrBitz4(7, 1, 1) = 24.6
+        ArrBitz4(7, 1, 2) = 18.99
+        ArrBitz4(22, 2, 0) = 51.4
+        ArrBitz4(22, 2, 1) = 42.8
+        ArrBitz4(22, 2, 2) = 34.3
+        ArrBitz4(23, 1, 0) = 31.4
+        ArrBitz4(23, 1, 1) = 25.6
+        ArrBitz4(23, 1, 2) = 19.96
+        ArrBitz4(23, 2, 0) = 52.1
+        ArrBitz4(23, 2, 1) = 43.6
+        ArrBitz4(23, 2, 2) = 35.15
+        '      Tc=38,  To=-18, Tdis= 50
+        ArrBitz4(15, 3, 0) = 106.3
+        ArrBitz4(15, 3, 1) = 90.68
+        ArrBitz4(15, 3, 2) = 74.86
+        ArrBitz4(15, 4, 0) = 118.6
+        ArrBitz4(15, 4, 1) = 101.3
+        ArrBitz4(15, 4, 2) = 83.8
+        '      Tc=38,  To=-18, Tdis= 50
+        ArrBitz4(16, 3, 0) = 128.86
+        ArrBitz4(16, 3, 1) = 108.48
+        ArrBitz4(16, 3, 2) = 87.82
+        ArrBitz4(16, 4, 0) = 143.8
+        ArrBitz4(16, 4, 1) = 121.2
+        ArrBitz4(16, 4, 2) = 98.2
+        '      Tc=38,  To=-18, Tdis= 50
+        ArrBitz4(17, 3, 0) = 152.5
+        ArrBitz4(17, 3, 1) = 128.44
+        ArrBitz4(17, 3, 2) = 103.94
+        ArrBitz4(17, 4, 0) = 170.2
+        ArrBitz4(17, 4, 1) = 143.5
+        ArrBitz4(17, 4, 2) = 116.3
+        ' FrmJavab is used through its default instance, so the same form object is reused and
+        ' refilled on every click.
+        FrmJavab.BackColor = Color.LightGoldenrodYellow
+        ' Called after the tables are written and before the searches or the tunnel block write
+        ' anything to FrmJavab.
+        khali()
+
+        ' The table figures are for the whole set and are split evenly over the count chosen in
+        ' CmbxEvapNo_Evap, so CompCap is what one evaporator has to carry. Example: ArrDWM(3, 3,
+        ' 0) = 12.5 with 2 chosen gives CompCap 6.25. Val turns the selected item into a number,
+        ' so the items of this combo must read as numbers and the choice must be at least 1. The
+        ' check at the top of this handler looks at CmbxCmpMdl_Evap and CmbxCmpNo, not at this
+        ' combo.
+        Dim No_Cmp As Integer = Val(CmbxEvapNo_Evap.SelectedItem)
+
+        ' The selected index goes straight in as the first index of every compressor table, so row
+        ' r of each table belongs to item r of CmbxCmpMdl_Evap as it is listed when this runs. If
+        ' combo items are reordered, inserted or removed without moving the matching rows in all
+        ' six tables, every result silently belongs to a different compressor.
+        Dim Md_Cmp = CmbxCmpMdl_Evap.SelectedIndex
+        Dim UC As Integer
+        Dim V As Integer
+        Dim V1 As Integer
+        ' UC is the second index of the compressor tables: 1 for RBtnIce, 2 for RBtnMee, 3 for
+        ' RBtnDai, and 4 for both RBtnFru and RBtnPish, so those two read the same compressor
+        ' figure. Each line overwrites UC, so the last checked button in this order wins. With
+        ' RBtnTun none of these fires and UC stays 0; the tunnel result itself comes from the
+        ' fixed block further down.
+        If RBtnFru.Checked Then UC = 4
+        If RBtnDai.Checked Then UC = 3
+        If RBtnMee.Checked Then UC = 2
+        If RBtnIce.Checked Then UC = 1
+        If RBtnPish.Checked Then UC = 4
+        ' V is the third index of the compressor tables only: 0 for RBtnSard, 1 for RBtnMid, 2 for
+        ' RBtnGarm. Within a row the figures mostly fall from V 0 to V 2, e.g. ArrDWM(0, 3, *) =
+        ' 4.1, 3.6, 3.58. With no climate button checked V stays 0.
+        If RBtnSard.Checked Then V = 0
+        If RBtnMid.Checked Then V = 1
+        If RBtnGarm.Checked Then V = 2
+        ' V1 selects the evaporator set, the first index of ArrEvap: 0 for RBtnDai, 1 for RBtnFru,
+        ' RBtnMee and RBtnPish, and 2 for RBtnIce. It is separate from UC, so RBtnMee reads UC 2
+        ' from the compressor tables but evaporator set 1. With RBtnTun it stays 0.
+        If RBtnFru.Checked Then V1 = 1
+        If RBtnDai.Checked Then V1 = 0
+        If RBtnMee.Checked Then V1 = 1
+        If RBtnIce.Checked Then V1 = 2
+        If RBtnPish.Checked Then V1 = 1
+        ' Stores this run's evaporator set in a member before the searches and before any Por()
+        ' call.
+        V0 = V1
+        ' RBtnDWM_Evap picks the ArrDWM tables, otherwise the ArrBitz tables are used. CmbxRef
+        ' index 0, 1 or 2 then picks the plain, the 1 or the 4 table of that pair. With CmbxRef at
+        ' -1 no branch runs and CompCap is not assigned in this run.
+        If RBtnDWM_Evap.Checked Then
+            Select Case CmbxRef.SelectedIndex
+                Case 0
+                    ' A worked case for the dairy example below: RBtnDWM_Evap checked, CmbxRef 0,
+                    ' RBtnDai (UC 3), RBtnSard (V 0) and model position 3 give 12.5. Split over
+                    ' two units, that is 6.25.
+                    CompCap = ArrDWM(Md_Cmp, UC, V) / No_Cmp
+                Case 1
+                    CompCap = ArrDWM1(Md_Cmp, UC, V) / No_Cmp
+                Case 2
+                    CompCap = ArrDWM4(Md_Cmp, UC, V) / No_Cmp
+            End Select
+        Else
+            Select Case CmbxRef.SelectedIndex
+                Case 0
+                    CompCap = ArrBitz(Md_Cmp, UC, V) / No_Cmp
+                Case 1
+                    CompCap = ArrBitz1(Md_Cmp, UC, V) / No_Cmp
+                Case 2
+                    CompCap = ArrBitz4(Md_Cmp, UC, V) / No_Cmp
+            End Select
+        End If
+        ' Acceptance window for the first pick in each family, as multiples of CompCap with both
+        ' ends exclusive. RBtnMee uses 1.05 to 1.3, RBtnIce uses 1.0 to 1.4, and every other use
+        ' 0.95 to 1.3. Example: CompCap 10.12 with the last window accepts figures strictly
+        ' between 9.614 and 13.156.
+        Dim LowerLimit As Double
+        Dim UpperLimit As Double
+        If RBtnMee.Checked Then
+            LowerLimit = 1.05
+            UpperLimit = 1.3
+        ElseIf RBtnIce.Checked Then
+            LowerLimit = 1
+            UpperLimit = 1.4
+        Else
+            LowerLimit = 0.95
+            UpperLimit = 1.3
+        End If
+        ' FRef divides every evaporator figure before the comparison, so a larger FRef makes the
+        ' same unit count as weaker. Index 1 turns 6.9 into about 6.70, and index 2 turns it into
+        ' about 7.26. CmbxRef must have an item selected: with index -1 none of these Select Cases
+        ' assigns anything in this run.
+        Select Case CmbxRef.SelectedIndex
+            Case 0
+                FRef = 1
+            Case 1
+                FRef = 1.03
+            Case 2
+                FRef = 0.95
+        End Select
+        Dim Ind1 As Integer
+        Dim Ind2 As Integer
+        ' First pick in family 0 (rows 0 to 5). Rows are scanned in order and the scan stops at
+        ' the first row whose adjusted figure falls inside the window. Every family is stored in
+        ' rising capacity, so the first hit is the smallest unit that fits; a row added out of
+        ' order changes which unit wins. The adjusted figure is the ArrEvap value times a use
+        ' factor, divided by FRef. The factors are 0.75 for RBtnFru and RBtnMee, 1 for RBtnDai,
+        ' 0.57 for RBtnIce and 0.8 for RBtnPish. Example: 9.3 × 0.57 / 1 = 5.301.
+        For Ind1 = 0 To 5 Step 1
+            ' Each of these lines overwrites EvapCap, so only the last checked use counts. With
+            ' RBtnTun none of them runs and EvapCap keeps its earlier value.
+            If RBtnFru.Checked = True Then EvapCap = ArrEvap(V1, 0, Ind1) * 0.75 / FRef
+            If RBtnDai.Checked = True Then EvapCap = ArrEvap(V1, 0, Ind1) / FRef
+            If RBtnMee.Checked = True Then EvapCap = ArrEvap(V1, 0, Ind1) * 0.75 / FRef
+            If RBtnIce.Checked = True Then EvapCap = ArrEvap(V1, 0, Ind1) * 0.57 / FRef
+            If RBtnPish.Checked = True Then EvapCap = ArrEvap(V1, 0, Ind1) * 0.8 / FRef
+            ' Worked example with RBtnDai, FRef 1 and CompCap 6.25. The window is 5.9375 to 8.125,
+            ' both ends exclusive. Rows 2.8, 3.4 and 5.7 fail and 6.9 passes, so ModelNo = 3. In
+            ' family 1 the same window stops at 6.1 (row 2).
+            If (EvapCap > (CompCap * LowerLimit)) And (EvapCap < (CompCap * UpperLimit)) Then
+                ComboMode = 0
+                ModelNo = Ind1
+                ' The jump leaves the loop with Ind1 still at the hit row. Both the Select below
+                ' and the start value of the second loop rely on that.
+                GoTo 10
+            End If
+        Next
+10:
+        ' When a loop runs out without a hit, Ind1 ends one past the last row (6 here), so Por()
+        ' runs only after a hit, with ComboMode and ModelNo freshly set. The next hit overwrites
+        ' both members, so Por() has to use them before the following search starts.
+        Select Case Ind1
+            Case Is <= 5
+                Por()
+        End Select
+        ' Second pick in the same family. It starts one row past the first hit and uses a fixed
+        ' window of 1.0 to 1.5 times CompCap, whatever the use. Continuing the example, CompCap
+        ' 6.25 accepts figures strictly between 6.25 and 9.375, so the next row (8.3) gives
+        ' ModelNo = 4. If the first loop found nothing, the start value is already past the end,
+        ' so the body is skipped. Ind2 is then left at that start value, and no second Por() call
+        ' follows.
+        For Ind2 = (Ind1 + 1) To 5 Step 1
+            If (RBtnFru.Checked = True) Then EvapCap = ArrEvap(V1, 0, Ind2) * 0.75 / FRef
+            If (RBtnDai.Checked = True) Then EvapCap = ArrEvap(V1, 0, Ind2) / FRef
+            If (RBtnMee.Checked = True) Then EvapCap = ArrEvap(V1, 0, Ind2) * 0.75 / FRef
+            If (RBtnIce.Checked = True) Then EvapCap = ArrEvap(V1, 0, Ind2) * 0.57 / FRef
+            If (RBtnPish.Checked = True) Then EvapCap = ArrEvap(V1, 0, Ind2) * 0.8 / FRef
+            ' The lower bound is CompCap itself, so a unit exactly equal to CompCap is rejected.
+            ' Because rows rise and the scan starts after the first hit, this pick is always a
+            ' later, larger row than the first.
+            If (EvapCap > (CompCap * 1)) And (EvapCap < (CompCap * 1.5)) Then
+                ComboMode = 0
+                ModelNo = Ind2
+                GoTo 15
+            End If
+        Next
+15:
+        ' As with the first pick: an exhausted loop or a skipped body leaves Ind2 above 5, so
+        ' Por() is called only for a real second hit.
+        Select Case Ind2
+            Case Is <= 5
+                Por()
+        End Select
+        ' Family 1 holds rows 0 to 7. The upper bound here and in the matching second loop must
+        ' follow the number of rows filled for this family: a row added past 7 is never read.
+        For Ind1 = 0 To 7 Step 1
+            If RBtnFru.Checked = True Then EvapCap = ArrEvap(V1, 1, Ind1) * 0.75 / FRef
+            If RBtnDai.Checked = True Then EvapCap = ArrEvap(V1, 1, Ind1) / FRef
+            If RBtnMee.Checked = True Then EvapCap = ArrEvap(V1, 1, Ind1) * 0.75 / FRef
+            If RBtnIce.Checked = True Then EvapCap = ArrEvap(V1, 1, Ind1) * 0.57 / FRef
+            If RBtnPish.Checked = True Then EvapCap = ArrEvap(V1, 1, Ind1) * 0.8 / FRef
+            If (EvapCap > (CompCap * LowerLimit)) And (EvapCap < (CompCap * UpperLimit)) Then
+                ComboMode = 1
+                ModelNo = Ind1
+                GoTo 20
+            End If
+        Next
+20:
+        ' A completed loop leaves Ind1 at 8, which skips both this call and the second loop, whose
+        ' start value is then 9.
+        Select Case Ind1
+            Case Is <= 7
+                Por()
+        End Select
+        ' With the example CompCap 6.25, the second pick for family 1 starts after row 2 and
+        ' accepts row 3 (8.4).
+        For Ind2 = (Ind1 + 1) To 7 Step 1
+            If RBtnFru.Checked = True Then EvapCap = ArrEvap(V1, 1, Ind2) * 0.75 / FRef
+            If RBtnDai.Checked = True Then EvapCap = ArrEvap(V1, 1, Ind2) / FRef
+            If RBtnMee.Checked = True Then EvapCap = ArrEvap(V1, 1, Ind2) * 0.75 / FRef
+            If RBtnIce.Checked = True Then EvapCap = ArrEvap(V1, 1, Ind2) * 0.57 / FRef
+            If RBtnPish.Checked = True Then EvapCap = ArrEvap(V1, 1, Ind2) * 0.8 / FRef
+            If (EvapCap > (CompCap * 1)) And (EvapCap < (CompCap * 1.5)) Then
+                ComboMode = 1
+                ModelNo = Ind2
+                GoTo 25
+            End If
+        Next
+25:
+        ' Ind2 above 7 means no second hit in family 1.
+        Select Case Ind2
+            Case Is <= 7
+                Por()
+        End Select
+
+        ' Family 2 holds rows 0 to 9, so both of its loops run to 9 and the exhausted index is 10.
+        For Ind1 = 0 To 9 Step 1
+            If RBtnFru.Checked = True Then EvapCap = ArrEvap(V1, 2, Ind1) * 0.75 / FRef
+            If RBtnDai.Checked = True Then EvapCap = ArrEvap(V1, 2, Ind1) / FRef
+            If RBtnMee.Checked = True Then EvapCap = ArrEvap(V1, 2, Ind1) * 0.75 / FRef
+            If RBtnIce.Checked = True Then EvapCap = ArrEvap(V1, 2, Ind1) * 0.57 / FRef
+            If RBtnPish.Checked = True Then EvapCap = ArrEvap(V1, 2, Ind1) * 0.8 / FRef
+            If (EvapCap > (CompCap * LowerLimit)) And (EvapCap < (CompCap * UpperLimit)) Then
+                ComboMode = 2
+                ModelNo = Ind1
+                GoTo 30
+            End If
+        Next
+30:
+        ' Ind1 of 10 after a full scan keeps Por() from being called without a hit.
+        Select Case Ind1
+            Case Is <= 9
+                Por()
+        End Select
+        For Ind2 = (Ind1 + 1) To 9 Step 1
+            If RBtnFru.Checked = True Then EvapCap = ArrEvap(V1, 2, Ind2) * 0.75 / FRef
+            If RBtnDai.Checked = True Then EvapCap = ArrEvap(V1, 2, Ind2) / FRef
+            If RBtnMee.Checked = True Then EvapCap = ArrEvap(V1, 2, Ind2) * 0.75 / FRef
+            If RBtnIce.Checked = True Then EvapCap = ArrEvap(V1, 2, Ind2) * 0.57 / FRef
+            If RBtnPish.Checked = True Then EvapCap = ArrEvap(V1, 2, Ind2) * 0.8 / FRef
+            If (EvapCap > (CompCap * 1)) And (EvapCap < (CompCap * 1.5)) Then
+                ComboMode = 2
+                ModelNo = Ind2
+                GoTo 35
+            End If
+        Next
+35:
+        ' Ind2 above 9 means no second hit in family 2.
+        Select Case Ind2
+            Case Is <= 9
+                Por()
+        End Select
+        ' Family 3 holds rows 0 to 7 again. ComboMode tells Por() which family ModelNo belongs to:
+        ' 0 to 3, in the order of the four searches.
+        For Ind1 = 0 To 7 Step 1
+            If RBtnFru.Checked = True Then EvapCap = ArrEvap(V1, 3, Ind1) * 0.75 / FRef
+            If RBtnDai.Checked = True Then EvapCap = ArrEvap(V1, 3, Ind1) / FRef
+            If RBtnMee.Checked = True Then EvapCap = ArrEvap(V1, 3, Ind1) * 0.75 / FRef
+            If RBtnIce.Checked = True Then EvapCap = ArrEvap(V1, 3, Ind1) * 0.57 / FRef
+            If RBtnPish.Checked = True Then EvapCap = ArrEvap(V1, 3, Ind1) * 0.8 / FRef
+            If (EvapCap > (CompCap * LowerLimit)) And (EvapCap < (CompCap * UpperLimit)) Then
+                ComboMode = 3
+                ModelNo = Ind1
+                GoTo 40
+            End If
+        Next
+40:
+        ' As for the other families, an exhausted scan leaves Ind1 past 7 and skips both Por() and
+        ' the second loop.
+        Select Case Ind1
+            Case Is <= 7
+                Por()
+        End Select
+        For Ind2 = (Ind1 + 1) To 7 Step 1
+            If RBtnFru.Checked = True Then EvapCap = ArrEvap(V1, 3, Ind2) * 0.75 / FRef
+            If RBtnDai.Checked = True Then EvapCap = ArrEvap(V1, 3, Ind2) / FRef
+            If RBtnMee.Checked = True Then EvapCap = ArrEvap(V1, 3, Ind2) * 0.75 / FRef
+            If RBtnIce.Checked = True Then EvapCap = ArrEvap(V1, 3, Ind2) * 0.57 / FRef
+            If RBtnPish.Checked = True Then EvapCap = ArrEvap(V1, 3, Ind2) * 0.8 / FRef
+            If (EvapCap > (CompCap * 1)) And (EvapCap < (CompCap * 1.5)) Then
+                ComboMode = 3
+                ModelNo = Ind2
+                GoTo 45
+            End If
+        Next
+45:
+        ' Ind2 above 7 means no second hit in family 3. This is the last search, so ComboMode and
+        ' ModelNo keep the values of the last hit.
+        Select Case Ind2
+            Case Is <= 7
+                Por()
+        End Select
+        ' Tunnel results are fixed lists, not searched. They are picked by the exact text of the
+        ' selected compressor item and by CmbxCmpNo.SelectedIndex, which is why the top of the
+        ' handler requires both in tunnel mode. Renaming a combo item without changing the string
+        ' here means no branch fires. The four searches above have already run by this point, with
+        ' UC 0 and V1 0.
+        If RBtnTun.Checked Then
+            ' SelectedItem is an Object compared with a string through late binding. The item must
+            ' equal this text exactly for the branch to run.
+            If CmbxCmpMdl_Evap.SelectedItem = "D6TH-2000" Then
+                If CmbxCmpNo.SelectedIndex = 0 Then
+                    FrmJavab.TxtMdl1.Text = "HCT-539" : FrmJavab.TxtNo1.Text = "1" : FrmJavab.TxtSath1.Text = "75" : FrmJavab.TxtFanNo1.Text = "3" : FrmJavab.TxtFanDia1.Text = "50 cm" : FrmJavab.TxtHava1.Text = "22800"
+                    ' Capacity and F for this row depend on the refrigerant, with figures only for
+                    ' CmbxRef indexes 0 and 2. The model, surface, fan and air fields above are
+                    ' written whatever the refrigerant.
+                    Select Case CmbxRef.SelectedIndex
+                        Case 0 : FrmJavab.TxtCap1.Text = "15.2" : FrmJavab.TxtF1.Text = "1.09"
+                        Case 2 : FrmJavab.TxtCap1.Text = "16.2" : FrmJavab.TxtF1.Text = "1.17"
+                    End Select
+                    FrmJavab.TxtMdl2.Text = "HCT-6210" : FrmJavab.TxtNo2.Text = "1" : FrmJavab.TxtSath2.Text = "70" : FrmJavab.TxtFanNo2.Text = "2" : FrmJavab.TxtFanDia2.Text = "63 cm" : FrmJavab.TxtHava2.Text = "33000"
+                    Select Case CmbxRef.SelectedIndex
+                        Case 0 : FrmJavab.TxtCap2.Text = "16" : FrmJavab.TxtF2.Text = "1.15"
+                        Case 2 : FrmJavab.TxtCap2.Text = "17" : FrmJavab.TxtF2.Text = "1.23"
+                    End Select
+                    FrmJavab.TxtMdl3.Text = "HICT-536" : FrmJavab.TxtNo3.Text = "1" : FrmJavab.TxtSath3.Text = "85" : FrmJavab.TxtFanNo3.Text = "3" : FrmJavab.TxtFanDia3.Text = "50 cm" : FrmJavab.TxtHava3.Text = "22800"
+                    Select Case CmbxRef.SelectedIndex
+                        Case 0 : FrmJavab.TxtCap3.Text = "16.8" : FrmJavab.TxtF3.Text = "1.24"
+                        Case 2 : FrmJavab.TxtCap3.Text = "17.8" : FrmJavab.TxtF3.Text = "1.28"
+                    End Select
+                End If
+                ' A higher count gives one larger unit instead of the three alternatives. Only row
+                ' 1 is written in this branch; capacity is fixed and only F varies with the
+                ' refrigerant.
+                If CmbxCmpNo.SelectedIndex = 1 Then
+                    FrmJavab.TxtMdl1.Text = "HTC-2C2-363" : FrmJavab.TxtNo1.Text = "1" : FrmJavab.TxtCap1.Text = "32" : FrmJavab.TxtSath1.Text = "177" : FrmJavab.TxtFanNo1.Text = "3" : FrmJavab.TxtFanDia1.Text = "63 cm" : FrmJavab.TxtHava1.Text = "40000"
+                    Select Case CmbxRef.SelectedIndex
+                        Case 0 : FrmJavab.TxtF1.Text = "1.21"
+                        Case 2 : FrmJavab.TxtF1.Text = "1.14"
+                    End Select
+                End If
+                If CmbxCmpNo.SelectedIndex = 2 Then
+                    FrmJavab.TxtMdl1.Text = "HTC-3C2-463S1" : FrmJavab.TxtNo1.Text = "1" : FrmJavab.TxtCap1.Text = "46" : FrmJavab.TxtSath1.Text = "330" : FrmJavab.TxtFanNo1.Text = "4" : FrmJavab.TxtFanDia1.Text = "63 cm" : FrmJavab.TxtHava1.Text = "54000"
+                    Select Case CmbxRef.SelectedIndex
+                        Case 0 : FrmJavab.TxtF1.Text = "1.17"
+                        Case 2 : FrmJavab.TxtF1.Text = "1.11"
+                    End Select
+                End If
+            End If
+            ' Same layout as the model above: count index 0 gives three alternatives, and indexes
+            ' 1 and 2 give one larger unit each.
+            If CmbxCmpMdl_Evap.SelectedItem = "D6TJ-2500" Then
+                If CmbxCmpNo.SelectedIndex = 0 Then
+                    FrmJavab.TxtMdl1.Text = "HCT-548" : FrmJavab.TxtNo1.Text = "1" : FrmJavab.TxtSath1.Text = "75" : FrmJavab.TxtFanNo1.Text = "4" : FrmJavab.TxtFanDia1.Text = "50 cm" : FrmJavab.TxtHava1.Text = "32000"
+                    Select Case CmbxRef.SelectedIndex
+                        Case 0 : FrmJavab.TxtCap1.Text = "16.5" : FrmJavab.TxtF1.Text = "1.15"
+                        Case 2 : FrmJavab.TxtCap1.Text = "17.6" : FrmJavab.TxtF1.Text = "1.14"
+                    End Select
+                    FrmJavab.TxtMdl2.Text = "HCT-6210" : FrmJavab.TxtNo2.Text = "1" : FrmJavab.TxtSath2.Text = "70" : FrmJavab.TxtFanNo2.Text = "2" : FrmJavab.TxtFanDia2.Text = "63 cm" : FrmJavab.TxtHava2.Text = "33000"
+                    Select Case CmbxRef.SelectedIndex
+                        Case 0 : FrmJavab.TxtCap2.Text = "16" : FrmJavab.TxtF2.Text = "1.11"
+                        Case 2 : FrmJavab.TxtCap2.Text = "17" : FrmJavab.TxtF2.Text = "1.12"
+                    End Select
+                    FrmJavab.TxtMdl3.Text = "HEC-330-TF-450" : FrmJavab.TxtNo3.Text = "1" : FrmJavab.TxtSath3.Text = "93" : FrmJavab.TxtFanNo3.Text = "4" : FrmJavab.TxtFanDia3.Text = "50 cm" : FrmJavab.TxtHava3.Text = "30000"
+                    Select Case CmbxRef.SelectedIndex
+                        Case 0 : FrmJavab.TxtCap3.Text = "17.2" : FrmJavab.TxtF3.Text = "1.21"
+                        Case 2 : FrmJavab.TxtCap3.Text = "18.3" : FrmJavab.TxtF3.Text = "1.2"
+                    End Select
+                End If
+                ' Single-line If: every statement after Then on this line belongs to the
+                ' condition, so all eight fields are written only when the index matches.
+                If CmbxCmpNo.SelectedIndex = 1 Then FrmJavab.TxtMdl1.Text = "HTC-2D2-363" : FrmJavab.TxtNo1.Text = "1" : FrmJavab.TxtCap1.Text = "34" : FrmJavab.TxtSath1.Text = "246" : FrmJavab.TxtFanNo1.Text = "3" : FrmJavab.TxtFanDia1.Text = "63 cm" : FrmJavab.TxtHava1.Text = "42000" : FrmJavab.TxtF1.Text = "1.3"
+                If CmbxCmpNo.SelectedIndex = 2 Then FrmJavab.TxtMdl1.Text = "HTC-3D2-463" : FrmJavab.TxtNo1.Text = "1" : FrmJavab.TxtCap1.Text = "47" : FrmJavab.TxtSath1.Text = "335" : FrmJavab.TxtFanNo1.Text = "4" : FrmJavab.TxtFanDia1.Text = "63 cm" : FrmJavab.TxtHava1.Text = "54000" : FrmJavab.TxtF1.Text = "1.2"
+            End If
+            ' This model and the next ignore both CmbxCmpNo and CmbxRef; the same two rows are
+            ' written whatever else is chosen.
+            If CmbxCmpMdl_Evap.SelectedItem = "S4G-12.2" Then
+                FrmJavab.TxtMdl1.Text = "HCT-529" : FrmJavab.TxtNo1.Text = "1" : FrmJavab.TxtCap1.Text = "10.5" : FrmJavab.TxtSath1.Text = "50" : FrmJavab.TxtFanNo1.Text = "2" : FrmJavab.TxtFanDia1.Text = "50 cm" : FrmJavab.TxtHava1.Text = "15200" : FrmJavab.TxtF1.Text = "1.18"
+                FrmJavab.TxtMdl2.Text = "HCT-6110" : FrmJavab.TxtNo2.Text = "1" : FrmJavab.TxtCap2.Text = "8" : FrmJavab.TxtSath2.Text = "35" : FrmJavab.TxtFanNo2.Text = "1" : FrmJavab.TxtFanDia2.Text = "63 cm" : FrmJavab.TxtHava2.Text = "16500" : FrmJavab.TxtF2.Text = "1.14"
+            End If
+            If CmbxCmpMdl_Evap.SelectedItem = "S6J-16.2" Then
+                FrmJavab.TxtMdl1.Text = "HCT-538" : FrmJavab.TxtNo1.Text = "1" : FrmJavab.TxtCap1.Text = "13" : FrmJavab.TxtSath1.Text = "56" : FrmJavab.TxtFanNo1.Text = "3" : FrmJavab.TxtFanDia1.Text = "50 cm" : FrmJavab.TxtHava1.Text = "24000" : FrmJavab.TxtF1.Text = "1.16"
+                FrmJavab.TxtMdl2.Text = "HCT-6111" : FrmJavab.TxtNo2.Text = "1" : FrmJavab.TxtCap2.Text = "10" : FrmJavab.TxtSath2.Text = "47" : FrmJavab.TxtFanNo2.Text = "1" : FrmJavab.TxtFanDia2.Text = "63 cm" : FrmJavab.TxtHava2.Text = "15900" : FrmJavab.TxtF2.Text = "0.97"
+            End If
+            ' Same units as the first model for count index 0, with different F figures.
+            If CmbxCmpMdl_Evap.SelectedItem = "S6H-20.2" Then
+                If CmbxCmpNo.SelectedIndex = 0 Then
+                    FrmJavab.TxtMdl1.Text = "HCT-539" : FrmJavab.TxtNo1.Text = "1" : FrmJavab.TxtSath1.Text = "75" : FrmJavab.TxtFanNo1.Text = "3" : FrmJavab.TxtFanDia1.Text = "50 cm" : FrmJavab.TxtHava1.Text = "22800"
+                    Select Case CmbxRef.SelectedIndex
+                        Case 0 : FrmJavab.TxtCap1.Text = "15.2" : FrmJavab.TxtF1.Text = "1.13"
+                        Case 2 : FrmJavab.TxtCap1.Text = "16.2" : FrmJavab.TxtF1.Text = "1.06"
+                    End Select
+                    FrmJavab.TxtMdl2.Text = "HCT-6210" : FrmJavab.TxtNo2.Text = "1" : FrmJavab.TxtSath2.Text = "70" : FrmJavab.TxtFanNo2.Text = "2" : FrmJavab.TxtFanDia2.Text = "63 cm" : FrmJavab.TxtHava2.Text = "33000"
+                    Select Case CmbxRef.SelectedIndex
+                        Case 0 : FrmJavab.TxtCap2.Text = "16" : FrmJavab.TxtF2.Text = "1.18"
+                        Case 2 : FrmJavab.TxtCap2.Text = "17" : FrmJavab.TxtF2.Text = "1.12"
+                    End Select
+                    FrmJavab.TxtMdl3.Text = "HICT-536" : FrmJavab.TxtNo3.Text = "1" : FrmJavab.TxtSath3.Text = "85" : FrmJavab.TxtFanNo3.Text = "3" : FrmJavab.TxtFanDia3.Text = "50 cm" : FrmJavab.TxtHava3.Text = "22800"
+                    Select Case CmbxRef.SelectedIndex
+                        Case 0 : FrmJavab.TxtCap3.Text = "16.8" : FrmJavab.TxtF3.Text = "1.22"
+                        Case 2 : FrmJavab.TxtCap3.Text = "17.8" : FrmJavab.TxtF3.Text = "1.16"
+                    End Select
+                End If
+                If CmbxCmpNo.SelectedIndex = 1 Then FrmJavab.TxtMdl1.Text = "HTC-2C2-363" : FrmJavab.TxtNo1.Text = "1" : FrmJavab.TxtCap1.Text = "32" : FrmJavab.TxtSath1.Text = "177" : FrmJavab.TxtFanNo1.Text = "3" : FrmJavab.TxtFanDia1.Text = "63 cm" : FrmJavab.TxtHava1.Text = "40000" : FrmJavab.TxtF1.Text = "1.33"
+                If CmbxCmpNo.SelectedIndex = 2 Then FrmJavab.TxtMdl1.Text = "HTC-3C2-463S1" : FrmJavab.TxtNo1.Text = "1" : FrmJavab.TxtCap1.Text = "46" : FrmJavab.TxtSath1.Text = "330" : FrmJavab.TxtFanNo1.Text = "4" : FrmJavab.TxtFanDia1.Text = "63 cm" : FrmJavab.TxtHava1.Text = "54000" : FrmJavab.TxtF1.Text = "1.27"
+            End If
+            If CmbxCmpMdl_Evap.SelectedItem = "S6G-25.2" Then
+                If CmbxCmpNo.SelectedIndex = 0 Then
+                    FrmJavab.TxtMdl1.Text = "HCT-548" : FrmJavab.TxtNo1.Text = "1" : FrmJavab.TxtSath1.Text = "75" : FrmJavab.TxtFanNo1.Text = "4" : FrmJavab.TxtFanDia1.Text = "50 cm" : FrmJavab.TxtHava1.Text = "32000"
+                    ' Here the refrigerant changes the list itself, not just the figures. Index 0
+                    ' writes four rows; index 2 writes three, with a different unit in row 2, and
+                    ' row 4 is not written.
+                    Select Case CmbxRef.SelectedIndex
+                        Case 0
+                            FrmJavab.TxtCap1.Text = "16.5" : FrmJavab.TxtF1.Text = "1.06"
+                            FrmJavab.TxtMdl2.Text = "HCT-6210" : FrmJavab.TxtNo2.Text = "1" : FrmJavab.TxtCap2.Text = "16" : FrmJavab.TxtSath2.Text = "70" : FrmJavab.TxtFanNo2.Text = "2" : FrmJavab.TxtFanDia2.Text = "63 cm" : FrmJavab.TxtHava2.Text = "33000" : FrmJavab.TxtF2.Text = "1.03"
+                            FrmJavab.TxtMdl3.Text = "HCT-6211" : FrmJavab.TxtNo3.Text = "1" : FrmJavab.TxtCap3.Text = "19.4" : FrmJavab.TxtSath3.Text = "94" : FrmJavab.TxtFanNo3.Text = "2" : FrmJavab.TxtFanDia3.Text = "63 cm" : FrmJavab.TxtHava3.Text = "31800" : FrmJavab.TxtF3.Text = "1.27"
+                            FrmJavab.TxtMdl4.Text = "HEC-330-TF-450" : FrmJavab.TxtNo4.Text = "1" : FrmJavab.TxtCap4.Text = "17.2" : FrmJavab.TxtSath4.Text = "93" : FrmJavab.TxtFanNo4.Text = "4" : FrmJavab.TxtFanDia4.Text = "50 cm" : FrmJavab.TxtHava4.Text = "30000" : FrmJavab.TxtF4.Text = "1.1"
+                        Case 2
+                            FrmJavab.TxtCap1.Text = "17.6" : FrmJavab.TxtF1.Text = "1"
+                            FrmJavab.TxtMdl2.Text = "HCT-6211" : FrmJavab.TxtNo2.Text = "1" : FrmJavab.TxtCap2.Text = "19.4" : FrmJavab.TxtSath2.Text = "94" : FrmJavab.TxtFanNo2.Text = "2" : FrmJavab.TxtFanDia2.Text = "63 cm" : FrmJavab.TxtHava2.Text = "31800" : FrmJavab.TxtF2.Text = "1.11"
+                            FrmJavab.TxtMdl3.Text = "HEC-330-TF-450" : FrmJavab.TxtNo3.Text = "1" : FrmJavab.TxtCap3.Text = "18.3" : FrmJavab.TxtSath3.Text = "93" : FrmJavab.TxtFanNo3.Text = "4" : FrmJavab.TxtFanDia3.Text = "50 cm" : FrmJavab.TxtHava3.Text = "30000" : FrmJavab.TxtF3.Text = "1.07"
+                    End Select
+                End If
+                If CmbxCmpNo.SelectedIndex = 1 Then FrmJavab.TxtMdl1.Text = "HTC-2D2-363" : FrmJavab.TxtNo1.Text = "1" : FrmJavab.TxtCap1.Text = "34" : FrmJavab.TxtSath1.Text = "246" : FrmJavab.TxtFanNo1.Text = "3" : FrmJavab.TxtFanDia1.Text = "63 cm" : FrmJavab.TxtHava1.Text = "42000" : FrmJavab.TxtF1.Text = "1.21"
+                If CmbxCmpNo.SelectedIndex = 2 Then FrmJavab.TxtMdl1.Text = "HTC-3D2-463" : FrmJavab.TxtNo1.Text = "1" : FrmJavab.TxtCap1.Text = "47" : FrmJavab.TxtSath1.Text = "335" : FrmJavab.TxtFanNo1.Text = "4" : FrmJavab.TxtFanDia1.Text = "63 cm" : FrmJavab.TxtHava1.Text = "54000" : FrmJavab.TxtF1.Text = "1.12"
+            End If
+            ' The only model with a fourth count option (index 3). Count index 0 gives four
+            ' alternatives.
+            If CmbxCmpMdl_Evap.SelectedItem = "S6F-30.2" Then
+                If CmbxCmpNo.SelectedIndex = 0 Then
+                    FrmJavab.TxtMdl1.Text = "HCT-549" : FrmJavab.TxtNo1.Text = "1" : FrmJavab.TxtSath1.Text = "100" : FrmJavab.TxtFanNo1.Text = "4" : FrmJavab.TxtFanDia1.Text = "50 cm" : FrmJavab.TxtHava1.Text = "30400"
+                    Select Case CmbxRef.SelectedIndex
+                        Case 0 : FrmJavab.TxtCap1.Text = "20.2" : FrmJavab.TxtF1.Text = "1.11"
+                        Case 2 : FrmJavab.TxtCap1.Text = "21.7" : FrmJavab.TxtF1.Text = "1.08"
+                    End Select
+                    FrmJavab.TxtMdl2.Text = "HICT-546" : FrmJavab.TxtNo2.Text = "1" : FrmJavab.TxtSath2.Text = "110" : FrmJavab.TxtFanNo2.Text = "4" : FrmJavab.TxtFanDia2.Text = "50 cm" : FrmJavab.TxtHava2.Text = "28000"
+                    Select Case CmbxRef.SelectedIndex
+                        Case 0 : FrmJavab.TxtCap2.Text = "19.8" : FrmJavab.TxtF2.Text = "1.09"
+                        Case 2 : FrmJavab.TxtCap2.Text = "20.9" : FrmJavab.TxtF2.Text = "1.05"
+                    End Select
+                    ' Row 3 is a different unit for each refrigerant, so the model, surface and
+                    ' fan fields sit inside the Select as well.
+                    Select Case CmbxRef.SelectedIndex
+                        Case 0 : FrmJavab.TxtMdl3.Text = "HCT-6211" : FrmJavab.TxtNo3.Text = "1" : FrmJavab.TxtCap3.Text = "19.3" : FrmJavab.TxtSath3.Text = "94" : FrmJavab.TxtFanNo3.Text = "2" : FrmJavab.TxtFanDia3.Text = "63 cm" : FrmJavab.TxtHava3.Text = "31800" : FrmJavab.TxtF3.Text = "1.06"
+                        Case 2 : FrmJavab.TxtMdl3.Text = "HCT-6310" : FrmJavab.TxtNo3.Text = "1" : FrmJavab.TxtCap3.Text = "24.2" : FrmJavab.TxtSath3.Text = "105" : FrmJavab.TxtFanNo3.Text = "3" : FrmJavab.TxtFanDia3.Text = "63 cm" : FrmJavab.TxtHava3.Text = "49500" : FrmJavab.TxtF3.Text = "1.2"
+                    End Select
+                    FrmJavab.TxtMdl4.Text = "HEC-340-TF-650" : FrmJavab.TxtNo4.Text = "1" : FrmJavab.TxtSath4.Text = "113" : FrmJavab.TxtFanNo4.Text = "6" : FrmJavab.TxtFanDia4.Text = "50 cm" : FrmJavab.TxtHava4.Text = "38000"
+                    Select Case CmbxRef.SelectedIndex
+                        Case 0 : FrmJavab.TxtCap4.Text = "22.3" : FrmJavab.TxtF4.Text = "1.22"
+                        Case 2 : FrmJavab.TxtCap4.Text = "23.6" : FrmJavab.TxtF4.Text = "1.18"
+                    End Select
+                End If
+                If CmbxCmpNo.SelectedIndex = 1 Then FrmJavab.TxtMdl1.Text = "HTC-2E2-463" : FrmJavab.TxtNo1.Text = "1" : FrmJavab.TxtCap1.Text = "47" : FrmJavab.TxtSath1.Text = "316" : FrmJavab.TxtFanNo1.Text = "4" : FrmJavab.TxtFanDia1.Text = "63 cm" : FrmJavab.TxtHava1.Text = "54000" : FrmJavab.TxtF1.Text = "1.3"
+                If CmbxCmpNo.SelectedIndex = 2 Then FrmJavab.TxtMdl1.Text = "HTC-3E2-563" : FrmJavab.TxtNo1.Text = "1" : FrmJavab.TxtCap1.Text = "65" : FrmJavab.TxtSath1.Text = "473" : FrmJavab.TxtFanNo1.Text = "5" : FrmJavab.TxtFanDia1.Text = "63 cm" : FrmJavab.TxtHava1.Text = "67000" : FrmJavab.TxtF1.Text = "1.3"
+                If CmbxCmpNo.SelectedIndex = 3 Then FrmJavab.TxtMdl1.Text = "HTC-4E2-863" : FrmJavab.TxtNo1.Text = "1" : FrmJavab.TxtCap1.Text = "85" : FrmJavab.TxtSath1.Text = "555" : FrmJavab.TxtFanNo1.Text = "8" : FrmJavab.TxtFanDia1.Text = "63 cm" : FrmJavab.TxtHava1.Text = "105000" : FrmJavab.TxtF1.Text = "1.21"
+            End If
+        End If
+        ' ---- Jaygozini
+        FrmJavab.PicTitr.Image = My.Resources.TitrEvap
+        FrmJavab.PicAks.Image = My.Resources.CYRERIO_0007
+        ' Replaces the picture set on the line before; keep this after it.
+        If RBtnTun.Checked Then FrmJavab.PicAks.Image = My.Resources.HCT8
+        If RBtnDai.Checked Then FrmJavab.PicHeader.Image = My.Resources.HCA5
+        ' RBtnMee, RBtnFru and RBtnPish share one header, matching their shared evaporator set (V1
+        ' = 1).
+        If RBtnMee.Checked Or RBtnFru.Checked Or RBtnPish.Checked Then FrmJavab.PicHeader.Image = My.Resources.HCE4
+        If RBtnIce.Checked Then FrmJavab.PicHeader.Image = My.Resources.HCF5
+        ' Comes after the use-based headers so that RBtnTun always ends with its own header.
+        If RBtnTun.Checked Then FrmJavab.PicHeader.Image = My.Resources.HCT6
+        FrmJavab.Txt1.Text = CmbxCmpMdl_Evap.Text
+        FrmJavab.Label2.Text = "کاربرد سردخانه:"
+        FrmJavab.Label4.Text = "دمای سردخانه:"
+        FrmJavab.Label6.Text = "ΔT:"
+        ' These texts are display only. The room temperature and ΔT shown are fixed per use and
+        ' feed nothing in the search above, so editing them does not change which units are
+        ' picked.
+        If RBtnFru.Checked Then FrmJavab.Txt2.Text = "نگه داری میوه" : FrmJavab.Txt4.Text = "0 ˚ C" : FrmJavab.Txt6.Text = "6 ˚ C"
+        If RBtnDai.Checked Then FrmJavab.Txt2.Text = "نگه داری لبنیات" : FrmJavab.Txt4.Text = "0 ˚ C" : FrmJavab.Txt6.Text = "8 ˚ C"
+        If RBtnMee.Checked Then FrmJavab.Txt2.Text = "نگه داری گوشت" : FrmJavab.Txt4.Text = "-18 ˚ C" : FrmJavab.Txt6.Text = "7 ˚ C"
+        If RBtnIce.Checked Then FrmJavab.Txt2.Text = "نگهداری بستنی" : FrmJavab.Txt4.Text = "-25 ˚ C" : FrmJavab.Txt6.Text = "6 ˚ C"
+        If RBtnPish.Checked Then FrmJavab.Txt2.Text = "پیش سردکن" : FrmJavab.Txt4.Text = "0 ˚ C" : FrmJavab.Txt6.Text = "6 ˚ C"
+        If RBtnTun.Checked Then FrmJavab.Txt2.Text = "تونل انجماد" : FrmJavab.Txt4.Text = "-40 ˚ C" : FrmJavab.Txt6.Text = "5 ˚ C"
+        ' Txt3 copies the caption of the checked climate button; with none checked it is not
+        ' written in this run.
+        If RBtnSard.Checked Then FrmJavab.Txt3.Text = RBtnSard.Text
+        If RBtnGarm.Checked Then FrmJavab.Txt3.Text = RBtnGarm.Text
+        If RBtnMid.Checked Then FrmJavab.Txt3.Text = RBtnMid.Text
+        ' ToString on SelectedItem throws NullReferenceException when no refrigerant is selected,
+        ' so this line also needs a CmbxRef selection.
+        FrmJavab.Txt5.Text = CmbxRef.SelectedItem.ToString
+        FrmJavab.BtnCond_Jav.Text = "انتخاب کندانسور"
+        FrmJavab.GrpJavab.ForeColor = Color.Olive
+        FrmJavab.Txt1.BackColor = Color.LightGoldenrodYellow
+        FrmJavab.Txt2.BackColor = Color.LightGoldenrodYellow
+        FrmJavab.Txt3.BackColor = Color.LightGoldenrodYellow
+        FrmJavab.Txt4.BackColor = Color.LightGoldenrodYellow
+        FrmJavab.Txt5.BackColor = Color.LightGoldenrodYellow
+        FrmJavab.Txt6.BackColor = Color.LightGoldenrodYellow
+        ' Label6 takes the same Font object as Txt1, so the ΔT caption is drawn in the result box
+        ' font.
+        FontE = FrmJavab.Txt1.Font
+        FrmJavab.Label6.Font = FontE
+        ' Show on a form that is already open just keeps it visible; BringToFront then lifts it
+        ' above this form.
+        FrmJavab.Show() : FrmJavab.BringToFront()
+    End Sub
+End Class
