@@ -151,4 +151,10 @@ ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
         fname = Application.StartupPath & "\help.pdf"
         Process.Start(fname)
     End Sub
+    ''' <summary>
+    ''' Writes the technical data of the model whose code is in Code into row i of the info panel.
+    ''' </summary>
+    Private Sub Inf1()
+        ModelInf.Fill(Me, Code, i)
+    End Sub
 End Class

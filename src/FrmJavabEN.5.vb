@@ -119,4 +119,10 @@ Partial Public Class FrmJavabEN
         If TxtMdl4.Text = "" Then FrmPPEN.Rbtn4.Visible = False
         FrmPPEN.Show()
     End Sub
+    ''' <summary>
+    ''' Writes the technical data of the model whose code is in Code into row i of the info panel.
+    ''' </summary>
+    Private Sub Inf1()
+        ModelInf.Fill(Me, Code, i)
+    End Sub
 End Class

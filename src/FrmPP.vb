@@ -12,6 +12,11 @@ Public Class FrmPP
         FrmPrint.TxtC1.Text = FrmJavab.Txt1.Text
         FrmPrint.TxtC2.Text = FrmJavab.Txt5.Text
         FrmPrint.TxtC3.Text = FrmJavab.Txt2.Text
+        FrmPrint.TxtDate.Text = Format(Today, "yyyy/MM/dd")
+        ' The fin spacing and the shell material below are read from the chosen model's name.
+        For Each rbtn As RadioButton In {Rbtn1, Rbtn2, Rbtn3, Rbtn4}
+            If rbtn.Checked Then FrmPrint.LblMdl.Text = rbtn.Text
+        Next
 
         ' A visible Label6 on FrmJavab marks the run where a compressor model and operating
         ' conditions were entered. Hidden means a desired capacity was entered. The ElseIf tests
@@ -305,7 +310,7 @@ Public Class FrmPP
                 FrmPrint.TxtW4.Text = FrmJavab.LblCout1.Text + " inch"
                 FrmPrint.TxtW5.Text = FrmJavab.LblCin1.Text + " inch"
                 FrmPrint.TxtF1.Text = FrmJavab.TxtHava1.Text + " m^3/h"
-                FrmPrint.TxtF2.Text = FrmJavab.LblCP1.Text + " W"
+                FrmPrint.TxtF2.Text = FrmJavab.LblFPC1.Text + " W"
                 FrmPrint.TxtF3.Text = FrmJavab.LblCi1.Text + " A"
                 FrmPrint.TxtF4.Text = FrmJavab.LblFV1.Text + " rpm"
 
@@ -363,7 +368,7 @@ Public Class FrmPP
                 FrmPrint.TxtW4.Text = FrmJavab.LblCout2.Text + " inch"
                 FrmPrint.TxtW5.Text = FrmJavab.LblCin2.Text + " inch"
                 FrmPrint.TxtF1.Text = FrmJavab.TxtHava2.Text + " m^3/h"
-                FrmPrint.TxtF2.Text = FrmJavab.LblCP2.Text + " W"
+                FrmPrint.TxtF2.Text = FrmJavab.LblFPC2.Text + " W"
                 FrmPrint.TxtF3.Text = FrmJavab.LblCi2.Text + " A"
                 FrmPrint.TxtF4.Text = FrmJavab.LblFV2.Text + " rpm"
 
@@ -373,7 +378,7 @@ Public Class FrmPP
                 FrmPrint.TxtU2.Text = FrmJavab.TxtSath2.Text + " mm"
                 FrmPrint.TxtU5.Text = FrmJavab.LblW2.Text + " kg"
                 FrmPrint.TxtW1.Text = FrmJavab.TxtFanNo2.Text + " m^3/h"
-                FrmPrint.TxtW2.Text = FrmJavab.LblOft2.Text + " kP"
+                FrmPrint.TxtW2.Text = FrmJavab.LblOft2.Text + " kPa"
                 FrmPrint.TxtW3.Text = FrmJavab.LblDebi2.Text + " m^3/h"
                 FrmPrint.TxtW4.Text = FrmJavab.TxtHava2.Text + " lit"
                 FrmPrint.TxtF1.Text = FrmJavab.LblRefi2.Text + " inch"
@@ -416,7 +421,7 @@ Public Class FrmPP
                 FrmPrint.TxtW4.Text = FrmJavab.LblCout3.Text + " inch"
                 FrmPrint.TxtW5.Text = FrmJavab.LblCin3.Text + " inch"
                 FrmPrint.TxtF1.Text = FrmJavab.TxtHava3.Text + " m^3/h"
-                FrmPrint.TxtF2.Text = FrmJavab.LblCP3.Text + " W"
+                FrmPrint.TxtF2.Text = FrmJavab.LblFPC3.Text + " W"
                 FrmPrint.TxtF3.Text = FrmJavab.LblCi3.Text + " A"
                 FrmPrint.TxtF4.Text = FrmJavab.LblFV3.Text + " rpm"
 
@@ -426,7 +431,7 @@ Public Class FrmPP
                 FrmPrint.TxtU2.Text = FrmJavab.TxtSath3.Text + " mm"
                 FrmPrint.TxtU5.Text = FrmJavab.LblW3.Text + " kg"
                 FrmPrint.TxtW1.Text = FrmJavab.TxtFanNo3.Text + " m^3/h"
-                FrmPrint.TxtW2.Text = FrmJavab.LblOft3.Text + " kP"
+                FrmPrint.TxtW2.Text = FrmJavab.LblOft3.Text + " kPa"
                 FrmPrint.TxtW3.Text = FrmJavab.LblDebi3.Text + " m^3/h"
                 FrmPrint.TxtW4.Text = FrmJavab.TxtHava3.Text + " lit"
                 FrmPrint.TxtF1.Text = FrmJavab.LblRefi3.Text + " inch"
@@ -470,7 +475,7 @@ Public Class FrmPP
                 FrmPrint.TxtW4.Text = FrmJavab.LblCout4.Text + " inch"
                 FrmPrint.TxtW5.Text = FrmJavab.LblCin4.Text + " inch"
                 FrmPrint.TxtF1.Text = FrmJavab.TxtHava4.Text + " m^3/h"
-                FrmPrint.TxtF2.Text = FrmJavab.LblCP4.Text + " W"
+                FrmPrint.TxtF2.Text = FrmJavab.LblFPC4.Text + " W"
                 FrmPrint.TxtF3.Text = FrmJavab.LblCi4.Text + " A"
                 FrmPrint.TxtF4.Text = FrmJavab.LblFV4.Text + " rpm"
 
@@ -480,7 +485,7 @@ Public Class FrmPP
                 FrmPrint.TxtU2.Text = FrmJavab.TxtSath4.Text + " mm"
                 FrmPrint.TxtU5.Text = FrmJavab.LblW4.Text + " kg"
                 FrmPrint.TxtW1.Text = FrmJavab.TxtFanNo4.Text + " m^3/h"
-                FrmPrint.TxtW2.Text = FrmJavab.LblOft4.Text + " kP"
+                FrmPrint.TxtW2.Text = FrmJavab.LblOft4.Text + " kPa"
                 FrmPrint.TxtW3.Text = FrmJavab.LblDebi4.Text + " m^3/h"
                 FrmPrint.TxtW4.Text = FrmJavab.TxtHava4.Text + " lit"
                 FrmPrint.TxtF1.Text = FrmJavab.LblRefi4.Text + " inch"

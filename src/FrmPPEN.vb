@@ -7,6 +7,11 @@ Public Class FrmPPEN
         FrmPrintEN.TxtC1.Text = FrmJavabEN.Txt1.Text
         FrmPrintEN.TxtC2.Text = FrmJavabEN.Txt5.Text
         FrmPrintEN.TxtC3.Text = FrmJavabEN.Txt2.Text
+        FrmPrintEN.TxtDate.Text = Format(Today, "yyyy/MM/dd")
+        ' The fin spacing and the shell material below are read from the chosen model's name.
+        For Each rbtn As RadioButton In {Rbtn1, Rbtn2, Rbtn3, Rbtn4}
+            If rbtn.Checked Then FrmPrintEN.LblMdl.Text = rbtn.Text
+        Next
 
         ' Label6 visible means the result was rated from a compressor model, and rows C1 to C6 are
         ' all filled. Hidden means it was rated from a desired capacity: C6 is hidden, and the

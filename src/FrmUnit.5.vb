@@ -1710,7 +1710,7 @@ Partial Public Class FrmUnit
         If RBtnPish.Checked Then V1 = 1
         ' Stores this run's evaporator set in a member before the searches and before any Por()
         ' call.
-        V0 = V1
+        a = V1
         ' RBtnDWM_Evap picks the ArrDWM tables, otherwise the ArrBitz tables are used. CmbxRef
         ' index 0, 1 or 2 then picks the plain, the 1 or the 4 table of that pair. With CmbxRef at
         ' -1 no branch runs and CompCap is not assigned in this run.
@@ -1781,11 +1781,11 @@ Partial Public Class FrmUnit
             If RBtnIce.Checked = True Then EvapCap = ArrEvap(V1, 0, Ind1) * 0.57 / FRef
             If RBtnPish.Checked = True Then EvapCap = ArrEvap(V1, 0, Ind1) * 0.8 / FRef
             ' Worked example with RBtnDai, FRef 1 and CompCap 6.25. The window is 5.9375 to 8.125,
-            ' both ends exclusive. Rows 2.8, 3.4 and 5.7 fail and 6.9 passes, so ModelNo = 3. In
+            ' both ends exclusive. Rows 2.8, 3.4 and 5.7 fail and 6.9 passes, so c = 3. In
             ' family 1 the same window stops at 6.1 (row 2).
             If (EvapCap > (CompCap * LowerLimit)) And (EvapCap < (CompCap * UpperLimit)) Then
-                ComboMode = 0
-                ModelNo = Ind1
+                b = 0
+                c = Ind1
                 ' The jump leaves the loop with Ind1 still at the hit row. Both the Select below
                 ' and the start value of the second loop rely on that.
                 GoTo 10
@@ -1793,7 +1793,7 @@ Partial Public Class FrmUnit
         Next
 10:
         ' When a loop runs out without a hit, Ind1 ends one past the last row (6 here), so Por()
-        ' runs only after a hit, with ComboMode and ModelNo freshly set. The next hit overwrites
+        ' runs only after a hit, with b and c freshly set. The next hit overwrites
         ' both members, so Por() has to use them before the following search starts.
         Select Case Ind1
             Case Is <= 5
@@ -1802,7 +1802,7 @@ Partial Public Class FrmUnit
         ' Second pick in the same family. It starts one row past the first hit and uses a fixed
         ' window of 1.0 to 1.5 times CompCap, whatever the use. Continuing the example, CompCap
         ' 6.25 accepts figures strictly between 6.25 and 9.375, so the next row (8.3) gives
-        ' ModelNo = 4. If the first loop found nothing, the start value is already past the end,
+        ' c = 4. If the first loop found nothing, the start value is already past the end,
         ' so the body is skipped. Ind2 is then left at that start value, and no second Por() call
         ' follows.
         For Ind2 = (Ind1 + 1) To 5 Step 1
@@ -1815,8 +1815,8 @@ Partial Public Class FrmUnit
             ' Because rows rise and the scan starts after the first hit, this pick is always a
             ' later, larger row than the first.
             If (EvapCap > (CompCap * 1)) And (EvapCap < (CompCap * 1.5)) Then
-                ComboMode = 0
-                ModelNo = Ind2
+                b = 0
+                c = Ind2
                 GoTo 15
             End If
         Next
@@ -1836,8 +1836,8 @@ Partial Public Class FrmUnit
             If RBtnIce.Checked = True Then EvapCap = ArrEvap(V1, 1, Ind1) * 0.57 / FRef
             If RBtnPish.Checked = True Then EvapCap = ArrEvap(V1, 1, Ind1) * 0.8 / FRef
             If (EvapCap > (CompCap * LowerLimit)) And (EvapCap < (CompCap * UpperLimit)) Then
-                ComboMode = 1
-                ModelNo = Ind1
+                b = 1
+                c = Ind1
                 GoTo 20
             End If
         Next
@@ -1857,8 +1857,8 @@ Partial Public Class FrmUnit
             If RBtnIce.Checked = True Then EvapCap = ArrEvap(V1, 1, Ind2) * 0.57 / FRef
             If RBtnPish.Checked = True Then EvapCap = ArrEvap(V1, 1, Ind2) * 0.8 / FRef
             If (EvapCap > (CompCap * 1)) And (EvapCap < (CompCap * 1.5)) Then
-                ComboMode = 1
-                ModelNo = Ind2
+                b = 1
+                c = Ind2
                 GoTo 25
             End If
         Next
@@ -1877,8 +1877,8 @@ Partial Public Class FrmUnit
             If RBtnIce.Checked = True Then EvapCap = ArrEvap(V1, 2, Ind1) * 0.57 / FRef
             If RBtnPish.Checked = True Then EvapCap = ArrEvap(V1, 2, Ind1) * 0.8 / FRef
             If (EvapCap > (CompCap * LowerLimit)) And (EvapCap < (CompCap * UpperLimit)) Then
-                ComboMode = 2
-                ModelNo = Ind1
+                b = 2
+                c = Ind1
                 GoTo 30
             End If
         Next
@@ -1895,8 +1895,8 @@ Partial Public Class FrmUnit
             If RBtnIce.Checked = True Then EvapCap = ArrEvap(V1, 2, Ind2) * 0.57 / FRef
             If RBtnPish.Checked = True Then EvapCap = ArrEvap(V1, 2, Ind2) * 0.8 / FRef
             If (EvapCap > (CompCap * 1)) And (EvapCap < (CompCap * 1.5)) Then
-                ComboMode = 2
-                ModelNo = Ind2
+                b = 2
+                c = Ind2
                 GoTo 35
             End If
         Next
@@ -1906,7 +1906,7 @@ Partial Public Class FrmUnit
             Case Is <= 9
                 Por()
         End Select
-        ' Family 3 holds rows 0 to 7 again. ComboMode tells Por() which family ModelNo belongs to:
+        ' Family 3 holds rows 0 to 7 again. b tells Por() which family c belongs to:
         ' 0 to 3, in the order of the four searches.
         For Ind1 = 0 To 7 Step 1
             If RBtnFru.Checked = True Then EvapCap = ArrEvap(V1, 3, Ind1) * 0.75 / FRef
@@ -1915,8 +1915,8 @@ Partial Public Class FrmUnit
             If RBtnIce.Checked = True Then EvapCap = ArrEvap(V1, 3, Ind1) * 0.57 / FRef
             If RBtnPish.Checked = True Then EvapCap = ArrEvap(V1, 3, Ind1) * 0.8 / FRef
             If (EvapCap > (CompCap * LowerLimit)) And (EvapCap < (CompCap * UpperLimit)) Then
-                ComboMode = 3
-                ModelNo = Ind1
+                b = 3
+                c = Ind1
                 GoTo 40
             End If
         Next
@@ -1934,14 +1934,14 @@ Partial Public Class FrmUnit
             If RBtnIce.Checked = True Then EvapCap = ArrEvap(V1, 3, Ind2) * 0.57 / FRef
             If RBtnPish.Checked = True Then EvapCap = ArrEvap(V1, 3, Ind2) * 0.8 / FRef
             If (EvapCap > (CompCap * 1)) And (EvapCap < (CompCap * 1.5)) Then
-                ComboMode = 3
-                ModelNo = Ind2
+                b = 3
+                c = Ind2
                 GoTo 45
             End If
         Next
 45:
-        ' Ind2 above 7 means no second hit in family 3. This is the last search, so ComboMode and
-        ' ModelNo keep the values of the last hit.
+        ' Ind2 above 7 means no second hit in family 3. This is the last search, so b and
+        ' c keep the values of the last hit.
         Select Case Ind2
             Case Is <= 7
                 Por()

@@ -374,9 +374,9 @@ Partial Public Class FrmUnit
             ' 0, 0) = 6.7 is taken as row 0. The second search, with a limit of 9.0, then takes
             ' row 1 at 8.5.
             If CondCap > HeatRej * d And CondCap < HeatRej * 1.3 Then
-                ' TypeRefTa and ModAvaz are assigned before the PorCond call below, so that call
+                ' b and c are assigned before the PorCond call below, so that call
                 ' always sees the family and row of this match.
-                TypeRefTa = 0 : ModAvaz = i : Exit For
+                b = 0 : Me.c = i : Exit For
             End If
         Next
         ' A For loop left by Exit For keeps the matching index. A loop that runs out leaves i one
@@ -393,7 +393,7 @@ Partial Public Class FrmUnit
         For z = i + 1 To 8
             CondCap = ArrCond(Bargee, 0, z) / Zarib
             If CondCap > HeatRej * d And CondCap < HeatRej * 1.5 Then
-                TypeRefTa = 0 : ModAvaz = z : Exit For
+                b = 0 : Me.c = z : Exit For
             End If
         Next
         ' z is 0 to 8 only after Exit For. A search that ran out leaves z at 9, and a skipped loop
@@ -408,7 +408,7 @@ Partial Public Class FrmUnit
         For i = 0 To 18
             CondCap = ArrCond(Bargee, 1, i) / Zarib
             If CondCap > HeatRej * d And CondCap < HeatRej * 1.3 Then
-                TypeRefTa = 1 : ModAvaz = i : Exit For
+                b = 1 : Me.c = i : Exit For
             End If
         Next
         ' When the search runs out, i is left at 19. That is outside 0 To 18, so PorCond is called
@@ -421,7 +421,7 @@ Partial Public Class FrmUnit
         For z = i + 1 To 18
             CondCap = ArrCond(Bargee, 1, z) / Zarib
             If CondCap > HeatRej * 0.97 And CondCap < HeatRej * 1.5 Then
-                TypeRefTa = 1 : ModAvaz = z : Exit For
+                b = 1 : Me.c = z : Exit For
             End If
         Next
         ' z is 19 after a search that ran out, or 20 after a skipped loop. Neither value calls

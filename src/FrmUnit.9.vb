@@ -700,9 +700,9 @@ Partial Public Class FrmUnit
                 ' passes. In the second pass, HCW-730 at 30 exceeds 1.55 × 18.1 = 28.055 and is
                 ' skipped.
                 If WCondCap > HeatW And WCondCap < (1.5 * HeatW) Then
-                    ' L1 and Wj are set to the matched model before PorWCond is called.
-                    L1 = 0
-                    Wj = L
+                    ' b and c are set to the matched model before PorWCond is called.
+                    b = 0
+                    Me.c = L
                     Exit For
                 End If
             Next L
@@ -721,8 +721,8 @@ Partial Public Class FrmUnit
 
 
                 If WCondCap > HeatW And WCondCap < (1.55 * HeatW) Then
-                    L1 = 0
-                    Wj = j
+                    b = 0
+                    Me.c = j
                     Exit For
                 End If
             Next j
@@ -742,8 +742,8 @@ Partial Public Class FrmUnit
                 WCondCap = ArrWCond(1, L)
 
                 If WCondCap > HeatW And WCondCap < (1.5 * HeatW) Then
-                    L1 = 1
-                    Wj = L
+                    b = 1
+                    Me.c = L
                     Exit For
                 End If
             Next L
@@ -759,8 +759,8 @@ Partial Public Class FrmUnit
 
 
                 If WCondCap > HeatW And WCondCap < (1.55 * HeatW) Then
-                    L1 = 1
-                    Wj = j
+                    b = 1
+                    Me.c = j
                     Exit For
                 End If
             Next j
@@ -775,8 +775,8 @@ Partial Public Class FrmUnit
                 WCondCap = ArrWCond(2, L)
 
                 If WCondCap > HeatW And WCondCap < (1.5 * HeatW) Then
-                    L1 = 2
-                    Wj = L
+                    b = 2
+                    Me.c = L
                     Exit For
                 End If
             Next L
@@ -792,8 +792,8 @@ Partial Public Class FrmUnit
 
 
                 If WCondCap > HeatW And WCondCap < (1.55 * HeatW) Then
-                    L1 = 2
-                    Wj = j
+                    b = 2
+                    Me.c = j
                     Exit For
                 End If
             Next j
@@ -809,8 +809,8 @@ Partial Public Class FrmUnit
                 WCondCap = ArrWCond(3, L)
 
                 If WCondCap > HeatW And WCondCap < (1.5 * HeatW) Then
-                    L1 = 3
-                    Wj = L
+                    b = 3
+                    Me.c = L
                     Exit For
                 End If
             Next L
@@ -826,8 +826,8 @@ Partial Public Class FrmUnit
 
 
                 If WCondCap > HeatW And WCondCap < (1.55 * HeatW) Then
-                    L1 = 3
-                    Wj = j
+                    b = 3
+                    Me.c = j
                     Exit For
                 End If
             Next j
@@ -844,8 +844,8 @@ Partial Public Class FrmUnit
                 WCondCap = ArrWCond(4, L)
 
                 If WCondCap > HeatW And WCondCap < (1.5 * HeatW) Then
-                    L1 = 4
-                    Wj = L
+                    b = 4
+                    Me.c = L
                     Exit For
                 End If
             Next L
@@ -861,8 +861,8 @@ Partial Public Class FrmUnit
 
 
                 If WCondCap > HeatW And WCondCap < (1.55 * HeatW) Then
-                    L1 = 4
-                    Wj = j
+                    b = 4
+                    Me.c = j
                     Exit For
                 End If
             Next j

@@ -30,7 +30,7 @@ Partial Public Class FrmUnitEN
         '....................œ«œÂ Â«Ì Ê—ÊœÌ..............................
 
         ArrEvap(0, 0, 0) = 2800 / 1000
-        ' TxtEvap(tem, row, model, column) is display data only: column 0 is the model name and
+        ' TxtEvap(a, row, model, column) is display data only: column 0 is the model name and
         ' column 1 the capacity as text. The search reads only ArrEvap, so editing column 1 does
         ' not change which model is picked. Columns 3 to 5 hold the same kinds of values the
         ' blast-freezer branch writes to TxtFanDia, TxtFanNo and TxtHava.
@@ -2570,9 +2570,9 @@ Partial Public Class FrmUnitEN
         If RBtnMee.Checked Then i5 = 1
         If RBtnIce.Checked Then i5 = 2
         If RBtnPish.Checked Then i5 = 1
-        ' tem is not declared in this handler, so the choice made here outlives the click. Every
-        ' ArrEvap lookup below goes through tem, not i5.
-        tem = i5
+        ' a is a class field, not declared in this handler, so the choice made here outlives the click. Every
+        ' ArrEvap lookup below goes through a, not i5.
+        a = i5
 
         ' RBtnDWM_Evap switches between the ArrDWM family and the ArrBitz family. The index layout
         ' is the same in both, but each family fills a different range of first indices.
@@ -2646,11 +2646,11 @@ Partial Public Class FrmUnitEN
             ' RBtnMee by 0.75, dairy by 1, ice cream by 0.57, chilling room by 0.8, then divided
             ' by FRef. Example: 5.7 for fruit with FRef 0.95 gives 5.7 * 0.75 / 0.95 = 4.5. Ice
             ' cream: 6.0 * 0.57 = 3.42 with FRef 1.
-            If RBtnFru.Checked Then EvapCap = ArrEvap(tem, 0, startModel) * 0.75 / FRef
-            If RBtnDai.Checked Then EvapCap = ArrEvap(tem, 0, startModel) / FRef
-            If RBtnMee.Checked Then EvapCap = ArrEvap(tem, 0, startModel) * 0.75 / FRef
-            If RBtnIce.Checked Then EvapCap = ArrEvap(tem, 0, startModel) * 0.57 / FRef
-            If RBtnPish.Checked Then EvapCap = ArrEvap(tem, 0, startModel) * 0.8 / FRef
+            If RBtnFru.Checked Then EvapCap = ArrEvap(a, 0, startModel) * 0.75 / FRef
+            If RBtnDai.Checked Then EvapCap = ArrEvap(a, 0, startModel) / FRef
+            If RBtnMee.Checked Then EvapCap = ArrEvap(a, 0, startModel) * 0.75 / FRef
+            If RBtnIce.Checked Then EvapCap = ArrEvap(a, 0, startModel) * 0.57 / FRef
+            If RBtnPish.Checked Then EvapCap = ArrEvap(a, 0, startModel) * 0.8 / FRef
 
             ' Both bounds are strict, so a capacity exactly equal to compCap times rch1 or rch2
             ' does not match. Every ArrEvap row rises in capacity from model 0 upward, so the
@@ -2658,10 +2658,10 @@ Partial Public Class FrmUnitEN
             ' a window of 3.42 to 4.68. In row 0, 3.4 is just below it and 5.7 above it, so row 0
             ' has no match; row 1 matches 4.1 at model 0.
             If EvapCap > compCap * rch1 AndAlso EvapCap < compCap * rch2 Then
-                ' Por() runs right after these two are set. indico is the ArrEvap row and incol
+                ' Por() runs right after these two are set. b is the ArrEvap row and c
                 ' the model index of the hit, and both must be assigned before that call.
-                indico = 0
-                incol = startModel
+                b = 0
+                c = startModel
                 Exit For
             End If
         Next
@@ -2684,17 +2684,17 @@ Partial Public Class FrmUnitEN
         endModel = startModel + 1
         Do While endModel <= 5
 
-            If RBtnFru.Checked Then EvapCap = ArrEvap(tem, 0, endModel) * 0.75 / FRef
-            If RBtnDai.Checked Then EvapCap = ArrEvap(tem, 0, endModel) / FRef
-            If RBtnMee.Checked Then EvapCap = ArrEvap(tem, 0, endModel) * 0.75 / FRef
-            If RBtnIce.Checked Then EvapCap = ArrEvap(tem, 0, endModel) * 0.57 / FRef
-            If RBtnPish.Checked Then EvapCap = ArrEvap(tem, 0, endModel) * 0.8 / FRef
+            If RBtnFru.Checked Then EvapCap = ArrEvap(a, 0, endModel) * 0.75 / FRef
+            If RBtnDai.Checked Then EvapCap = ArrEvap(a, 0, endModel) / FRef
+            If RBtnMee.Checked Then EvapCap = ArrEvap(a, 0, endModel) * 0.75 / FRef
+            If RBtnIce.Checked Then EvapCap = ArrEvap(a, 0, endModel) * 0.57 / FRef
+            If RBtnPish.Checked Then EvapCap = ArrEvap(a, 0, endModel) * 0.8 / FRef
 
             ' Unlike the first pick, this window does not depend on the application. It is always
             ' strictly between 1.0 and 1.5 times compCap.
             If EvapCap > compCap * 1 AndAlso EvapCap < compCap * 1.5 Then
-                indico = 0
-                incol = endModel
+                b = 0
+                c = endModel
                 Exit Do
             End If
             endModel = endModel + 1
@@ -2710,14 +2710,14 @@ Partial Public Class FrmUnitEN
         ' Row 1 holds models 0 to 7, so this bound, the Do bound and both Case ranges are 7. For
         ' Ice-Cream the ArrEvap rows start here; index 2 has no row-0 entries set in this handler.
         For startModel = 0 To 7
-            If RBtnFru.Checked Then EvapCap = ArrEvap(tem, 1, startModel) * 0.75 / FRef
-            If RBtnDai.Checked Then EvapCap = ArrEvap(tem, 1, startModel) / FRef
-            If RBtnMee.Checked Then EvapCap = ArrEvap(tem, 1, startModel) * 0.75 / FRef
-            If RBtnIce.Checked Then EvapCap = ArrEvap(tem, 1, startModel) * 0.57 / FRef
-            If RBtnPish.Checked Then EvapCap = ArrEvap(tem, 1, startModel) * 0.8 / FRef
+            If RBtnFru.Checked Then EvapCap = ArrEvap(a, 1, startModel) * 0.75 / FRef
+            If RBtnDai.Checked Then EvapCap = ArrEvap(a, 1, startModel) / FRef
+            If RBtnMee.Checked Then EvapCap = ArrEvap(a, 1, startModel) * 0.75 / FRef
+            If RBtnIce.Checked Then EvapCap = ArrEvap(a, 1, startModel) * 0.57 / FRef
+            If RBtnPish.Checked Then EvapCap = ArrEvap(a, 1, startModel) * 0.8 / FRef
             If EvapCap > compCap * rch1 AndAlso EvapCap < compCap * rch2 Then
-                indico = 1
-                incol = startModel
+                b = 1
+                c = startModel
                 Exit For
             End If
         Next
@@ -2730,14 +2730,14 @@ Partial Public Class FrmUnitEN
         endModel = startModel + 1
 
         Do While endModel <= 7
-            If RBtnFru.Checked Then EvapCap = ArrEvap(tem, 1, endModel) * 0.75 / FRef
-            If RBtnDai.Checked Then EvapCap = ArrEvap(tem, 1, endModel) / FRef
-            If RBtnMee.Checked Then EvapCap = ArrEvap(tem, 1, endModel) * 0.75 / FRef
-            If RBtnIce.Checked Then EvapCap = ArrEvap(tem, 1, endModel) * 0.57 / FRef
-            If RBtnPish.Checked Then EvapCap = ArrEvap(tem, 1, endModel) * 0.8 / FRef
+            If RBtnFru.Checked Then EvapCap = ArrEvap(a, 1, endModel) * 0.75 / FRef
+            If RBtnDai.Checked Then EvapCap = ArrEvap(a, 1, endModel) / FRef
+            If RBtnMee.Checked Then EvapCap = ArrEvap(a, 1, endModel) * 0.75 / FRef
+            If RBtnIce.Checked Then EvapCap = ArrEvap(a, 1, endModel) * 0.57 / FRef
+            If RBtnPish.Checked Then EvapCap = ArrEvap(a, 1, endModel) * 0.8 / FRef
             If EvapCap > compCap * 1 AndAlso EvapCap < compCap * 1.5 Then
-                indico = 1
-                incol = endModel
+                b = 1
+                c = endModel
                 Exit Do
             End If
 
@@ -2751,14 +2751,14 @@ Partial Public Class FrmUnitEN
 
         ' Row 2 is the longest row, with models 0 to 9. Its four bounds must stay at 9 together.
         For startModel = 0 To 9
-            If RBtnFru.Checked Then EvapCap = ArrEvap(tem, 2, startModel) * 0.75 / FRef
-            If RBtnDai.Checked Then EvapCap = ArrEvap(tem, 2, startModel) / FRef
-            If RBtnMee.Checked Then EvapCap = ArrEvap(tem, 2, startModel) * 0.75 / FRef
-            If RBtnIce.Checked Then EvapCap = ArrEvap(tem, 2, startModel) * 0.57 / FRef
-            If RBtnPish.Checked Then EvapCap = ArrEvap(tem, 2, startModel) * 0.8 / FRef
+            If RBtnFru.Checked Then EvapCap = ArrEvap(a, 2, startModel) * 0.75 / FRef
+            If RBtnDai.Checked Then EvapCap = ArrEvap(a, 2, startModel) / FRef
+            If RBtnMee.Checked Then EvapCap = ArrEvap(a, 2, startModel) * 0.75 / FRef
+            If RBtnIce.Checked Then EvapCap = ArrEvap(a, 2, startModel) * 0.57 / FRef
+            If RBtnPish.Checked Then EvapCap = ArrEvap(a, 2, startModel) * 0.8 / FRef
             If EvapCap > compCap * rch1 AndAlso EvapCap < compCap * rch2 Then
-                indico = 2
-                incol = startModel
+                b = 2
+                c = startModel
                 Exit For
             End If
         Next
@@ -2771,14 +2771,14 @@ Partial Public Class FrmUnitEN
         endModel = startModel + 1
 
         Do While endModel <= 9
-            If RBtnFru.Checked Then EvapCap = ArrEvap(tem, 2, endModel) * 0.75 / FRef
-            If RBtnDai.Checked Then EvapCap = ArrEvap(tem, 2, endModel) / FRef
-            If RBtnMee.Checked Then EvapCap = ArrEvap(tem, 2, endModel) * 0.75 / FRef
-            If RBtnIce.Checked Then EvapCap = ArrEvap(tem, 2, endModel) * 0.57 / FRef
-            If RBtnPish.Checked Then EvapCap = ArrEvap(tem, 2, endModel) * 0.8 / FRef
+            If RBtnFru.Checked Then EvapCap = ArrEvap(a, 2, endModel) * 0.75 / FRef
+            If RBtnDai.Checked Then EvapCap = ArrEvap(a, 2, endModel) / FRef
+            If RBtnMee.Checked Then EvapCap = ArrEvap(a, 2, endModel) * 0.75 / FRef
+            If RBtnIce.Checked Then EvapCap = ArrEvap(a, 2, endModel) * 0.57 / FRef
+            If RBtnPish.Checked Then EvapCap = ArrEvap(a, 2, endModel) * 0.8 / FRef
             If EvapCap > compCap * 1 AndAlso EvapCap < compCap * 1.5 Then
-                indico = 2
-                incol = endModel
+                b = 2
+                c = endModel
                 Exit Do
             End If
 
@@ -2793,14 +2793,14 @@ Partial Public Class FrmUnitEN
         ' Row 3 again has models 0 to 7. Adding a model to any row means changing its loop bounds
         ' and its Case ranges at the same time.
         For startModel = 0 To 7
-            If RBtnFru.Checked Then EvapCap = ArrEvap(tem, 3, startModel) * 0.75 / FRef
-            If RBtnDai.Checked Then EvapCap = ArrEvap(tem, 3, startModel) / FRef
-            If RBtnMee.Checked Then EvapCap = ArrEvap(tem, 3, startModel) * 0.75 / FRef
-            If RBtnIce.Checked Then EvapCap = ArrEvap(tem, 3, startModel) * 0.57 / FRef
-            If RBtnPish.Checked Then EvapCap = ArrEvap(tem, 3, startModel) * 0.8 / FRef
+            If RBtnFru.Checked Then EvapCap = ArrEvap(a, 3, startModel) * 0.75 / FRef
+            If RBtnDai.Checked Then EvapCap = ArrEvap(a, 3, startModel) / FRef
+            If RBtnMee.Checked Then EvapCap = ArrEvap(a, 3, startModel) * 0.75 / FRef
+            If RBtnIce.Checked Then EvapCap = ArrEvap(a, 3, startModel) * 0.57 / FRef
+            If RBtnPish.Checked Then EvapCap = ArrEvap(a, 3, startModel) * 0.8 / FRef
             If EvapCap > compCap * rch1 AndAlso EvapCap < compCap * rch2 Then
-                indico = 3
-                incol = startModel
+                b = 3
+                c = startModel
                 Exit For
             End If
         Next
@@ -2812,14 +2812,14 @@ Partial Public Class FrmUnitEN
 
         endModel = startModel + 1
         Do While endModel <= 7
-            If RBtnFru.Checked Then EvapCap = ArrEvap(tem, 3, endModel) * 0.75 / FRef
-            If RBtnDai.Checked Then EvapCap = ArrEvap(tem, 3, endModel) / FRef
-            If RBtnMee.Checked Then EvapCap = ArrEvap(tem, 3, endModel) * 0.75 / FRef
-            If RBtnIce.Checked Then EvapCap = ArrEvap(tem, 3, endModel) * 0.57 / FRef
-            If RBtnPish.Checked Then EvapCap = ArrEvap(tem, 3, endModel) * 0.8 / FRef
+            If RBtnFru.Checked Then EvapCap = ArrEvap(a, 3, endModel) * 0.75 / FRef
+            If RBtnDai.Checked Then EvapCap = ArrEvap(a, 3, endModel) / FRef
+            If RBtnMee.Checked Then EvapCap = ArrEvap(a, 3, endModel) * 0.75 / FRef
+            If RBtnIce.Checked Then EvapCap = ArrEvap(a, 3, endModel) * 0.57 / FRef
+            If RBtnPish.Checked Then EvapCap = ArrEvap(a, 3, endModel) * 0.8 / FRef
             If EvapCap > compCap * 1 AndAlso EvapCap < compCap * 1.5 Then
-                indico = 3
-                incol = endModel
+                b = 3
+                c = endModel
                 Exit Do
             End If
 
