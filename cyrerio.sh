@@ -1,0 +1,27 @@
+#!/usr/bin/env bash
+# Installs what is missing (Debian packages), builds, then runs the tests (./cyrerio.sh test) or
+# starts the program (./cyrerio.sh start), under Xvfb when there is no display.
+set -euo pipefail
+cd "$(dirname "$0")"
+need=()
+for package in mono-devel libmono-system-windows-forms4.0-cil xvfb xauth; do
+    dpkg -s "$package" >/dev/null 2>&1 || need+=("$package")
+done
+if [ ${#need[@]} -gt 0 ]; then
+    apt-get update -qq
+    DEBIAN_FRONTEND=noninteractive apt-get install -y -qq "${need[@]}" >/dev/null
+fi
+export MONO_IOMAP=all
+display() { if [ -n "${DISPLAY:-}" ]; then "$@"; else xvfb-run -a -s "-screen 0 1280x1024x24" "$@"; fi; }
+case "${1:-test}" in
+    test)
+        dotnet build tests/Cyrerio.Tests -nologo -v q
+        cd tests/Cyrerio.Tests/bin/Debug/net48
+        display mono xunit.console.exe Cyrerio.Tests.dll -noappdomain
+        ;;
+    start)
+        dotnet build src -nologo -v q
+        display mono src/bin/Debug/net48/Cyrerio.exe
+        ;;
+    *) echo "usage: $0 test|start" >&2; exit 2 ;;
+esac
