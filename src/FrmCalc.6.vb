@@ -144,7 +144,7 @@ Partial Public Class FrmCalc
             If AbBorj.Checked = True Then Coeff = 1
             If AbDarya.Checked = True Then Coeff = 0.788
             If AbRud.Checked = True Then Coeff = 1.38
-            If AbDarya.Checked = True Then Coeff = 1.6
+            If AbSakht.Checked = True Then Coeff = 1.6
             If AbShahr.Checked = True Then Coeff = 0.98
             Dim Idx, NextIdx As Integer
             If RbtnAhan.Checked = True Then
@@ -302,7 +302,7 @@ Partial Public Class FrmCalc
             If AbDarya.Checked = True Then FrmJavab.Txt3.Text = AbDarya.Text
             If AbShahr.Checked = True Then FrmJavab.Txt3.Text = AbShahr.Text
             If AbRud.Checked = True Then FrmJavab.Txt3.Text = AbRud.Text
-            If AbDarya.Checked = True Then FrmJavab.Txt3.Text = AbDarya.Text
+            If AbSakht.Checked = True Then FrmJavab.Txt3.Text = AbSakht.Text
             FrmJavab.Txt4.Visible = False
             FrmJavab.Label4.Visible = False
             FrmJavab.Txt6.Visible = False
@@ -404,7 +404,7 @@ Partial Public Class FrmCalc
         If SplitContainer1.Panel2.BackColor = Color.AliceBlue Then
             CmbxRef.SelectedIndex = 0
             MsgBox("انتخاب کندانسور آبی تنها با مبرد R-22 امکان پذیر می باشد.", MsgBoxStyle.MsgBoxRtlReading, "انتخاب مبرد")
-            CmbxRef.SelectedItem = 0
+            CmbxRef.SelectedIndex = 0
         End If
     End Sub
 

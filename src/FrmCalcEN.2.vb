@@ -29,54 +29,54 @@ Partial Public Class FrmCalcEN
     End Sub
 
     ''' <summary>
-    ''' Empties all four result rows on FrmJavab and hides its info panels and table. Run it before
+    ''' Empties all four result rows on FrmJavabEN and hides its info panels and table. Run it before
     ''' each new selection so that no value from the last one stays on screen. If a fifth row is
     ''' added, it must be cleared here too.
     ''' </summary>
     Private Sub khali()
-        FrmJavab.TxtMdl1.Text = ""
-        FrmJavab.TxtMdl2.Text = ""
-        FrmJavab.TxtMdl3.Text = ""
-        FrmJavab.TxtMdl4.Text = ""
-        FrmJavab.TxtNo1.Text = ""
-        FrmJavab.TxtNo2.Text = ""
-        FrmJavab.TxtNo3.Text = ""
-        FrmJavab.TxtNo4.Text = ""
-        FrmJavab.TxtCap1.Text = ""
-        FrmJavab.TxtCap2.Text = ""
-        FrmJavab.TxtCap3.Text = ""
-        FrmJavab.TxtCap4.Text = ""
-        FrmJavab.TxtSath1.Text = ""
-        FrmJavab.TxtSath2.Text = ""
-        FrmJavab.TxtSath3.Text = ""
-        FrmJavab.TxtSath4.Text = ""
-        FrmJavab.TxtFanNo1.Text = ""
-        FrmJavab.TxtFanNo2.Text = ""
-        FrmJavab.TxtFanNo3.Text = ""
-        FrmJavab.TxtFanNo4.Text = ""
-        FrmJavab.TxtFanDia1.Text = ""
-        FrmJavab.TxtFanDia2.Text = ""
-        FrmJavab.TxtFanDia3.Text = ""
-        FrmJavab.TxtFanDia4.Text = ""
-        FrmJavab.TxtHava1.Text = ""
-        FrmJavab.TxtHava2.Text = ""
-        FrmJavab.TxtHava3.Text = ""
-        FrmJavab.TxtHava4.Text = ""
-        FrmJavab.TxtF1.Text = ""
-        FrmJavab.TxtF2.Text = ""
-        FrmJavab.TxtF3.Text = ""
-        FrmJavab.TxtF4.Text = ""
+        FrmJavabEN.TxtMdl1.Text = ""
+        FrmJavabEN.TxtMdl2.Text = ""
+        FrmJavabEN.TxtMdl3.Text = ""
+        FrmJavabEN.TxtMdl4.Text = ""
+        FrmJavabEN.TxtNo1.Text = ""
+        FrmJavabEN.TxtNo2.Text = ""
+        FrmJavabEN.TxtNo3.Text = ""
+        FrmJavabEN.TxtNo4.Text = ""
+        FrmJavabEN.TxtCap1.Text = ""
+        FrmJavabEN.TxtCap2.Text = ""
+        FrmJavabEN.TxtCap3.Text = ""
+        FrmJavabEN.TxtCap4.Text = ""
+        FrmJavabEN.TxtSath1.Text = ""
+        FrmJavabEN.TxtSath2.Text = ""
+        FrmJavabEN.TxtSath3.Text = ""
+        FrmJavabEN.TxtSath4.Text = ""
+        FrmJavabEN.TxtFanNo1.Text = ""
+        FrmJavabEN.TxtFanNo2.Text = ""
+        FrmJavabEN.TxtFanNo3.Text = ""
+        FrmJavabEN.TxtFanNo4.Text = ""
+        FrmJavabEN.TxtFanDia1.Text = ""
+        FrmJavabEN.TxtFanDia2.Text = ""
+        FrmJavabEN.TxtFanDia3.Text = ""
+        FrmJavabEN.TxtFanDia4.Text = ""
+        FrmJavabEN.TxtHava1.Text = ""
+        FrmJavabEN.TxtHava2.Text = ""
+        FrmJavabEN.TxtHava3.Text = ""
+        FrmJavabEN.TxtHava4.Text = ""
+        FrmJavabEN.TxtF1.Text = ""
+        FrmJavabEN.TxtF2.Text = ""
+        FrmJavabEN.TxtF3.Text = ""
+        FrmJavabEN.TxtF4.Text = ""
         ' Setting Image to Nothing only removes the picture from the box. It does not dispose the
         ' image.
-        FrmJavab.PicAbaad1.Image = Nothing
-        FrmJavab.PicAbaad2.Image = Nothing
-        FrmJavab.PicAbaad3.Image = Nothing
-        FrmJavab.PicAbaad4.Image = Nothing
+        FrmJavabEN.PicAbaad1.Image = Nothing
+        FrmJavabEN.PicAbaad2.Image = Nothing
+        FrmJavabEN.PicAbaad3.Image = Nothing
+        FrmJavabEN.PicAbaad4.Image = Nothing
         ' All three info panels are hidden. The selection that follows must show the one it needs.
-        FrmJavab.PanelInfEvap.Visible = False
-        FrmJavab.PanelInfCond.Visible = False
-        FrmJavab.PanelInfWCond.Visible = False
-        FrmJavab.Table.Visible = False
+        FrmJavabEN.PanelInfEvap.Visible = False
+        FrmJavabEN.PanelInfCond.Visible = False
+        FrmJavabEN.PanelInfWCond.Visible = False
+        FrmJavabEN.Table.Visible = False
 
     End Sub
 End Class

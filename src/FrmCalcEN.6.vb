@@ -361,7 +361,7 @@ Partial Public Class FrmCalcEN
         If AbBorj.Checked = True Then ZaribWater = 1
         If AbDarya.Checked = True Then ZaribWater = 0.788
         If AbRud.Checked = True Then ZaribWater = 1.38
-        If AbDarya.Checked = True Then ZaribWater = 1.6
+        If AbSakht.Checked = True Then ZaribWater = 1.6
         If AbShahr.Checked = True Then ZaribWater = 0.98
 
         Dim i, j As Integer
@@ -609,7 +609,7 @@ Partial Public Class FrmCalcEN
             End Select
 
         End If
-        If FrmJavabEN.BackColor = Color.FromArgb(226, 237, 254) Then FrmJavab.PicHeader.Image = My.Resources.HCWE2
+        If FrmJavabEN.BackColor = Color.FromArgb(226, 237, 254) Then FrmJavabEN.PicHeader.Image = My.Resources.HCWE2
         FrmJavabEN.PicTitr.Image = My.Resources.TitrWCond
         FrmJavabEN.PicAks.Image = My.Resources.CondW
         FrmJavabEN.Label1.Text = "Required Capacity:"
@@ -623,7 +623,7 @@ Partial Public Class FrmCalcEN
         If AbDarya.Checked = True Then FrmJavabEN.Txt3.Text = AbDarya.Text
         If AbShahr.Checked = True Then FrmJavabEN.Txt3.Text = AbShahr.Text
         If AbRud.Checked = True Then FrmJavabEN.Txt3.Text = AbRud.Text
-        If AbDarya.Checked = True Then FrmJavabEN.Txt3.Text = AbDarya.Text
+        If AbSakht.Checked = True Then FrmJavabEN.Txt3.Text = AbSakht.Text
         FrmJavabEN.Txt4.Visible = False
         FrmJavabEN.Label4.Visible = False
         FrmJavabEN.Txt6.Visible = False
@@ -725,7 +725,7 @@ Partial Public Class FrmCalcEN
         If SplitContainer1.Panel2.BackColor = Color.AliceBlue Then
             CmbxRef.SelectedIndex = 0
             MsgBox("Selection is Possible only with R-22", 1048576, "Refrigerant")
-            CmbxRef.SelectedItem = 0
+            CmbxRef.SelectedIndex = 0
         End If
     End Sub
 

@@ -52,14 +52,14 @@ Partial Public Class FrmJavab
                 FrmCalc.TxtCapCond.Focus()
                 ' The input screen's button gets the opposite caption, so the next result offers
                 ' the other unit and the user can alternate.
-                FrmCalcEN.BtnEnt.Text = "انتخاب اواپراتور"
+                FrmCalc.BtnEnt.Text = "انتخاب اواپراتور"
             Else
                 '----------------------------------------------------aval condensor
                 FrmCalc.SplitContainer1.BringToFront()
                 FrmCalc.PictureBox1.Image = My.Resources.CYRERIO_0007
                 FrmCalc.SplitContainer1.Panel2.BackColor = Color.LightGoldenrodYellow
                 FrmCalc.TxtCapEvap.Focus()
-                FrmCalcEN.BtnEnt.Text = "انتخاب کندانسور"
+                FrmCalc.BtnEnt.Text = "انتخاب کندانسور"
             End If
             FrmCalc.Show()
         Else

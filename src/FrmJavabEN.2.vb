@@ -54,7 +54,7 @@ Partial Public Class FrmJavabEN
         ' A hidden Label6 means the result came from FrmCalcEN and a visible one means it came
         ' from FrmUnitEN. Each branch returns to that same form.
         If Label6.Visible = False Then
-            If BtnCond_Jav.Text = "انتخاب کندانسور" Then
+            If BtnCond_Jav.Text = "Condenser Selection" Then
                 FrmCalcEN.PnlCond.BringToFront()
                 FrmCalcEN.PictureBox1.Image = My.Resources.Cond1
                 ' These panel colours are the same values that Load and BtnRet test on BackColor,

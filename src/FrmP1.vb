@@ -95,7 +95,7 @@ Public Class FrmP1
 
     Private Sub BtnEvap_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEvap.Click
         Me.Hide()
-        FrmCalc.CmbxEkW.SelectedItem = 0
+        FrmCalc.CmbxEkW.SelectedIndex = 0
         ' Each calculation panel is raised with its own picture and background colour. The Persian
         ' and English branches must stay in step.
         If BtnEvap.Text = "اواپراتور" Then
@@ -116,7 +116,7 @@ Public Class FrmP1
 
     Private Sub BtnACond_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnACond.Click
         Me.Hide()
-        FrmCalc.CmbxCkW.SelectedItem = 0
+        FrmCalc.CmbxCkW.SelectedIndex = 0
         If BtnEvap.Text = "اواپراتور" Then
             FrmCalc.PnlCond.BringToFront()
             FrmCalc.PictureBox1.Image = My.Resources.Cond1
@@ -135,7 +135,7 @@ Public Class FrmP1
 
     Private Sub BtnWCond_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnWCond.Click
         Me.Hide()
-        FrmCalc.CmbxWkW.SelectedItem = 0
+        FrmCalc.CmbxWkW.SelectedIndex = 0
         If BtnEvap.Text = "اواپراتور" Then
             FrmCalc.PnlWCond.BringToFront()
             FrmCalc.PictureBox1.Image = My.Resources.CondW

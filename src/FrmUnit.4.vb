@@ -458,7 +458,7 @@ Partial Public Class FrmUnit
             CmbxRef.SelectedIndex = 0
             ' MsgBoxRtlReading makes the box lay out the right-to-left text correctly.
             MsgBox("انتخاب کندانسور آبی تنها با مبرد R-22 امکان پذیر می باشد.", MsgBoxStyle.MsgBoxRtlReading, "انتخاب مبرد")
-            CmbxRef.SelectedItem = 0
+            CmbxRef.SelectedIndex = 0
         End If
     End Sub
 

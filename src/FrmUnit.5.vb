@@ -136,7 +136,7 @@ Partial Public Class FrmUnit
         ArrEvap(2, 3, 2) = 36.0 : TxtEvap(2, 3, 2, 0) = "HCF-6210" : TxtEvap(2, 3, 2, 1) = "36" : TxtEvap(2, 3, 2, 2) = "93" : TxtEvap(2, 3, 2, 3) = "63 cm" : TxtEvap(2, 3, 2, 4) = "2" : TxtEvap(2, 3, 2, 5) = "30500"
         ArrEvap(2, 3, 3) = 44.7 : TxtEvap(2, 3, 3, 0) = "HCF-6211" : TxtEvap(2, 3, 3, 1) = "44.7" : TxtEvap(2, 3, 3, 2) = "124" : TxtEvap(2, 3, 3, 3) = "63 cm" : TxtEvap(2, 3, 3, 4) = "2" : TxtEvap(2, 3, 3, 5) = "29200"
         ArrEvap(2, 3, 4) = 54.3 : TxtEvap(2, 3, 4, 0) = "HCF-6310" : TxtEvap(2, 3, 4, 1) = "54.3" : TxtEvap(2, 3, 4, 2) = "140" : TxtEvap(2, 3, 4, 3) = "63 cm" : TxtEvap(2, 3, 4, 4) = "3" : TxtEvap(2, 3, 4, 5) = "45750"
-        ArrEvap(2, 3, 5) = 67.8 : TxtEvap(2, 3, 5, 0) = "HCF-6110" : TxtEvap(2, 3, 5, 1) = "67.8" : TxtEvap(2, 3, 5, 2) = "185" : TxtEvap(2, 3, 5, 3) = "63 cm" : TxtEvap(2, 3, 5, 4) = "3" : TxtEvap(2, 3, 5, 5) = "43800"
+        ArrEvap(2, 3, 5) = 67.8 : TxtEvap(2, 3, 5, 0) = "HCF-6311" : TxtEvap(2, 3, 5, 1) = "67.8" : TxtEvap(2, 3, 5, 2) = "185" : TxtEvap(2, 3, 5, 3) = "63 cm" : TxtEvap(2, 3, 5, 4) = "3" : TxtEvap(2, 3, 5, 5) = "43800"
         ArrEvap(2, 3, 6) = 73.0 : TxtEvap(2, 3, 6, 0) = "HCF-6410" : TxtEvap(2, 3, 6, 1) = "73" : TxtEvap(2, 3, 6, 2) = "185" : TxtEvap(2, 3, 6, 3) = "63 cm" : TxtEvap(2, 3, 6, 4) = "4" : TxtEvap(2, 3, 6, 5) = "61000"
         ArrEvap(2, 3, 7) = 91.0 : TxtEvap(2, 3, 7, 0) = "HCF-6411" : TxtEvap(2, 3, 7, 1) = "91" : TxtEvap(2, 3, 7, 2) = "247" : TxtEvap(2, 3, 7, 3) = "63 cm" : TxtEvap(2, 3, 7, 4) = "4" : TxtEvap(2, 3, 7, 5) = "58400"
         ' -------********************** D W M  -  BITZER **********************-------

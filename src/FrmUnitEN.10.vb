@@ -68,7 +68,7 @@ Partial Public Class FrmUnitEN
         If Tab.SelectedIndex = 2 Then
             CmbxRef.SelectedIndex = 0
             MsgBox("Selection is Possible only with R-22", MsgBoxStyle.MsgBoxRtlReading, "انتخاب مبرد")
-            CmbxRef.SelectedItem = 0
+            CmbxRef.SelectedIndex = 0
         End If
     End Sub
 

@@ -85,11 +85,11 @@ Partial Public Class FrmUnitEN
         FrmJavabEN.TxtF3.Text = ""
         FrmJavabEN.TxtF4.Text = ""
 
-        FrmJavab.PicAbaad1.Image = Nothing
+        FrmJavabEN.PicAbaad1.Image = Nothing
 
-        FrmJavab.PicAbaad2.Image = Nothing
-        FrmJavab.PicAbaad3.Image = Nothing
-        FrmJavab.PicAbaad4.Image = Nothing
+        FrmJavabEN.PicAbaad2.Image = Nothing
+        FrmJavabEN.PicAbaad3.Image = Nothing
+        FrmJavabEN.PicAbaad4.Image = Nothing
         FrmJavabEN.PanelInfCond.Visible = False
         FrmJavabEN.PanelInfEvap.Visible = False
         FrmJavabEN.PanelInfWCond.Visible = False

@@ -287,12 +287,11 @@ Partial Public Class FrmUnitEN
     End Sub
 
     ''' <summary>
-    ''' This handler has no Handles clause, so it runs only for events it is attached to with
-    ''' AddHandler. The chosen model is cleared because the available models depend on the make.
+    ''' The chosen model is cleared because the available models depend on the make.
     ''' Both checks read the current state of the buttons, so the result is the same whichever
     ''' button raised the event. Outside refrigerant index 1, RbtnWPain.Enabled is left as it was.
     ''' </summary>
-    Private Sub RbtnwDWM_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RbtnwDWM_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RbtnWDWM.CheckedChanged
         CmbxWComp.Text = ""
         If CmbxRef.SelectedIndex = 1 And RbtnWBitz.Checked = True Then RbtnWPain.Enabled = True
         If CmbxRef.SelectedIndex = 1 And RbtnWDWM.Checked = True Then RbtnWPain.Enabled = False
@@ -301,7 +300,7 @@ Partial Public Class FrmUnitEN
     ''' <summary>
     ''' This has the same body as RbtnwDWM_CheckedChanged, so the two must be kept in step.
     ''' </summary>
-    Private Sub RbtnwBitz_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RbtnwBitz_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RbtnWBitz.CheckedChanged
         CmbxWComp.Text = ""
         If CmbxRef.SelectedIndex = 1 And RbtnWBitz.Checked = True Then RbtnWPain.Enabled = True
         If CmbxRef.SelectedIndex = 1 And RbtnWDWM.Checked = True Then RbtnWPain.Enabled = False

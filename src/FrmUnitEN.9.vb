@@ -669,11 +669,11 @@ Partial Public Class FrmUnitEN
                         PorWCond()
                 End Select
             End If
-            FrmJavab.PicHeader.Image = My.Resources.HCWE2
+            FrmJavabEN.PicHeader.Image = My.Resources.HCWE2
             FrmJavabEN.PicTitr.Image = My.Resources.TitrWCond
             FrmJavabEN.PicAks.Image = My.Resources.CondW
             FrmJavabEN.Txt1.Text = CmbxWComp.Text
-            FrmJavab.Label2.Text = "Application Condition:"
+            FrmJavabEN.Label2.Text = "Application Condition:"
             If RbtnWbala.Checked = True Then
                 FrmJavabEN.Txt2.Text = "Over-Zero Cold Room"
             ElseIf RbtnWPain.Checked = True Then
