@@ -15,12 +15,12 @@ export MONO_IOMAP=all
 display() { if [ -n "${DISPLAY:-}" ]; then "$@"; else xvfb-run -a -s "-screen 0 1280x1024x24" "$@"; fi; }
 case "${1:-test}" in
     test)
-        dotnet build tests/Cyrerio.Tests -nologo -v q
+        dotnet build tests/Cyrerio.Tests -nologo -v q -clp:ErrorsOnly
         cd tests/Cyrerio.Tests/bin/Debug/net48
         display mono xunit.console.exe Cyrerio.Tests.dll -noappdomain
         ;;
     start)
-        dotnet build src -nologo -v q
+        dotnet build src -nologo -v q -clp:ErrorsOnly
         display mono src/bin/Debug/net48/Cyrerio.exe
         ;;
     *) echo "usage: $0 test|start" >&2; exit 2 ;;

@@ -1,6 +1,9 @@
 Imports System.Reflection
 Imports System.Threading
 
+' The forms share one display: one test at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Runs a test's steps on a thread of its own, as the program's UI thread: the default form
 ''' instances (FrmP1, FrmUnit ...) belong to the thread that uses them, so every test starts from
@@ -73,5 +76,22 @@ Module Ui
     Sub Invoke(ByVal target As Object, ByVal method As String, ByVal args As EventArgs)
         target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
     End Sub
+
+End Module
+
+''' <summary>
+''' A form's controls by name, for steps that the Persian and English forms share (their controls
+''' are Friend, which late binding does not reach).
+''' </summary>
+Module Named
+
+    Function Ctl(ByVal form As Form, ByVal name As String) As Object
+        Return form.Controls.Find(name, True).Single()
+    End Function
+
+    ''' <summary>What a results form (FrmJavab, FrmJavabEN) shows in one column of its four rows.</summary>
+    Function Rows(ByVal results As Form, ByVal column As String) As String()
+        Return {1, 2, 3, 4}.Select(Function(n) CStr(Ctl(results, column & n).Text)).ToArray()
+    End Function
 
 End Module
