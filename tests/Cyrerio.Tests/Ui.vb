@@ -95,3 +95,14 @@ Module Named
     End Function
 
 End Module
+
+''' <summary>Picks an item of a combo box whose list is built when it gets the focus.</summary>
+Module Pick
+
+    Sub Choose(ByVal box As ComboBox, ByVal item As String)
+        Invoke(box, "OnGotFocus", EventArgs.Empty)
+        box.SelectedItem = item
+        Assert.Equal(item, box.Text)
+    End Sub
+
+End Module
