@@ -59,15 +59,10 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
             Dim origin As Point
             Dim size As Size
             If printFormOption = PrintOption.Scrollable Then
-                ' The whole scrollable area: from the scroll origin to the far edge of every child.
-                origin = printForm.AutoScrollPosition
-                size = printForm.ClientSize
-                For Each child As Control In printForm.Controls
-                    If child.Visible Then
-                        size = New Size(Math.Max(size.Width, child.Right - origin.X), Math.Max(size.Height, child.Bottom - origin.Y))
-                    End If
-                Next
-                origin = New Point(-origin.X, -origin.Y)
+                ' The whole scrollable area, from its top left corner whatever the scroll position.
+                Dim area As Rectangle = printForm.DisplayRectangle
+                origin = New Point(-area.X, -area.Y)
+                size = area.Size
             Else
                 ' The whole window, frame included; the children sit below and beside the frame.
                 Dim client As Point = printForm.PointToScreen(Point.Empty)

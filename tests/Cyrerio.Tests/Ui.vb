@@ -106,3 +106,22 @@ Module Pick
     End Sub
 
 End Module
+
+''' <summary>
+''' Catalogue lines for a test: added to the program's ModelInf.txt (beside it, where Inf1 reads
+''' it) while the steps run, then the shipped file is put back.
+''' </summary>
+Module Catalogue
+
+    Sub WithLines(ByVal lines As String(), ByVal steps As Action)
+        Dim file As String = IO.Path.Combine(Application.StartupPath, "ModelInf.txt")
+        Dim shipped As String = IO.File.ReadAllText(file)
+        IO.File.AppendAllLines(file, lines)
+        Try
+            steps()
+        Finally
+            IO.File.WriteAllText(file, shipped)
+        End Try
+    End Sub
+
+End Module
