@@ -58,9 +58,12 @@ Public Class CalculationTests
     End Sub
 
     <Fact>
-    Public Sub PersianWaterCooledCondenserWithCoolingTowerWater()
+    Public Sub PersianWaterCooledCondenserKeepsR22WhenTheRefrigerantIsClicked()
         Run(Sub()
                 Dim calc = CType(Open(False, "BtnWCond"), Global.Cyrerio.FrmCalc)
+                Click(calc.CmbxRef)
+                Assert.Equal({"انتخاب کندانسور آبی تنها با مبرد R-22 امکان پذیر می باشد."}, Said)
+                Assert.Equal("R-22", calc.CmbxRef.SelectedItem)
                 calc.TxtWCap.Text = "25" : calc.TxtTAb.Text = "30"
                 Click(calc.BtnWCond)
                 Assert.Equal({"HCW-730", "HCW-740", "", ""}, Rows(App.FrmJavab, "TxtMdl"))

@@ -90,10 +90,13 @@ Public Class CompressorTests
     End Sub
 
     <Fact>
-    Public Sub PersianWaterCooledCondenserWithRiverWater()
+    Public Sub PersianWaterCooledCondenserKeepsR22WhenTheRefrigerantIsClicked()
         Run(Sub()
                 Dim unit = Persian("BtnWCondC")
                 Assert.Equal(2, unit.Tab.SelectedIndex)
+                Invoke(unit.CmbxRef, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+                Assert.Equal({"انتخاب کندانسور آبی تنها با مبرد R-22 امکان پذیر می باشد."}, Said)
+                Assert.Equal("R-22", unit.CmbxRef.SelectedItem)
                 unit.RbtnWBitz.Checked = True : unit.RbtnWPain.Checked = True
                 unit.AbRud.Checked = True : unit.RbtnSteel.Checked = True
                 Choose(unit.CmbxWComp, "4G-20.2")
