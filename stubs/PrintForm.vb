@@ -13,9 +13,8 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         Inherits Component
 
         Public Enum PrintOption
-            ClientAreaOnly = 1
-            FullWindow = 2
-            Scrollable = 3
+            FullWindow
+            Scrollable
         End Enum
 
         ''' <summary>The page settings that the sheets set. System.Drawing's PrinterSettings throws
@@ -29,7 +28,7 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         End Class
 
         Public Class PageLayout
-            Public ReadOnly Property Margins As New Margins(100, 100, 100, 100)
+            Public ReadOnly Property Margins As New Margins()
             Public ReadOnly Property PaperSize As New PaperSize("A4", 827, 1169)
         End Class
 
