@@ -22,6 +22,7 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         Public Class Settings
             Public ReadOnly Property DefaultPageSettings As New PageLayout
 
+            ' The designers assign the form's resource (Nothing here); the settings kept here stay.
             Public Shared Widening Operator CType(ByVal value As PrinterSettings) As Settings
                 Return Nothing
             End Operator
