@@ -989,11 +989,11 @@ Partial Public Class FrmCalc
             FontT1 = FrmJavab.Txt1.Font
             FrmJavab.Label4.Font = FontT1
             FrmJavab.Label1.Text = "ظرفیت مطلوب:"
-            FrmJavab.Txt1.Text = Str$(TxtCapEvap.Text) + " kW"
+            FrmJavab.Txt1.Text = Str$(Val(TxtCapEvap.Text)) + " kW"
             FrmJavab.Label2.Text = "دمای اواپراتور:"
-            FrmJavab.Txt2.Text = Str$(TxtTEvap.Text) + " ˚ C"
+            FrmJavab.Txt2.Text = Str$(Val(TxtTEvap.Text)) + " ˚ C"
             FrmJavab.Label4.Text = "ΔT:"
-            FrmJavab.Txt4.Text = Str$(TxtDTEvap.Text) + " ˚ C"
+            FrmJavab.Txt4.Text = Str$(Val(TxtDTEvap.Text)) + " ˚ C"
             ' A refrigerant must be selected. With none, SelectedItem is Nothing and this call
             ' throws, after the search has already run.
             FrmJavab.Txt5.Text = CmbxRef.SelectedItem.ToString
