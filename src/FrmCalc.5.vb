@@ -98,7 +98,7 @@ Partial Public Class FrmCalc
         Capacity = Val(TxtCapCond.Text) / FUnit
         ' Int truncates, so 12.7 is used as 12; only ΔT 7, 11 and 15 land exactly on catalogue
         ' points.
-        DT = Int(TxtDTCond.Text)
+        DT = Int(Val(TxtDTCond.Text))
         ' Model capacities are divided by this factor, so 1.03 lowers every rating by about 3% and
         ' 0.97 raises it by about 3%.
         Select Case CmbxRef.SelectedIndex
@@ -153,7 +153,7 @@ Partial Public Class FrmCalc
         FrmJavab.PicTitr.Image = My.Resources.TitrCond1
         FrmJavab.PicAks.Image = My.Resources.Cond1
         FrmJavab.Label1.Text = "ظرفیت مطلوب:"
-        FrmJavab.Txt1.Text = Str(TxtCapCond.Text) + " kW"
+        FrmJavab.Txt1.Text = Str(Capacity) + " kW"
         FrmJavab.Label2.Text = "ΔT:"
         FrmJavab.Txt2.Text = Str(TxtDTCond.Text) + " ˚ C"
         FrmJavab.Txt5.Text = CmbxRef.SelectedItem.ToString()
