@@ -4,13 +4,16 @@ Partial Public Class FrmCalc
     Private Sub BtnWCond_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnWCond.Click
         ' Val returns 0 for empty or non-numeric text, so such input fails the lower bound and is
         ' cleared here.
-        If Val(TxtTAb.Text) < 10 Or Val(TxtTAb.Text) > 40 Then
+        If Val(TxtTAb.Text) < 23 Or Val(TxtTAb.Text) > 36 Then
             MsgBox("دمای آب ورودی باید در بازه 25 تا 36 باشد. ", MsgBoxStyle.MsgBoxRtlReading, "دمای آب خارج از محدوده")
             TxtTAb.Text = ""
             TxtTAb.Focus()
         ElseIf TxtWCap.Text = "" Then
             MsgBox("لطفاً ظرفیت مورد نیاز را وارد نمایید", MsgBoxStyle.MsgBoxRtlReading, "خطا در ظرفیت")
             TxtWCap.Focus()
+        ElseIf CmbxRef.SelectedItem Is Nothing Then
+            MsgBox("لطفاً مبرد را انتخاب نمایید.", MsgBoxStyle.MsgBoxRtlReading, "انتخاب مبرد")
+            CmbxRef.Focus()
         Else
             ' The catalog is rewritten on every valid click. Each row lists models in ascending
             ' capacity, so the first match in a row is its smallest fitting model. Rows 0 to 4
@@ -106,8 +109,7 @@ Partial Public Class FrmCalc
             End Select
             Dim Devart As Double
             ' CInt rounds half to even, so 25.5 becomes 26 and 26.5 also becomes 26. Devart is
-            ' only set for 23 to 36. For any other temperature it stays 0, the divisions below
-            ' give infinity, and no model in rows 0 to 3 falls inside the window.
+            ' set for 23 to 36, and the check at the top lets only 23 to 36 through.
             Select Case CInt(TAB)
                 Case 23
                     Devart = 0.7
@@ -294,8 +296,7 @@ Partial Public Class FrmCalc
             FrmJavab.Txt1.Text = TxtWCap.Text & " " & "kW"
             FrmJavab.Label2.Text = "دمای آب ورودی:"
             FrmJavab.Txt2.Text = Str(TxtTAb.Text) & " " & "˚ C"
-            ' A refrigerant must be selected. Otherwise SelectedItem is Nothing and ToString
-            ' throws.
+            ' A refrigerant has been selected, as checked before the search, so SelectedItem is set.
             FrmJavab.Txt5.Text = CmbxRef.SelectedItem.ToString
             FrmJavab.Label3.Text = "کیفیت آب ورودی:"
             If AbBorj.Checked = True Then FrmJavab.Txt3.Text = AbBorj.Text
