@@ -2,7 +2,7 @@ Partial Public Class FrmCalcEN
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Checks the three inputs, rebuilds the catalogue table, corrects each catalogue capacity for
+    ''' Checks the three inputs and the refrigerant choice, rebuilds the catalogue table, corrects each catalogue capacity for
     ''' evaporating temperature, ΔT and refrigerant, and calls Por for each model inside a search
     ''' window. The results form is then filled and shown. Only ΔT is range-checked; capacity and
     ''' temperature are checked only for being empty, so non-numeric text passes and reads as 0.
@@ -22,6 +22,9 @@ Partial Public Class FrmCalcEN
         ElseIf TxtTEvap.Text = "" Then
             MsgBox("Please Enter the Evaporating Temperature", MsgBoxStyle.OkOnly, "Error in Temperature")
             TxtTEvap.Focus()
+        ElseIf CmbxRef.SelectedItem Is Nothing Then
+            MsgBox("Please Select the Refrigerant", MsgBoxStyle.OkOnly, "Error in Refrigerant")
+            CmbxRef.Focus()
         Else
             ' ArrEvap(finType, size, model) is the catalogue capacity used for matching.
             ' TxtEvap(finType, size, model, column) holds the display texts: column 0 is the model
@@ -356,15 +359,14 @@ Partial Public Class FrmCalcEN
             pfont = FrmJavabEN.Txt1.Font
             FrmJavabEN.Label4.Font = pfont
             FrmJavabEN.Label1.Text = "Required Capacity:"
-            ' Built from the entered text, not from the converted Capacity.
-            FrmJavabEN.Txt1.Text = Str(TxtCapEvap.Text) + " " + "kW"
+            ' Built from the converted Capacity, which is in kW.
+            FrmJavabEN.Txt1.Text = Str(Capacity) + " " + "kW"
             FrmJavabEN.Label2.Text = "Evaporating Temperature:"
-            FrmJavabEN.Txt2.Text = Str(TxtTEvap.Text) & " " + "˚ C"
+            FrmJavabEN.Txt2.Text = Str(Val(TxtTEvap.Text)) & " " + "˚ C"
 
             FrmJavabEN.Label4.Text = "ΔT:"
             FrmJavabEN.Txt4.Text = Str(TxtDTEvap.Text) & " " + "˚ C"
-            ' A refrigerant must be selected; with none, SelectedItem is Nothing and ToString
-            ' throws, after Por has already run.
+            ' A refrigerant has been selected, as checked before the search, so SelectedItem is set.
             FrmJavabEN.Txt5.Text = CmbxRef.SelectedItem.ToString
             FrmJavabEN.BtnCond_Jav.Text = "Condenser Selection"
             FrmJavabEN.GrpJavab.ForeColor = Color.Olive
