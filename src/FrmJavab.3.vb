@@ -481,8 +481,10 @@ Partial Public Class FrmJavab
         ' overwrites RowCount and Height, so the last line that runs wins. With slots 2, 3 and 4
         ' empty, all three run, leaving one row 220 high and all six Khat lines hidden. The height
         ' is 220 per remaining row: 660 for three, 440 for two. Only an exactly empty model text
-        ' counts as an empty slot. Nothing in this handler raises RowCount again or makes a Khat
-        ' line visible.
+        ' counts as an empty slot. The full four-row table and its Khat lines are set first, so
+        ' each click trims from the same starting layout.
+        Table.RowCount = 4 : Table.Height = 880 : Khat1.Visible = True : Khat2.Visible = True : Khat3.Visible = True
+        Khat7.Visible = True : Khat8.Visible = True : Khat9.Visible = True
         If TxtMdl4.Text = "" Then Table.RowCount = 3 : Table.Height = 660 : Khat1.Visible = False : Khat7.Visible = False
         If TxtMdl3.Text = "" Then Table.RowCount = 2 : Table.Height = 440 : Khat2.Visible = False : Khat8.Visible = False
         If TxtMdl2.Text = "" Then Table.RowCount = 1 : Table.Height = 220 : Khat3.Visible = False : Khat9.Visible = False
