@@ -116,8 +116,10 @@ ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
         FrmP1.Show()
     End Sub
     Public Sub handler()
-        ' Each call subscribes both handlers once more. They do not run for the Print click
+        ' Each call leaves both handlers subscribed exactly once. They do not run for the Print click
         ' already in progress, only on later ones.
+        RemoveHandler PrintToolStripMenuItem.Click, AddressOf BtnInf_Click
+        RemoveHandler PrintToolStripMenuItem.Click, AddressOf BtnDim_Click
         AddHandler PrintToolStripMenuItem.Click, AddressOf BtnInf_Click
         AddHandler PrintToolStripMenuItem.Click, AddressOf BtnDim_Click
     End Sub
