@@ -7,8 +7,8 @@ Partial Public Class FrmJavabEN
 
     ''' <summary>
     ''' Fills the dimension table for up to four selected units. The form's BackColor decides which
-    ''' equipment family's rules run. No image is cleared first, so a slot whose model, fan diameter
-    ''' or fan count matches no rule keeps the image it already had. Every test is a separate If
+    ''' equipment family's rules run. All four images are cleared first, so a slot whose model, fan
+    ''' diameter or fan count matches no rule is left blank. Every test is a separate If
     ''' rather than ElseIf, so when several rules match the same slot, the last one in source order
     ''' wins.
     ''' </summary>
@@ -27,6 +27,11 @@ Partial Public Class FrmJavabEN
         LblAbaad3.Text = TxtMdl3.Text
         LblAbaad4.Text = TxtMdl4.Text
 
+        PicAbaad1.Image = Nothing
+        PicAbaad2.Image = Nothing
+        PicAbaad3.Image = Nothing
+        PicAbaad4.Image = Nothing
+
 
         'AbaadEvaporators
         If BackColor = Color.LightGoldenrodYellow Then
@@ -42,7 +47,7 @@ Partial Public Class FrmJavabEN
                 If TxtMdl1.Text = "HTC-3C2-463S1" Then PicAbaad1.Image = My.Resources.T3C21
                 If TxtMdl1.Text = "HCT-539" Then PicAbaad1.Image = My.Resources._53
                 ' In this list, slots 2 to 4 react only to the few names given for them. Any other
-                ' name in those slots leaves their image unchanged.
+                ' name in those slots leaves their image blank.
                 If TxtMdl2.Text = "HCT-6210" Then PicAbaad2.Image = My.Resources._62
                 If TxtMdl3.Text = "HICT-536" Then PicAbaad3.Image = My.Resources.T536
                 If TxtMdl4.Text = "HEC-330-TF-450" Then PicAbaad4.Image = My.Resources.T3301
@@ -61,7 +66,7 @@ Partial Public Class FrmJavabEN
                 If TxtFanDia1.Text = "35 cm" Then
                     ' Diameter and count are compared as exact strings, including the " cm"
                     ' suffix. The 35 cm size has drawings for 1 to 3 fans only, and any other
-                    ' count leaves the image as it was.
+                    ' count leaves the slot blank.
                     If TxtFanNo1.Text = "1" Then PicAbaad1.Image = My.Resources._31
                     If TxtFanNo1.Text = "2" Then PicAbaad1.Image = My.Resources._32
                     If TxtFanNo1.Text = "3" Then PicAbaad1.Image = My.Resources._33
@@ -204,7 +209,7 @@ Partial Public Class FrmJavabEN
             If Mid(TxtMdl1.Text, 3, 1) = "S" Then
                 If TxtFanDia1.Text = "42 cm" Then
                     ' The 42 cm condenser drawings exist for 1, 2 and 4 fans. A count of 3 leaves
-                    ' the image unchanged.
+                    ' the slot blank.
                     If TxtFanNo1.Text = "1" Then PicAbaad1.Image = My.Resources.C41
                     If TxtFanNo1.Text = "2" Then PicAbaad1.Image = My.Resources.C42
                     If TxtFanNo1.Text = "4" Then PicAbaad1.Image = My.Resources.C44
@@ -330,7 +335,7 @@ Partial Public Class FrmJavabEN
             ' This block runs only for the BackColor set to ARGB 226, 237, 254. Water-cooled units
             ' are matched on the full model name only, and the fan boxes play no part. Several
             ' models share one drawing; for example, HCW-530, HCW-730 and HCW-1030 all show _530.
-            ' A name that is not listed leaves the slot's image unchanged.
+            ' A name that is not listed leaves the slot blank.
             Select Case TxtMdl1.Text
                 Case "HCW-530"
                     PicAbaad1.Image = My.Resources._530
@@ -590,6 +595,15 @@ Partial Public Class FrmJavabEN
         'ENDAbaadWcondensers
         '-----------------------------------------------------------------------------------------------------------------------------------------
 
+        Table.RowCount = 4
+        Table.Height = 880
+        Khat1.Visible = True
+        Khat7.Visible = True
+        Khat2.Visible = True
+        Khat8.Visible = True
+        Khat3.Visible = True
+        Khat9.Visible = True
+
         If TxtMdl4.Text = "" Then
             ' The three checks run in this order so the smallest applicable row count wins. With
             ' slots 2 to 4 empty, RowCount goes 3, 2, then 1, Height ends at 220 and all six Khat
@@ -608,9 +622,8 @@ Partial Public Class FrmJavabEN
             Khat2.Visible = False
             Khat8.Visible = False
         End If
-        ' Slot 1 has no check, so the table never drops below one row. Nothing in this method
-        ' raises RowCount or shows the Khat lines again, so a later click with more units keeps
-        ' the smaller table from an earlier click.
+        ' Slot 1 has no check, so the table never drops below one row. The table is reset to four
+        ' rows with its Khat lines shown before these checks, so each click sizes it afresh.
         If TxtMdl2.Text = "" Then
             Table.RowCount = 1
             Table.Height = 220
