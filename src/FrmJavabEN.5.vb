@@ -53,17 +53,25 @@ Partial Public Class FrmJavabEN
             Call Inf1()
             i += 1
         Loop
-        ' These labels are only ever hidden here, never shown again. Once hidden, they stay hidden
-        ' on later clicks while the form is open.
+        ' These labels are hidden when their code is empty and shown again when it is entered,
+        ' so later clicks while the form is open reflect the current codes.
         If TxtMdl3.Text = "" Then
             Khat1.Visible = False
             Khat7.Visible = False
             Khat4.Visible = False
+        Else
+            Khat1.Visible = True
+            Khat7.Visible = True
+            Khat4.Visible = True
         End If
         If TxtMdl2.Text = "" Then
             Khat2.Visible = False
             Khat8.Visible = False
             Khat5.Visible = False
+        Else
+            Khat2.Visible = True
+            Khat8.Visible = True
+            Khat5.Visible = True
         End If
     End Sub
 
@@ -101,6 +109,8 @@ Partial Public Class FrmJavabEN
 
     End Sub
     Public Sub handler()
+        RemoveHandler PrintToolStripMenuItem.Click, AddressOf BtnInf_Click
+        RemoveHandler PrintToolStripMenuItem.Click, AddressOf BtnDim_Click
         AddHandler PrintToolStripMenuItem.Click, AddressOf BtnInf_Click
         AddHandler PrintToolStripMenuItem.Click, AddressOf BtnDim_Click
     End Sub
