@@ -12,6 +12,11 @@ Public Class FrmPPEN
         For Each rbtn As RadioButton In {Rbtn1, Rbtn2, Rbtn3, Rbtn4}
             If rbtn.Checked Then FrmPrintEN.LblMdl.Text = rbtn.Text
         Next
+        ' The rows that a unit type or the capacity mode hides below are shown again first, so a
+        ' sheet that is filled again keeps none hidden from before.
+        For Each row As Control In New Control() {FrmPrintEN.LblC4, FrmPrintEN.TxtC4, FrmPrintEN.LblC5, FrmPrintEN.TxtC5, FrmPrintEN.LblC6, FrmPrintEN.TxtC6, FrmPrintEN.LblW5, FrmPrintEN.TxtW5, FrmPrintEN.LblF4, FrmPrintEN.TxtF4, FrmPrintEN.LblD1, FrmPrintEN.TxtD1, FrmPrintEN.LblD2, FrmPrintEN.TxtD2}
+            row.Visible = True
+        Next
 
         ' Label6 visible means the result was rated from a compressor model, and rows C1 to C6 are
         ' all filled. Hidden means it was rated from a desired capacity: C6 is hidden, and the
@@ -43,8 +48,7 @@ Public Class FrmPPEN
             FrmPrintEN.GrpW.Text = "Coil Spec."
             FrmPrintEN.GrpF.Text = "Fan Spec."
             FrmPrintEN.GrpD.Text = "Defrost Spec."
-            ' GrpD is the only control whose visibility this handler sets both ways. Every other
-            ' row hidden below stays hidden on later fills of the same FrmPrintEN instance.
+            ' GrpD is shown or hidden by each unit type; the rows were shown at the top.
             FrmPrintEN.GrpD.Visible = True
 
             ' GrpF and GrpD share the row at y = 414, each 362 wide. When GrpD is hidden, GrpF
