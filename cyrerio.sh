@@ -4,12 +4,19 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 need=()
-for package in mono-devel libmono-system-windows-forms4.0-cil xvfb xauth; do
+for package in mono-devel libmono-system-windows-forms4.0-cil xvfb xauth cups-daemon cups-client printer-driver-cups-pdf; do
     dpkg -s "$package" >/dev/null 2>&1 || need+=("$package")
 done
 if [ ${#need[@]} -gt 0 ]; then
     apt-get update -qq
     DEBIAN_FRONTEND=noninteractive apt-get install -y -qq "${need[@]}" >/dev/null
+fi
+# The print sheets take their page settings from a printer: where there is none, a PDF printer.
+pgrep -x cupsd >/dev/null || cupsd
+for _ in $(seq 20); do lpstat -r 2>/dev/null | grep -q "scheduler is running" && break; sleep 0.5; done
+if ! lpstat -d 2>/dev/null | grep -q "destination:"; then
+    lpadmin -p PDF -E -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd 2>/dev/null
+    lpoptions -d PDF >/dev/null
 fi
 export MONO_IOMAP=all
 display() { if [ -n "${DISPLAY:-}" ]; then "$@"; else xvfb-run -a -s "-screen 0 1280x1024x24" "$@"; fi; }

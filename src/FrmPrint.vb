@@ -6,15 +6,16 @@ Public Class FrmPrint
         ' closes afterwards.
         Button1.Visible = False
 
-        ' Margin values are in hundredths of an inch.
-        Pif.PrinterSettings.DefaultPageSettings.Margins.Left = 10
-        Pif.PrinterSettings.DefaultPageSettings.Margins.Right = 10
-        Pif.PrinterSettings.DefaultPageSettings.Margins.Top = 50
-        Pif.PrinterSettings.DefaultPageSettings.Margins.Bottom = 50
-        Pif.PrinterSettings.DefaultPageSettings.PaperSize.RawKind = System.Drawing.Printing.PaperKind.A4
-
         Pif.Print(Me, Microsoft.VisualBasic.PowerPacks.Printing.PrintForm.PrintOption.FullWindow)
         Me.Close()
+    End Sub
+
+    Private Sub Pif_QueryPageSettings(sender As Object, e As System.Drawing.Printing.QueryPageSettingsEventArgs) Handles Pif.QueryPageSettings
+        ' Margin values are in hundredths of an inch.
+        e.PageSettings.Margins = New System.Drawing.Printing.Margins(10, 10, 50, 50)
+        Dim ps As System.Drawing.Printing.PaperSize = e.PageSettings.PaperSize
+        ps.RawKind = System.Drawing.Printing.PaperKind.A4
+        e.PageSettings.PaperSize = ps
     End Sub
 
 End Class

@@ -17,24 +17,6 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
             Scrollable
         End Enum
 
-        ''' <summary>The page settings that the sheets set. System.Drawing's PrinterSettings throws
-        ''' on DefaultPageSettings where no printer is installed, so they are kept here.</summary>
-        Public Class Settings
-            Public ReadOnly Property DefaultPageSettings As New PageLayout
-
-            ' The designers assign the form's resource (Nothing here); the settings kept here stay.
-            Public Shared Widening Operator CType(ByVal value As PrinterSettings) As Settings
-                Return Nothing
-            End Operator
-        End Class
-
-        Public Class PageLayout
-            Public ReadOnly Property Margins As New Margins()
-            Public ReadOnly Property PaperSize As New PaperSize("A4", 827, 1169)
-        End Class
-
-        Private _settings As New Settings
-
         Public Sub New(ByVal container As IContainer)
             If container IsNot Nothing Then container.Add(Me)
         End Sub
@@ -44,16 +26,10 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         Public Property PrintAction As PrintAction
         Public Property PrintFileName As String
 
-        ''' <summary>Never Nothing: a setting of Nothing (the designers' empty resource) keeps the
-        ''' settings there are.</summary>
-        Public Property PrinterSettings As Settings
-            Get
-                Return _settings
-            End Get
-            Set(ByVal value As Settings)
-                If value IsNot Nothing Then _settings = value
-            End Set
-        End Property
+        Public Property PrinterSettings As PrinterSettings
+
+        ''' <summary>Raised before the page is printed, so that its margins and paper can be set.</summary>
+        Public Event QueryPageSettings As QueryPageSettingsEventHandler
 
         Public Sub Print(ByVal printForm As Form, ByVal printFormOption As PrintOption)
             Dim origin As Point
@@ -69,7 +45,10 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
                 origin = New Point(client.X - printForm.Left, client.Y - printForm.Top)
                 size = printForm.Size
             End If
-            Dim m As Margins = _settings.DefaultPageSettings.Margins
+            ' The page settings come from the printer, as on a real print; none installed throws.
+            Dim settings As New QueryPageSettingsEventArgs(New PageSettings(If(PrinterSettings, New PrinterSettings())))
+            RaiseEvent QueryPageSettings(Me, settings)
+            Dim m As Margins = settings.PageSettings.Margins
             Using page As New Bitmap(m.Left + size.Width + m.Right, m.Top + size.Height + m.Bottom)
                 Using g As Graphics = Graphics.FromImage(page)
                     g.Clear(Color.White)
