@@ -198,7 +198,7 @@ Partial Public Class FrmUnit
         Me.CmbxCmpMdl_Evap.Text = ""
         Me.LblEvapNo_Evap.Visible = True
         Me.CmbxEvapNo_Evap.Visible = True
-        Me.PicCadr.Image = My.Resources.bastani
+        Me.PicCadr.Image = My.Resources.gusht
     End Sub
     Private Sub RBtnIce_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBtnIce.CheckedChanged
         Me.Lbl1.Text = "نگه داری زیر صفر مواد غذایی در دماهای پائین مانند بستنی"
@@ -210,7 +210,7 @@ Partial Public Class FrmUnit
         Me.CmbxCmpMdl_Evap.Text = ""
         Me.LblEvapNo_Evap.Visible = True
         Me.CmbxEvapNo_Evap.Visible = True
-        Me.PicCadr.Image = My.Resources.pish
+        Me.PicCadr.Image = My.Resources.bastani
     End Sub
     Private Sub RBtnpish_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBtnPish.CheckedChanged
         Me.Lbl1.Text = "پیش سردکن مواد پروتئینی مانند گوشت و مرغ"
@@ -222,7 +222,7 @@ Partial Public Class FrmUnit
         Me.CmbxCmpMdl_Evap.Text = ""
         Me.LblEvapNo_Evap.Visible = True
         Me.CmbxEvapNo_Evap.Visible = True
-        Me.PicCadr.Image = My.Resources.gusht
+        Me.PicCadr.Image = My.Resources.pish
 
     End Sub
     ''' <summary>
