@@ -448,7 +448,7 @@ Partial Public Class FrmUnit
     ''' <summary>
     ''' Guards the refrigerant choice while tab 2 is shown. The message says that water-cooled
     ''' condenser selection is only possible with R-22, which is index 0. The check runs on a mouse
-    ''' click on the box.
+    ''' click on the box and again in SelectedIndexChanged once a refrigerant is chosen.
     ''' </summary>
     Private Sub CmbxRef_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles CmbxRef.MouseClick
         If Tab.SelectedIndex = 2 Then
@@ -467,6 +467,11 @@ Partial Public Class FrmUnit
     ''' emptied, then the application buttons are enabled or disabled for the new refrigerant.
     ''' </summary>
     Private Sub CmbxRef_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmbxRef.SelectedIndexChanged
+        If Tab.SelectedIndex = 2 And CmbxRef.SelectedIndex > 0 Then
+            CmbxRef.SelectedIndex = 0
+            MsgBox("انتخاب کندانسور آبی تنها با مبرد R-22 امکان پذیر می باشد.", MsgBoxStyle.MsgBoxRtlReading, "انتخاب مبرد")
+            Exit Sub
+        End If
         CmbxCmpMdl_Evap.Text = ""
         CmbxCompMdl_Cond.Text = ""
         CmbxWComp.Text = ""
