@@ -20,7 +20,7 @@ Partial Public Class FrmUnit
             ' S6F-30.2 gets an extra count choice, "4", appended at the end. For example, a
             ' three-item list becomes four items, with "4" at index 3.
             If CmbxCmpMdl_Evap.Text = "S6F-30.2" Then
-                CmbxCmpNo.Items.Add("4")
+                If Not CmbxCmpNo.Items.Contains("4") Then CmbxCmpNo.Items.Add("4")
             ElseIf CmbxCmpNo.Items.Count = 4 Then
                 CmbxCmpNo.Items.RemoveAt(3)
             End If
