@@ -908,7 +908,7 @@ Partial Public Class FrmUnit
         FrmJavab.Txt4.Text = CmbxTAb.SelectedItem.ToString & " ˚ C"
 
 
-        FrmJavab.Txt5.Text = CmbxRef.SelectedItem.ToString
+        FrmJavab.Txt5.Text = Convert.ToString(CmbxRef.SelectedItem)
 
         FontF = FrmJavab.Label1.Font
 
