@@ -118,7 +118,7 @@ Partial Public Class FrmUnitEN
             ' Val reads only the leading number of the table text and gives 0 if there is none.
             ' The capacity is scaled by FRef and cut to two decimals: 12.5 × 0.9 = 11.25 stays
             ' 11.25, and 11.259 becomes 11.25.
-            FrmJavabEN.TxtCap1.Text = Int((CDbl(Str(Val(TxtEvap(a, b, c, 1)) * FRef))) * 100) / 100
+            FrmJavabEN.TxtCap1.Text = Int((Val(Str(Val(TxtEvap(a, b, c, 1)) * FRef))) * 100) / 100
             FrmJavabEN.TxtSath1.Text = TxtEvap(a, b, c, 2)
             FrmJavabEN.TxtFanDia1.Text = TxtEvap(a, b, c, 3)
             FrmJavabEN.TxtFanNo1.Text = TxtEvap(a, b, c, 4)
@@ -128,7 +128,7 @@ Partial Public Class FrmUnitEN
         ElseIf FrmJavabEN.TxtMdl2.Text = "" Then
             FrmJavabEN.TxtMdl2.Text = TxtEvap(a, b, c, 0)
             FrmJavabEN.TxtNo2.Text = CmbxEvapNo_Evap.Text
-            FrmJavabEN.TxtCap2.Text = Int((CDbl(Str(Val(TxtEvap(a, b, c, 1)) * FRef))) * 100) / 100
+            FrmJavabEN.TxtCap2.Text = Int((Val(Str(Val(TxtEvap(a, b, c, 1)) * FRef))) * 100) / 100
             FrmJavabEN.TxtSath2.Text = TxtEvap(a, b, c, 2)
             FrmJavabEN.TxtFanDia2.Text = TxtEvap(a, b, c, 3)
             FrmJavabEN.TxtFanNo2.Text = TxtEvap(a, b, c, 4)
@@ -139,7 +139,7 @@ Partial Public Class FrmUnitEN
 
             FrmJavabEN.TxtMdl3.Text = TxtEvap(a, b, c, 0)
             FrmJavabEN.TxtNo3.Text = CmbxEvapNo_Evap.Text
-            FrmJavabEN.TxtCap3.Text = Int((CDbl(Str(Val(TxtEvap(a, b, c, 1)) * FRef))) * 100) / 100
+            FrmJavabEN.TxtCap3.Text = Int((Val(Str(Val(TxtEvap(a, b, c, 1)) * FRef))) * 100) / 100
             FrmJavabEN.TxtSath3.Text = TxtEvap(a, b, c, 2)
             FrmJavabEN.TxtFanDia3.Text = TxtEvap(a, b, c, 3)
             FrmJavabEN.TxtFanNo3.Text = TxtEvap(a, b, c, 4)
@@ -150,7 +150,7 @@ Partial Public Class FrmUnitEN
 
             FrmJavabEN.TxtMdl4.Text = TxtEvap(a, b, c, 0)
             FrmJavabEN.TxtNo4.Text = CmbxEvapNo_Evap.Text
-            FrmJavabEN.TxtCap4.Text = Int((CDbl(Str(Val(TxtEvap(a, b, c, 1)) * FRef))) * 100) / 100
+            FrmJavabEN.TxtCap4.Text = Int((Val(Str(Val(TxtEvap(a, b, c, 1)) * FRef))) * 100) / 100
             FrmJavabEN.TxtSath4.Text = TxtEvap(a, b, c, 2)
             FrmJavabEN.TxtFanDia4.Text = TxtEvap(a, b, c, 3)
             FrmJavabEN.TxtFanNo4.Text = TxtEvap(a, b, c, 4)
