@@ -19,15 +19,23 @@ Partial Public Class FrmUnitEN
             End If
 
         Else
-            ' Every other application needs only the compressor model. The evaporator count is not
-            ' checked here.
+            ' Every other application needs the compressor model and the evaporator count.
             If CmbxCmpMdl_Evap.Text = "" Then
                 MsgBox("Please Select the Compressor.", , "Compressor Selection")
+                Exit Sub
+            End If
+            If CmbxEvapNo_Evap.SelectedIndex < 0 Then
+                MsgBox("Please Select the Number of Evaporators.", , "Evaporator Selection")
                 Exit Sub
             End If
         End If
 
         '....................œ«œÂ Â«Ì Ê—ÊœÌ..............................
+
+        If CmbxRef.SelectedIndex < 0 Then
+            MsgBox("Please Select the Refrigerant.", , "Refrigerant Selection")
+            Exit Sub
+        End If
 
         ArrEvap(0, 0, 0) = 2800 / 1000
         ' TxtEvap(a, row, model, column) is display data only: column 0 is the model name and
@@ -2332,9 +2340,9 @@ Partial Public Class FrmUnitEN
         ArrBitz4(7, 4, 1) = 22.85
         ArrBitz4(7, 4, 2) = 18.49
 
-        ArrBitz4(2, 1, 0) = 9.55
-        ArrBitz4(2, 1, 1) = 7.52
-        ArrBitz4(2, 1, 2) = 5.64
+        ArrBitz4(10, 1, 0) = 9.55
+        ArrBitz4(10, 1, 1) = 7.52
+        ArrBitz4(10, 1, 2) = 5.64
 
         ArrBitz4(10, 2, 0) = 16.39
         ArrBitz4(10, 2, 1) = 13.4
@@ -2372,9 +2380,9 @@ Partial Public Class FrmUnitEN
         ArrBitz4(9, 4, 1) = 33.05
         ArrBitz4(9, 4, 2) = 26.75
 
-        ArrBitz4(3, 1, 0) = 15.56
-        ArrBitz4(3, 1, 1) = 12.66
-        ArrBitz4(3, 1, 2) = 9.82
+        ArrBitz4(13, 1, 0) = 15.56
+        ArrBitz4(13, 1, 1) = 12.66
+        ArrBitz4(13, 1, 2) = 9.82
 
         ArrBitz4(13, 2, 0) = 25.75
         ArrBitz4(13, 2, 1) = 21.5
@@ -2396,17 +2404,17 @@ Partial Public Class FrmUnitEN
         ArrBitz4(10, 4, 1) = 38.2
         ArrBitz4(10, 4, 2) = 31.1
 
-        ArrBitz4(4, 1, 0) = 17.6
-        ArrBitz4(4, 1, 1) = 14.54
-        ArrBitz4(4, 1, 2) = 11.51
+        ArrBitz4(15, 1, 0) = 17.6
+        ArrBitz4(15, 1, 1) = 14.54
+        ArrBitz4(15, 1, 2) = 11.51
 
         ArrBitz4(15, 2, 0) = 29.35
         ArrBitz4(15, 2, 1) = 24.8
         ArrBitz4(15, 2, 2) = 20.1
 
-        ArrBitz4(5, 1, 0) = 19.14
-        ArrBitz4(5, 1, 1) = 15.64
-        ArrBitz4(5, 1, 2) = 12.27
+        ArrBitz4(16, 1, 0) = 19.14
+        ArrBitz4(16, 1, 1) = 15.64
+        ArrBitz4(16, 1, 2) = 12.27
 
         ArrBitz4(16, 2, 0) = 32.2
         ArrBitz4(16, 2, 1) = 27.1
@@ -2444,9 +2452,9 @@ Partial Public Class FrmUnitEN
         ArrBitz4(12, 4, 1) = 57
         ArrBitz4(12, 4, 2) = 47.4
 
-        ArrBitz4(6, 1, 0) = 25.4
-        ArrBitz4(6, 1, 1) = 21
-        ArrBitz4(6, 1, 2) = 16.72
+        ArrBitz4(19, 1, 0) = 25.4
+        ArrBitz4(19, 1, 1) = 21
+        ArrBitz4(19, 1, 2) = 16.72
 
         ArrBitz4(19, 2, 0) = 42.7
         ArrBitz4(19, 2, 1) = 36.05
@@ -2484,9 +2492,9 @@ Partial Public Class FrmUnitEN
         ArrBitz4(14, 4, 1) = 85.4
         ArrBitz4(14, 4, 2) = 70.9
 
-        ArrBitz4(7, 1, 0) = 30.5
-        ArrBitz4(7, 1, 1) = 24.6
-        ArrBitz4(7, 1, 2) = 18.99
+        ArrBitz4(22, 1, 0) = 30.5
+        ArrBitz4(22, 1, 1) = 24.6
+        ArrBitz4(22, 1, 2) = 18.99
 
         ArrBitz4(22, 2, 0) = 51.4
         ArrBitz4(22, 2, 1) = 42.8
@@ -2533,7 +2541,7 @@ Partial Public Class FrmUnitEN
         ' box.
         khali()
         ' i1 is the evaporator count and divides every table value below, so it must be at least
-        ' 1. The checks at the top of this handler do not look at CmbxEvapNo_Evap.
+        ' 1. Outside RBtnTun, the checks at the top of this handler require a selected count.
         Dim i1 As Integer = CInt(Val(CmbxEvapNo_Evap.SelectedItem))
         ' i2 is the compressor's position in CmbxCmpMdl_Evap and the first index of all six
         ' compressor tables. The item order of that combo must therefore match the order of the
@@ -3397,8 +3405,7 @@ Partial Public Class FrmUnitEN
         If RBtnGarm.Checked Then FrmJavabEN.Txt3.Text = RBtnGarm.Text
         If RBtnMid.Checked Then FrmJavabEN.Txt3.Text = RBtnMid.Text
 
-        ' This assumes a refrigerant is selected. SelectedItem is Nothing otherwise, and calling
-        ' ToString on it would throw.
+        ' A refrigerant has been selected, as checked at the top, so SelectedItem is set.
         FrmJavabEN.Txt5.Text = CmbxRef.SelectedItem.ToString
 
 
