@@ -307,10 +307,10 @@ Partial Public Class FrmUnitEN
     End Sub
 
     Private Sub LBHava_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LBHava.Click
-        ' Every click unticks the first six zones. LBHava must hold at least six items, or
-        ' SetItemChecked throws ArgumentOutOfRangeException.
+        ' Every click unticks the other zones among the first six. LBHava must hold at least six
+        ' items, or SetItemChecked throws ArgumentOutOfRangeException.
         For i = 0 To 5 Step 1
-            LBHava.SetItemChecked(i, False)
+            If i <> LBHava.SelectedIndex Then LBHava.SetItemChecked(i, False)
         Next
 
         ' The temperature list depends on the ticked zones, so it is emptied along with them.
@@ -321,7 +321,7 @@ Partial Public Class FrmUnitEN
     End Sub
 
     Private Sub LBHava_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LBHava.SelectedIndexChanged
-        CmbxTAb.SelectedItem = 0
+        CmbxTAb.SelectedIndex = -1
     End Sub
 
     Private Sub CmbxTAb_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbxTAb.GotFocus
