@@ -333,7 +333,7 @@ Partial Public Class FrmUnit
     End Sub
 
     Private Sub LBHava_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LBHava.SelectedIndexChanged
-        CmbxTAb.SelectedItem = 0
+        CmbxTAb.SelectedIndex = -1
     End Sub
 
     ''' <summary>
