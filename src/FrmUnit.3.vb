@@ -15,7 +15,7 @@ Partial Public Class FrmUnit
             FrmJavab.TxtNo1.Text = CmbxEvapNo_Evap.Text
             ' Val reads the leading number and yields 0 for non-numeric text. Int(...*100)/100
             ' truncates the scaled capacity: 12.345 with FRef 1 gives 12.34.
-            FrmJavab.TxtCap1.Text = Int(Str(Val(TxtEvap(Me.a, Me.b, Me.c, 1)) * FRef) * 100) / 100
+            FrmJavab.TxtCap1.Text = Int(Val(Str(Val(TxtEvap(Me.a, Me.b, Me.c, 1)) * FRef)) * 100) / 100
             FrmJavab.TxtSath1.Text = TxtEvap(Me.a, Me.b, Me.c, 2)
             FrmJavab.TxtFanDia1.Text = TxtEvap(Me.a, Me.b, Me.c, 3)
             FrmJavab.TxtFanNo1.Text = TxtEvap(Me.a, Me.b, Me.c, 4)
@@ -24,7 +24,7 @@ Partial Public Class FrmUnit
         ElseIf FrmJavab.TxtMdl2.Text = "" Then
             FrmJavab.TxtMdl2.Text = TxtEvap(Me.a, Me.b, Me.c, 0)
             FrmJavab.TxtNo2.Text = CmbxEvapNo_Evap.Text
-            FrmJavab.TxtCap2.Text = Int(Str(Val(TxtEvap(Me.a, Me.b, Me.c, 1)) * FRef) * 100) / 100
+            FrmJavab.TxtCap2.Text = Int(Val(Str(Val(TxtEvap(Me.a, Me.b, Me.c, 1)) * FRef)) * 100) / 100
             FrmJavab.TxtSath2.Text = TxtEvap(Me.a, Me.b, Me.c, 2)
             FrmJavab.TxtFanDia2.Text = TxtEvap(Me.a, Me.b, Me.c, 3)
             FrmJavab.TxtFanNo2.Text = TxtEvap(Me.a, Me.b, Me.c, 4)
@@ -33,7 +33,7 @@ Partial Public Class FrmUnit
         ElseIf FrmJavab.TxtMdl3.Text = "" Then
             FrmJavab.TxtMdl3.Text = TxtEvap(Me.a, Me.b, Me.c, 0)
             FrmJavab.TxtNo3.Text = CmbxEvapNo_Evap.Text
-            FrmJavab.TxtCap3.Text = Int(Str(Val(TxtEvap(Me.a, Me.b, Me.c, 1)) * FRef) * 100) / 100
+            FrmJavab.TxtCap3.Text = Int(Val(Str(Val(TxtEvap(Me.a, Me.b, Me.c, 1)) * FRef)) * 100) / 100
             FrmJavab.TxtSath3.Text = TxtEvap(Me.a, Me.b, Me.c, 2)
             FrmJavab.TxtFanDia3.Text = TxtEvap(Me.a, Me.b, Me.c, 3)
             FrmJavab.TxtFanNo3.Text = TxtEvap(Me.a, Me.b, Me.c, 4)
@@ -42,7 +42,7 @@ Partial Public Class FrmUnit
         ElseIf FrmJavab.TxtMdl4.Text = "" Then
             FrmJavab.TxtMdl4.Text = TxtEvap(Me.a, Me.b, Me.c, 0)
             FrmJavab.TxtNo4.Text = CmbxEvapNo_Evap.Text
-            FrmJavab.TxtCap4.Text = Int(Str(Val(TxtEvap(Me.a, Me.b, Me.c, 1)) * FRef) * 100) / 100
+            FrmJavab.TxtCap4.Text = Int(Val(Str(Val(TxtEvap(Me.a, Me.b, Me.c, 1)) * FRef)) * 100) / 100
             FrmJavab.TxtSath4.Text = TxtEvap(Me.a, Me.b, Me.c, 2)
             FrmJavab.TxtFanDia4.Text = TxtEvap(Me.a, Me.b, Me.c, 3)
             FrmJavab.TxtFanNo4.Text = TxtEvap(Me.a, Me.b, Me.c, 4)
@@ -77,9 +77,8 @@ Partial Public Class FrmUnit
         ' call fills the same row again.
         If FrmJavab.TxtMdl1.Text = "" Then
             FrmJavab.TxtMdl1.Text = d
-            ' The cell is multiplied by Zarib before Val sees it. So non-numeric text throws
-            ' InvalidCastException here instead of becoming 0, as it does in Por.
-            FrmJavab.TxtCap1.Text = Int(Str(Val(TxtCond(Me.b, Me.c, 1) * Zarib)) * 100) / 100
+            ' Val reads the cell, so non-numeric text becomes 0, as it does in Por.
+            FrmJavab.TxtCap1.Text = Int(Val(Str(Val(TxtCond(Me.b, Me.c, 1)) * Zarib)) * 100) / 100
             FrmJavab.TxtSath1.Text = TxtCond(Me.b, Me.c, 2)
             FrmJavab.TxtFanDia1.Text = TxtCond(Me.b, Me.c, 3)
             FrmJavab.TxtFanNo1.Text = TxtCond(Me.b, Me.c, 4)
@@ -87,7 +86,7 @@ Partial Public Class FrmUnit
             FrmJavab.TxtF1.Text = a
         ElseIf FrmJavab.TxtMdl2.Text = "" Then
             FrmJavab.TxtMdl2.Text = d
-            FrmJavab.TxtCap2.Text = Int(Str(Val(TxtCond(Me.b, Me.c, 1) * Zarib)) * 100) / 100
+            FrmJavab.TxtCap2.Text = Int(Val(Str(Val(TxtCond(Me.b, Me.c, 1)) * Zarib)) * 100) / 100
             FrmJavab.TxtSath2.Text = TxtCond(Me.b, Me.c, 2)
             FrmJavab.TxtFanDia2.Text = TxtCond(Me.b, Me.c, 3)
             FrmJavab.TxtFanNo2.Text = TxtCond(Me.b, Me.c, 4)
@@ -95,7 +94,7 @@ Partial Public Class FrmUnit
             FrmJavab.TxtF2.Text = a
         ElseIf FrmJavab.TxtMdl3.Text = "" Then
             FrmJavab.TxtMdl3.Text = d
-            FrmJavab.TxtCap3.Text = Int(Str(Val(TxtCond(Me.b, Me.c, 1) * Zarib)) * 100) / 100
+            FrmJavab.TxtCap3.Text = Int(Val(Str(Val(TxtCond(Me.b, Me.c, 1)) * Zarib)) * 100) / 100
             FrmJavab.TxtSath3.Text = TxtCond(Me.b, Me.c, 2)
             FrmJavab.TxtFanDia3.Text = TxtCond(Me.b, Me.c, 3)
             FrmJavab.TxtFanNo3.Text = TxtCond(Me.b, Me.c, 4)
@@ -103,7 +102,7 @@ Partial Public Class FrmUnit
             FrmJavab.TxtF3.Text = a
         ElseIf FrmJavab.TxtMdl4.Text = "" Then
             FrmJavab.TxtMdl4.Text = d
-            FrmJavab.TxtCap4.Text = Int(Str(Val(TxtCond(Me.b, Me.c, 1) * Zarib)) * 100) / 100
+            FrmJavab.TxtCap4.Text = Int(Val(Str(Val(TxtCond(Me.b, Me.c, 1)) * Zarib)) * 100) / 100
             FrmJavab.TxtSath4.Text = TxtCond(Me.b, Me.c, 2)
             FrmJavab.TxtFanDia4.Text = TxtCond(Me.b, Me.c, 3)
             FrmJavab.TxtFanNo4.Text = TxtCond(Me.b, Me.c, 4)

@@ -31,7 +31,7 @@ Partial Public Class FrmUnitEN
             FrmJavabEN.TxtMdl1.Text = doTmp
             ' The catalogue capacity is scaled by Zarib and truncated to two decimals: 10.5 ×
             ' 1.137 = 11.9385 is shown as 11.93.
-            FrmJavabEN.TxtCap1.Text = Int(Str(Val(TxtCond(b, c, 1) * Zarib)) * 100) / 100
+            FrmJavabEN.TxtCap1.Text = Int(Val(Str(Val(TxtCond(b, c, 1)) * Zarib)) * 100) / 100
             FrmJavabEN.TxtSath1.Text = TxtCond(b, c, 2)
             FrmJavabEN.TxtFanDia1.Text = TxtCond(b, c, 3)
             FrmJavabEN.TxtFanNo1.Text = TxtCond(b, c, 4)
@@ -41,7 +41,7 @@ Partial Public Class FrmUnitEN
         ElseIf FrmJavabEN.TxtMdl2.Text = "" Then
 
             FrmJavabEN.TxtMdl2.Text = doTmp
-            FrmJavabEN.TxtCap2.Text = Int(Str(Val(TxtCond(b, c, 1) * Zarib)) * 100) / 100
+            FrmJavabEN.TxtCap2.Text = Int(Val(Str(Val(TxtCond(b, c, 1)) * Zarib)) * 100) / 100
             FrmJavabEN.TxtSath2.Text = TxtCond(b, c, 2)
             FrmJavabEN.TxtFanDia2.Text = TxtCond(b, c, 3)
             FrmJavabEN.TxtFanNo2.Text = TxtCond(b, c, 4)
@@ -51,7 +51,7 @@ Partial Public Class FrmUnitEN
         ElseIf FrmJavabEN.TxtMdl3.Text = "" Then
 
             FrmJavabEN.TxtMdl3.Text = doTmp
-            FrmJavabEN.TxtCap3.Text = Int(Str(Val(TxtCond(b, c, 1) * Zarib)) * 100) / 100
+            FrmJavabEN.TxtCap3.Text = Int(Val(Str(Val(TxtCond(b, c, 1)) * Zarib)) * 100) / 100
             FrmJavabEN.TxtSath3.Text = TxtCond(b, c, 2)
             FrmJavabEN.TxtFanDia3.Text = TxtCond(b, c, 3)
             FrmJavabEN.TxtFanNo3.Text = TxtCond(b, c, 4)
@@ -61,7 +61,7 @@ Partial Public Class FrmUnitEN
         ElseIf FrmJavabEN.TxtMdl4.Text = "" Then
 
             FrmJavabEN.TxtMdl4.Text = doTmp
-            FrmJavabEN.TxtCap4.Text = Int(Str(Val(TxtCond(b, c, 1) * Zarib)) * 100) / 100
+            FrmJavabEN.TxtCap4.Text = Int(Val(Str(Val(TxtCond(b, c, 1)) * Zarib)) * 100) / 100
             FrmJavabEN.TxtSath4.Text = TxtCond(b, c, 2)
             FrmJavabEN.TxtFanDia4.Text = TxtCond(b, c, 3)
             FrmJavabEN.TxtFanNo4.Text = TxtCond(b, c, 4)
