@@ -29,6 +29,9 @@ Partial Public Class FrmCalc
             ' Only an empty box is rejected here. Non-numeric text reaches the curves as ET 0.
             MsgBox("لطفاً دمای اواپراتور را وارد نمایید.", MsgBoxStyle.MsgBoxRtlReading, "خطا در دما")
             TxtTEvap.Focus()
+        ElseIf CmbxRef.SelectedItem Is Nothing Then
+            MsgBox("لطفاً مبرد را انتخاب نمایید.", MsgBoxStyle.MsgBoxRtlReading, "انتخاب مبرد")
+            CmbxRef.Focus()
         Else
             ' ArrEvap(a, i, j) holds the capacity the search compares. Here a is the series from
             ' the radio buttons, i is the size group (0 for 30 cm, 1 for 42, 2 for 50, 3 for 63),
@@ -994,8 +997,7 @@ Partial Public Class FrmCalc
             FrmJavab.Txt2.Text = Str$(Val(TxtTEvap.Text)) + " ˚ C"
             FrmJavab.Label4.Text = "ΔT:"
             FrmJavab.Txt4.Text = Str$(Val(TxtDTEvap.Text)) + " ˚ C"
-            ' A refrigerant must be selected. With none, SelectedItem is Nothing and this call
-            ' throws, after the search has already run.
+            ' A refrigerant has been selected, as checked before the search, so SelectedItem is set.
             FrmJavab.Txt5.Text = CmbxRef.SelectedItem.ToString
             FrmJavab.BtnCond_Jav.Text = "انتخاب کندانسور"
             FrmJavab.GrpJavab.ForeColor = Color.Olive

@@ -20,6 +20,12 @@ Partial Public Class FrmCalc
             Exit Sub
         End If
 
+        If CmbxRef.SelectedItem Is Nothing Then
+            MsgBox("لطفاً مبرد را انتخاب نمایید.", vbMsgBoxRtlReading, "انتخاب مبرد")
+            CmbxRef.Focus()
+            Exit Sub
+        End If
+
         ' ArrCond(point, series, model) holds the capacity at ΔT 7, 11 and 15 for points 0, 1 and
         ' 2. TxtCond(series, model, field) holds the model name in field 0. Series 0 fills only
         ' models 0 to 8, yet the search below visits models up to 18 for both series.

@@ -14,6 +14,9 @@ Partial Public Class FrmCalcEN
         ElseIf TxtCapCond.Text = "" Then
             MsgBox("Please Enter the Required Capacity", vbOKOnly, "Error in Capacity")
             TxtCapCond.Focus()
+        ElseIf CmbxRef.SelectedItem Is Nothing Then
+            MsgBox("Please Select the Refrigerant", vbOKOnly, "Error in Refrigerant")
+            CmbxRef.Focus()
         Else
 
             ' Each pair of lines sets one model: ArrCond gets its three rated points and TxtCond

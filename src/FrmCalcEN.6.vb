@@ -16,6 +16,11 @@ Partial Public Class FrmCalcEN
             TxtWCap.Focus()
             Exit Sub
         End If
+        If CmbxRef.SelectedItem Is Nothing Then
+            MsgBox("Please Select the Refrigerant", 0, "Error in Refrigerant")
+            CmbxRef.Focus()
+            Exit Sub
+        End If
 
 
 
@@ -616,7 +621,7 @@ Partial Public Class FrmCalcEN
         FrmJavabEN.Txt1.Text = TxtWCap.Text & " kW"
         FrmJavabEN.Label2.Text = "Water Temperature:"
         FrmJavabEN.Txt2.Text = Str(TxtTAb.Text) & " " + ChrW(730) + " C"
-        ' SelectedItem is Nothing when no refrigerant is chosen, and ToString then throws.
+        ' A refrigerant has been selected, as checked before the search, so SelectedItem is set.
         FrmJavabEN.Txt5.Text = CmbxRef.SelectedItem.ToString
         FrmJavabEN.Label3.Text = "Water Quality:"
         If AbBorj.Checked = True Then FrmJavabEN.Txt3.Text = AbBorj.Text

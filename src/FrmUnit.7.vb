@@ -3,11 +3,15 @@ Partial Public Class FrmUnit
 
 
     Private Sub BtnCond_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCond.Click
-        ' Only the compressor combo is checked. When its text is empty the method leaves before
-        ' any table is filled or FrmJavab is touched.
+        ' The compressor and the refrigerant are checked. When either is missing the method leaves
+        ' before any table is filled or FrmJavab is touched.
         If CmbxCompMdl_Cond.Text = "" Then
             ' MsgBoxRight right-aligns the message text.
             MsgBox("لطفاً ابتدا نوع کمپرسور را انتخاب نمایید", MsgBoxStyle.MsgBoxRight, "انتخاب کمپرسور")
+            Exit Sub
+        End If
+        If CmbxRef.SelectedIndex < 0 Then
+            MsgBox("لطفاً مبرد را انتخاب نمایید", MsgBoxStyle.MsgBoxRight, "انتخاب مبرد")
             Exit Sub
         End If
 

@@ -7,10 +7,12 @@ Partial Public Class FrmUnitEN
     ''' with up to four offers and the chosen conditions.
     ''' </summary>
     Private Sub BtnCond_Click(sender As Object, e As System.EventArgs) Handles BtnCond.Click
-        ' Only the compressor choice is checked here. Application, ambient and refrigerant are
-        ' read below as they stand.
+        ' The compressor and the refrigerant are checked here. Application and ambient are read
+        ' below as they stand.
         If CmbxCompMdl_Cond.Text = "" Then
             MsgBox("Please Select the Compresspr.", MsgBoxStyle.OkOnly, "Compressor Sellection")
+        ElseIf CmbxRef.SelectedIndex < 0 Then
+            MsgBox("Please Select the Refrigerant.", MsgBoxStyle.OkOnly, "Refrigerant Selection")
         Else
             ' ArrCond is indexed (ambient S, family, model). The first index is the same S as the
             ' compressor tables, and capacity falls as S rises, for example 6.7, 5.5 and 4.3 for

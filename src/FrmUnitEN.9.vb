@@ -704,7 +704,7 @@ Partial Public Class FrmUnitEN
             FrmJavabEN.Label4.Text = "Water Temperature:"
             ' ChrW(730) is the ring-above sign, used here as the degree mark.
             FrmJavabEN.Txt4.Text = CmbxTAb.SelectedItem.ToString & " " & ChrW(730) & " C"
-            FrmJavabEN.Txt5.Text = CmbxRef.SelectedItem.ToString
+            FrmJavabEN.Txt5.Text = Convert.ToString(CmbxRef.SelectedItem)
             FontF = FrmJavabEN.Label1.Font
             FrmJavabEN.Label6.Font = FontF
             FrmJavabEN.Label6.Text = "Water Quality:"
