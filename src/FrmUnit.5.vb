@@ -22,6 +22,14 @@ Partial Public Class FrmUnit
                 MsgBox("لطفاً ابتدا کمپرسور مورد نظر را انتخاب نمایید", MsgBoxStyle.MsgBoxRight, "انتخاب کمپرسور")
                 Exit Sub
             End If
+            If CmbxEvapNo_Evap.SelectedIndex < 0 Then
+                MsgBox("لطفاً تعداد اواپراتور را انتخاب نمایید", MsgBoxStyle.MsgBoxRight, "انتخاب اواپراتور")
+                Exit Sub
+            End If
+        End If
+        If CmbxRef.SelectedIndex < 0 Then
+            MsgBox("لطفاً مبرد را انتخاب نمایید", MsgBoxStyle.MsgBoxRight, "انتخاب مبرد")
+            Exit Sub
         End If
         ' --------------------------------------- MT 380V 50Hz -------------------------------------------
         ' -----________ OP - 50Hz, Tc=38, Tdis=32  ________-----
@@ -1497,9 +1505,9 @@ Partial Public Class FrmUnit
         ArrBitz4(7, 4, 1) = 22.85
         ArrBitz4(7, 4, 2) = 18.49
         '      Tc=65,  To=-18, Tdis= 50
-        ArrBitz4(2, 1, 0) = 9.55
-        ArrBitz4(2, 1, 1) = 7.52
-        ArrBitz4(2, 1, 2) = 5.64
+        ArrBitz4(10, 1, 0) = 9.55
+        ArrBitz4(10, 1, 1) = 7.52
+        ArrBitz4(10, 1, 2) = 5.64
         ArrBitz4(10, 2, 0) = 16.39
         ArrBitz4(10, 2, 1) = 13.4
         ArrBitz4(10, 2, 2) = 10.55
@@ -1530,9 +1538,9 @@ Partial Public Class FrmUnit
         ArrBitz4(9, 4, 1) = 33.05
         ArrBitz4(9, 4, 2) = 26.75
         '      Tc=38,  To=-10, Tdis= 38
-        ArrBitz4(3, 1, 0) = 15.56
-        ArrBitz4(3, 1, 1) = 12.66
-        ArrBitz4(3, 1, 2) = 9.82
+        ArrBitz4(13, 1, 0) = 15.56
+        ArrBitz4(13, 1, 1) = 12.66
+        ArrBitz4(13, 1, 2) = 9.82
         '      Tc=65,  To=-18, Tdis= 50
         ArrBitz4(13, 2, 0) = 25.75
         ArrBitz4(13, 2, 1) = 21.5
@@ -1551,17 +1559,17 @@ Partial Public Class FrmUnit
         ArrBitz4(10, 4, 1) = 38.2
         ArrBitz4(10, 4, 2) = 31.1
         '      Tc=50,  To=-18, Tdis= 50
-        ArrBitz4(4, 1, 0) = 17.6
-        ArrBitz4(4, 1, 1) = 14.54
-        ArrBitz4(4, 1, 2) = 11.51
+        ArrBitz4(15, 1, 0) = 17.6
+        ArrBitz4(15, 1, 1) = 14.54
+        ArrBitz4(15, 1, 2) = 11.51
         '      Tc=65,  To=-18, Tdis= 50
         ArrBitz4(15, 2, 0) = 29.35
         ArrBitz4(15, 2, 1) = 24.8
         ArrBitz4(15, 2, 2) = 20.1
         '      Tc=38,  To=-10, Tdis= 38
-        ArrBitz4(5, 1, 0) = 19.14
-        ArrBitz4(5, 1, 1) = 15.64
-        ArrBitz4(5, 1, 2) = 12.27
+        ArrBitz4(16, 1, 0) = 19.14
+        ArrBitz4(16, 1, 1) = 15.64
+        ArrBitz4(16, 1, 2) = 12.27
         '      Tc=65,  To=-10, Tdis= 38
         ArrBitz4(16, 2, 0) = 32.2
         ArrBitz4(16, 2, 1) = 27.1
@@ -1594,9 +1602,9 @@ Partial Public Class FrmUnit
         ArrBitz4(12, 4, 1) = 57.0
         ArrBitz4(12, 4, 2) = 47.4
         '      Tc=50,  To=-10, Tdis= 38
-        ArrBitz4(6, 1, 0) = 25.4
-        ArrBitz4(6, 1, 1) = 21.0
-        ArrBitz4(6, 1, 2) = 16.72
+        ArrBitz4(19, 1, 0) = 25.4
+        ArrBitz4(19, 1, 1) = 21.0
+        ArrBitz4(19, 1, 2) = 16.72
         ArrBitz4(19, 2, 0) = 42.7
         ArrBitz4(19, 2, 1) = 36.05
         ArrBitz4(19, 2, 2) = 29.55
@@ -1628,9 +1636,9 @@ Partial Public Class FrmUnit
         ArrBitz4(14, 4, 1) = 85.4
         ArrBitz4(14, 4, 2) = 70.9
         '      Tc=38,  To=-10, Tdis= 38
-        ArrBitz4(7, 1, 0) = 30.5
-        ArrBitz4(7, 1, 1) = 24.6
-        ArrBitz4(7, 1, 2) = 18.99
+        ArrBitz4(22, 1, 0) = 30.5
+        ArrBitz4(22, 1, 1) = 24.6
+        ArrBitz4(22, 1, 2) = 18.99
         ArrBitz4(22, 2, 0) = 51.4
         ArrBitz4(22, 2, 1) = 42.8
         ArrBitz4(22, 2, 2) = 34.3
@@ -1671,9 +1679,8 @@ Partial Public Class FrmUnit
         ' The table figures are for the whole set and are split evenly over the count chosen in
         ' CmbxEvapNo_Evap, so CompCap is what one evaporator has to carry. Example: ArrDWM(3, 3,
         ' 0) = 12.5 with 2 chosen gives CompCap 6.25. Val turns the selected item into a number,
-        ' so the items of this combo must read as numbers and the choice must be at least 1. The
-        ' check at the top of this handler looks at CmbxCmpMdl_Evap and CmbxCmpNo, not at this
-        ' combo.
+        ' so the items of this combo must read as numbers and the choice must be at least 1.
+        ' Outside RBtnTun, the check at the top of this handler requires a selected count.
         Dim No_Cmp As Integer = Val(CmbxEvapNo_Evap.SelectedItem)
 
         ' The selected index goes straight in as the first index of every compressor table, so row
@@ -2132,8 +2139,7 @@ Partial Public Class FrmUnit
         If RBtnSard.Checked Then FrmJavab.Txt3.Text = RBtnSard.Text
         If RBtnGarm.Checked Then FrmJavab.Txt3.Text = RBtnGarm.Text
         If RBtnMid.Checked Then FrmJavab.Txt3.Text = RBtnMid.Text
-        ' ToString on SelectedItem throws NullReferenceException when no refrigerant is selected,
-        ' so this line also needs a CmbxRef selection.
+        ' A refrigerant has been selected, as checked at the top, so SelectedItem is set.
         FrmJavab.Txt5.Text = CmbxRef.SelectedItem.ToString
         FrmJavab.BtnCond_Jav.Text = "انتخاب کندانسور"
         FrmJavab.GrpJavab.ForeColor = Color.Olive
