@@ -992,7 +992,7 @@ Partial Public Class FrmCalc
             FontT1 = FrmJavab.Txt1.Font
             FrmJavab.Label4.Font = FontT1
             FrmJavab.Label1.Text = "ظرفیت مطلوب:"
-            FrmJavab.Txt1.Text = Str$(Val(TxtCapEvap.Text)) + " kW"
+            FrmJavab.Txt1.Text = Str$(Capacity) + " kW"
             FrmJavab.Label2.Text = "دمای اواپراتور:"
             FrmJavab.Txt2.Text = Str$(Val(TxtTEvap.Text)) + " ˚ C"
             FrmJavab.Label4.Text = "ΔT:"

@@ -161,7 +161,7 @@ Partial Public Class FrmCalc
         FrmJavab.Label1.Text = "ظرفیت مطلوب:"
         FrmJavab.Txt1.Text = Str(Capacity) + " kW"
         FrmJavab.Label2.Text = "ΔT:"
-        FrmJavab.Txt2.Text = Str(TxtDTCond.Text) + " ˚ C"
+        FrmJavab.Txt2.Text = Str(Val(TxtDTCond.Text)) + " ˚ C"
         FrmJavab.Txt5.Text = CmbxRef.SelectedItem.ToString()
 
         FrmJavab.Txt3.Visible = False : FrmJavab.Label3.Visible = False

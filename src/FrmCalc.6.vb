@@ -293,9 +293,9 @@ Partial Public Class FrmCalc
             FrmJavab.PicTitr.Image = My.Resources.TitrWCond
             FrmJavab.PicAks.Image = My.Resources.CondW
             FrmJavab.Label1.Text = "ظرفیت مطلوب:"
-            FrmJavab.Txt1.Text = TxtWCap.Text & " " & "kW"
+            FrmJavab.Txt1.Text = Str(Capacity) & " " & "kW"
             FrmJavab.Label2.Text = "دمای آب ورودی:"
-            FrmJavab.Txt2.Text = Str(TxtTAb.Text) & " " & "˚ C"
+            FrmJavab.Txt2.Text = Str(Val(TxtTAb.Text)) & " " & "˚ C"
             ' A refrigerant has been selected, as checked before the search, so SelectedItem is set.
             FrmJavab.Txt5.Text = CmbxRef.SelectedItem.ToString
             FrmJavab.Label3.Text = "کیفیت آب ورودی:"

@@ -365,7 +365,7 @@ Partial Public Class FrmCalcEN
             FrmJavabEN.Txt2.Text = Str(Val(TxtTEvap.Text)) & " " + "˚ C"
 
             FrmJavabEN.Label4.Text = "ΔT:"
-            FrmJavabEN.Txt4.Text = Str(TxtDTEvap.Text) & " " + "˚ C"
+            FrmJavabEN.Txt4.Text = Str(Val(TxtDTEvap.Text)) & " " + "˚ C"
             ' A refrigerant has been selected, as checked before the search, so SelectedItem is set.
             FrmJavabEN.Txt5.Text = CmbxRef.SelectedItem.ToString
             FrmJavabEN.BtnCond_Jav.Text = "Condenser Selection"

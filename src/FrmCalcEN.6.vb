@@ -618,9 +618,9 @@ Partial Public Class FrmCalcEN
         FrmJavabEN.PicTitr.Image = My.Resources.TitrWCond
         FrmJavabEN.PicAks.Image = My.Resources.CondW
         FrmJavabEN.Label1.Text = "Required Capacity:"
-        FrmJavabEN.Txt1.Text = TxtWCap.Text & " kW"
+        FrmJavabEN.Txt1.Text = Str(Capacity) & " kW"
         FrmJavabEN.Label2.Text = "Water Temperature:"
-        FrmJavabEN.Txt2.Text = Str(TxtTAb.Text) & " " + ChrW(730) + " C"
+        FrmJavabEN.Txt2.Text = Str(Val(TxtTAb.Text)) & " " + ChrW(730) + " C"
         ' A refrigerant has been selected, as checked before the search, so SelectedItem is set.
         FrmJavabEN.Txt5.Text = CmbxRef.SelectedItem.ToString
         FrmJavabEN.Label3.Text = "Water Quality:"
