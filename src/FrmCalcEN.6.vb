@@ -3,7 +3,7 @@ Partial Public Class FrmCalcEN
 
     Private Sub BtnWCond_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnWCond.Click
         ' Val of an empty box is 0, so a blank temperature is rejected here as well.
-        If Val(TxtTAb.Text) < 10 Or Val(TxtTAb.Text) > 40 Then
+        If Val(TxtTAb.Text) < 23 Or Val(TxtTAb.Text) > 36 Then
             MsgBox("Enterance Water Temperatur emust be in the range of 25 to 36.", 0, "Water Temperature Out of Range")
             TxtTAb.Text = ""
             TxtTAb.Focus()
@@ -328,8 +328,7 @@ Partial Public Class FrmCalcEN
 
         Dim ZaribTemp As Double
         ' CInt rounds half to even, so 30.5 uses the 30 case and 31.5 the 32 case. The table
-        ' covers only 23 to 36, while the range check lets 10 to 40 through. Outside the table
-        ' ZaribTemp stays 0, each division gives infinity, and no model passes the window.
+        ' covers 23 to 36, and the range check lets only 23 to 36 through.
         Select Case CInt(TAB)
             Case Is = 23
                 ZaribTemp = 0.7
