@@ -70,7 +70,7 @@ Partial Public Class FrmCalc
         TxtCond(1, 9, 0) = "HCS-5365" : TxtCond(1, 9, 1) = "65" : TxtCond(1, 9, 2) = "134" : TxtCond(1, 9, 3) = "50 cm" : TxtCond(1, 9, 4) = "3" : TxtCond(1, 9, 5) = "22050"
         ArrCond(0, 1, 10) = 30 : ArrCond(1, 1, 10) = 51 : ArrCond(2, 1, 10) = 73.2
         TxtCond(1, 10, 0) = "HCS-5460" : TxtCond(1, 10, 1) = "73.2" : TxtCond(1, 10, 2) = "134" : TxtCond(1, 10, 3) = "50 cm" : TxtCond(1, 10, 4) = "4" : TxtCond(1, 10, 5) = "30600"
-        ArrCond(0, 1, 11) = 30 : ArrCond(1, 1, 11) = 51 : ArrCond(2, 1, 11) = 73.2
+        ArrCond(0, 1, 11) = 30 : ArrCond(1, 1, 11) = 51 : ArrCond(2, 1, 11) = 79.4
         TxtCond(1, 11, 0) = "HCS-5370" : TxtCond(1, 11, 1) = "79.4" : TxtCond(1, 11, 2) = "202" : TxtCond(1, 11, 3) = "50 cm" : TxtCond(1, 11, 4) = "3" : TxtCond(1, 11, 5) = "20700"
         ArrCond(0, 1, 12) = 34.7 : ArrCond(1, 1, 12) = 60 : ArrCond(2, 1, 12) = 85.7
         TxtCond(1, 12, 0) = "HCS-5465" : TxtCond(1, 12, 1) = "85.7" : TxtCond(1, 12, 2) = "179" : TxtCond(1, 12, 3) = "50 cm" : TxtCond(1, 12, 4) = "4" : TxtCond(1, 12, 5) = "29400"
@@ -82,7 +82,7 @@ Partial Public Class FrmCalc
         TxtCond(1, 15, 0) = "HCS-5665" : TxtCond(1, 15, 1) = "130" : TxtCond(1, 15, 2) = "269" : TxtCond(1, 15, 3) = "50 cm" : TxtCond(1, 15, 4) = "6" : TxtCond(1, 15, 5) = "44100"
         ArrCond(0, 1, 16) = 60 : ArrCond(1, 1, 16) = 101.5 : ArrCond(2, 1, 16) = 146.5
         TxtCond(1, 16, 0) = "HCS-5860" : TxtCond(1, 16, 1) = "146.5" : TxtCond(1, 16, 2) = "268" : TxtCond(1, 16, 3) = "50 cm" : TxtCond(1, 16, 4) = "8" : TxtCond(1, 16, 5) = "61200"
-        ArrCond(0, 1, 17) = 60 : ArrCond(1, 1, 17) = 101.5 : ArrCond(2, 1, 17) = 146.5
+        ArrCond(0, 1, 17) = 60 : ArrCond(1, 1, 17) = 101.5 : ArrCond(2, 1, 17) = 160
         TxtCond(1, 17, 0) = "HCS-5670" : TxtCond(1, 17, 1) = "160" : TxtCond(1, 17, 2) = "403" : TxtCond(1, 17, 3) = "50 cm" : TxtCond(1, 17, 4) = "6" : TxtCond(1, 17, 5) = "41400"
         ArrCond(0, 1, 18) = 69.5 : ArrCond(1, 1, 18) = 120 : ArrCond(2, 1, 18) = 171.5
         TxtCond(1, 18, 0) = "HCS-5865" : TxtCond(1, 18, 1) = "171.5" : TxtCond(1, 18, 2) = "358" : TxtCond(1, 18, 3) = "50 cm" : TxtCond(1, 18, 4) = "8" : TxtCond(1, 18, 5) = "58800"
