@@ -17,6 +17,11 @@ Public Class FrmPP
         For Each rbtn As RadioButton In {Rbtn1, Rbtn2, Rbtn3, Rbtn4}
             If rbtn.Checked Then FrmPrint.LblMdl.Text = rbtn.Text
         Next
+        ' The rows that a unit type or the capacity mode hides below are shown again first, so a
+        ' sheet that is filled again keeps none hidden from before.
+        For Each row As Control In New Control() {FrmPrint.LblC4, FrmPrint.TxtC4, FrmPrint.LblC5, FrmPrint.TxtC5, FrmPrint.LblC6, FrmPrint.TxtC6, FrmPrint.LblW5, FrmPrint.TxtW5, FrmPrint.LblF4, FrmPrint.TxtF4, FrmPrint.LblD1, FrmPrint.TxtD1, FrmPrint.LblD2, FrmPrint.TxtD2}
+            row.Visible = True
+        Next
 
         ' A visible Label6 on FrmJavab marks the run where a compressor model and operating
         ' conditions were entered. Hidden means a desired capacity was entered. The ElseIf tests
