@@ -178,7 +178,7 @@ Partial Public Class FrmUnitEN
         CmbxCmpMdl_Evap.Text = ""
         LblEvapNo_Evap.Visible = True
         CmbxEvapNo_Evap.Visible = True
-        PicCadr.Image = My.Resources.bastaniE
+        PicCadr.Image = My.Resources.gushtE
     End Sub
 
     Private Sub RBtnIce_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBtnIce.CheckedChanged
@@ -191,7 +191,7 @@ Partial Public Class FrmUnitEN
         CmbxCmpMdl_Evap.Text = ""
         LblEvapNo_Evap.Visible = True
         CmbxEvapNo_Evap.Visible = True
-        PicCadr.Image = My.Resources.pishE
+        PicCadr.Image = My.Resources.bastaniE
     End Sub
 
     Private Sub RBtnpish_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBtnPish.CheckedChanged
@@ -204,7 +204,7 @@ Partial Public Class FrmUnitEN
         CmbxCmpMdl_Evap.Text = ""
         LblEvapNo_Evap.Visible = True
         CmbxEvapNo_Evap.Visible = True
-        PicCadr.Image = My.Resources.gushtE
+        PicCadr.Image = My.Resources.pishE
     End Sub
 
     Private Sub RBtnTun_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBtnTun.CheckedChanged
