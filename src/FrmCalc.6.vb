@@ -409,6 +409,14 @@ Partial Public Class FrmCalc
         End If
     End Sub
 
+    Private Sub CmbxRef_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbxRef.SelectedIndexChanged
+        ' A refrigerant picked from the list or with the keys after the click is checked here.
+        If SplitContainer1.Panel2.BackColor = Color.AliceBlue And CmbxRef.SelectedIndex > 0 Then
+            CmbxRef.SelectedIndex = 0
+            MsgBox("انتخاب کندانسور آبی تنها با مبرد R-22 امکان پذیر می باشد.", MsgBoxStyle.MsgBoxRtlReading, "انتخاب مبرد")
+        End If
+    End Sub
+
     Private Sub HelpToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem1.Click
         ' The help file is expected next to the executable. Process.Start opens it with the
         ' program associated with .pdf and throws if the file or association is missing.

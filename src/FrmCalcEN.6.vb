@@ -733,4 +733,12 @@ Partial Public Class FrmCalcEN
         End If
     End Sub
 
+    Private Sub CmbxRef_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbxRef.SelectedIndexChanged
+        ' A refrigerant picked from the list or with the keys after the click is checked here.
+        If SplitContainer1.Panel2.BackColor = Color.AliceBlue And CmbxRef.SelectedIndex > 0 Then
+            CmbxRef.SelectedIndex = 0
+            MsgBox("Selection is Possible only with R-22", 1048576, "Refrigerant")
+        End If
+    End Sub
+
 End Class

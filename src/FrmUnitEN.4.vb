@@ -465,6 +465,11 @@ Partial Public Class FrmUnitEN
     ''' texts are cleared.
     ''' </summary>
     Private Sub CmbxRef_SelectedIndexChanged(ByVal Sender As Object, ByVal E As System.EventArgs) Handles CmbxRef.SelectedIndexChanged
+        If Tab.SelectedIndex = 2 And CmbxRef.SelectedIndex > 0 Then
+            CmbxRef.SelectedIndex = 0
+            MsgBox("Selection is Possible only with R-22", MsgBoxStyle.MsgBoxRtlReading, "انتخاب مبرد")
+            Exit Sub
+        End If
         CmbxCmpMdl_Evap.Text = ""
         CmbxCompMdl_Cond.Text = ""
         CmbxWComp.Text = ""
