@@ -28,7 +28,7 @@ Partial Public Class FrmUnitEN
             ' Only S6F-30.2 offers a fourth count. It is appended here and taken off again when
             ' another model is chosen.
             If CmbxCmpMdl_Evap.Text = "S6F-30.2" Then
-                CmbxCmpNo.Items.Add("4")
+                If Not CmbxCmpNo.Items.Contains("4") Then CmbxCmpNo.Items.Add("4")
             ElseIf CmbxCmpNo.Items.Count = 4 Then
                 CmbxCmpNo.Items.RemoveAt(3)
             End If
