@@ -320,12 +320,12 @@ Partial Public Class FrmUnit
 
     ''' <summary>
     ''' Indexes 0 to 5 are hard-coded, so LBHava must hold at least six items or SetItemChecked
-    ''' throws ArgumentOutOfRangeException. Any click on the list unchecks every zone and empties
-    ''' the ambient list and its text.
+    ''' throws ArgumentOutOfRangeException. Any click on the list unchecks every other zone and
+    ''' empties the ambient list and its text.
     ''' </summary>
     Private Sub LBHava_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LBHava.Click
         For i As Integer = 0 To 5
-            LBHava.SetItemChecked(i, False)
+            If i <> LBHava.SelectedIndex Then LBHava.SetItemChecked(i, False)
         Next
         CmbxTAb.Items.Clear()
         CmbxTAb.Text = ""
