@@ -4,8 +4,8 @@ Partial Public Class FrmJavab
     ''' <summary>
     ''' Shows the dimension table and fills up to four picture slots from each unit's model code,
     ''' fan diameter and fan count. The form's BackColor picks which lookup runs. The three tested
-    ''' colors differ, so at most one block applies. No image is cleared first, so a slot whose
-    ''' inputs match no rule keeps the image it already had.
+    ''' colors differ, so at most one block applies. All four images are cleared first, so a slot
+    ''' whose inputs match no rule is left blank.
     ''' </summary>
     Private Sub BtnDim_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnDim.Click
         ' The table and the three info panels share the same space, so the panels are hidden while
@@ -21,6 +21,7 @@ Partial Public Class FrmJavab
         LblAbaad2.Text = TxtMdl2.Text
         LblAbaad3.Text = TxtMdl3.Text
         LblAbaad4.Text = TxtMdl4.Text
+        PicAbaad1.Image = Nothing : PicAbaad2.Image = Nothing : PicAbaad3.Image = Nothing : PicAbaad4.Image = Nothing
 
         If BackColor = Color.LightGoldenrodYellow Then
             ' Txt2 must equal this exact text. Any other value, including an empty one, goes to
@@ -58,7 +59,7 @@ Partial Public Class FrmJavab
                 ' Diameter and fan count are compared as exact text. The diameter needs the " cm"
                 ' suffix with a single space, and the count must be a bare digit. 35 cm covers one
                 ' to three fans; the larger diameters cover one to four. Any other combination
-                ' leaves the image unchanged.
+                ' leaves the slot blank.
                 If TxtFanDia1.Text = "35 cm" Then
                     If TxtFanNo1.Text = "1" Then : PicAbaad1.Image = My.Resources._31 : End If
                     If TxtFanNo1.Text = "2" Then : PicAbaad1.Image = My.Resources._32 : End If
@@ -199,7 +200,7 @@ Partial Public Class FrmJavab
             ' slot gets a new image.
             If Mid(TxtMdl1.Text, 3, 1) = "S" Then
                 ' At 42 cm, drawings exist only for one, two or four fans. Three fans at this
-                ' diameter leaves the image unchanged.
+                ' diameter leaves the slot blank.
                 If TxtFanDia1.Text = "42 cm" Then
                     If TxtFanNo1.Text = "1" Then : PicAbaad1.Image = My.Resources.C41 : End If
                     If TxtFanNo1.Text = "2" Then : PicAbaad1.Image = My.Resources.C42 : End If
