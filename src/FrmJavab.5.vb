@@ -68,11 +68,19 @@ ByVal e As System.EventArgs) Handles BtnInf.Click
             Khat1.Visible = False
             Khat7.Visible = False
             Khat4.Visible = False
+        Else
+            Khat1.Visible = True
+            Khat7.Visible = True
+            Khat4.Visible = True
         End If
         If TxtMdl2.Text = "" Then
             Khat2.Visible = False
             Khat8.Visible = False
             Khat5.Visible = False
+        Else
+            Khat2.Visible = True
+            Khat8.Visible = True
+            Khat5.Visible = True
         End If
     End Sub
 
