@@ -42,6 +42,18 @@ Public Class CalculationTests
                 Click(calc.BtnEvap)
                 Assert.Equal({"HCE-425", "HCE-434", "HCE-518", "HCE-519"}, Rows(App.FrmJavabEN, "TxtMdl"))
                 Assert.Equal({"11", "12.8", "10.5", "12.9"}, Rows(App.FrmJavabEN, "TxtCap"))
+                Assert.Equal(" 10 kW", App.FrmJavabEN.Txt1.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PersianEvaporatorKeepsTheDecimalsWhereTheDecimalSeparatorIsAComma()
+        Run(Sub()
+                Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+                Dim calc = CType(Open(False, "BtnEvap"), Global.Cyrerio.FrmCalc)
+                calc.TxtCapEvap.Text = "10" : calc.TxtTEvap.Text = "-10" : calc.TxtDTEvap.Text = "8"
+                Click(calc.BtnEvap)
+                Assert.Equal({"11", "12,8", "10,5", "12,9"}, Rows(App.FrmJavab, "TxtCap"))
             End Sub)
     End Sub
 
@@ -54,6 +66,18 @@ Public Class CalculationTests
                 Ctl(calc, "TxtCapCond").Text = "20" : Ctl(calc, "TxtDTCond").Text = "11"
                 Click(Ctl(calc, "BtnCond"))
                 Assert.Equal({"HCS-4440", "HCS-4445", "HCS-5260", ""}, Rows(Results(english), "TxtMdl"))
+            End Sub)
+    End Sub
+
+    <Theory>
+    <InlineData(False)>
+    <InlineData(True)>
+    Public Sub AirCooledCondenserAtDeltaT15RatesHCS5370ByItsListedCapacity(ByVal english As Boolean)
+        Run(Sub()
+                Dim calc = Open(english, "BtnACond")
+                Ctl(calc, "TxtCapCond").Text = "75" : Ctl(calc, "TxtDTCond").Text = "15"
+                Click(Ctl(calc, "BtnCond"))
+                Assert.Equal({"HCS-5370", "HCS-5465", "", ""}, Rows(Results(english), "TxtMdl"))
             End Sub)
     End Sub
 
@@ -94,8 +118,25 @@ Public Class CalculationTests
                 calc.TxtWCap.Text = "25" : calc.TxtTAb.Text = "45"
                 Click(calc.BtnWCond)
                 Assert.Equal("دمای آب ورودی باید در بازه 25 تا 36 باشد. ", Said.Last())
-                Assert.Equal(3, Said.Count)
+                calc.TxtTAb.Text = "15"
+                Click(calc.BtnWCond)
+                Assert.Equal("دمای آب ورودی باید در بازه 25 تا 36 باشد. ", Said.Last())
+                Assert.Equal(4, Said.Count)
                 Assert.False(App.FrmJavab.Visible)
+            End Sub)
+    End Sub
+
+    <Theory>
+    <InlineData(False, "لطفاً مبرد را انتخاب نمایید.")>
+    <InlineData(True, "Please Select the Refrigerant")>
+    Public Sub NoRefrigerantIsAskedForBeforeTheSearch(ByVal english As Boolean, ByVal message As String)
+        Run(Sub()
+                Dim calc = Open(english, "BtnEvap")
+                Ctl(calc, "TxtCapEvap").Text = "10" : Ctl(calc, "TxtTEvap").Text = "-10" : Ctl(calc, "TxtDTEvap").Text = "8"
+                Ctl(calc, "CmbxRef").SelectedIndex = -1
+                Click(Ctl(calc, "BtnEvap"))
+                Assert.Equal({message}, Said)
+                Assert.False(Results(english).Visible)
             End Sub)
     End Sub
 

@@ -46,6 +46,22 @@ Public Class CompressorTests
             End Sub)
     End Sub
 
+    <Theory>
+    <InlineData(False)>
+    <InlineData(True)>
+    Public Sub IceCreamWithR404AAndBitzerRatesTheCompressorsOwnLine(ByVal inEnglish As Boolean)
+        Run(Sub()
+                Dim unit As Form = If(inEnglish, CType(English("BtnEvapC"), Form), Persian("BtnEvapC"))
+                Ctl(unit, "RBtnIce").Checked = True : Ctl(unit, "RBtnMid").Checked = True
+                Ctl(unit, "CmbxRef").SelectedIndex = 2 : Ctl(unit, "RBtnBitzer_Evap").Checked = True
+                Choose(Ctl(unit, "CmbxCmpMdl_Evap"), "4PCS-10.2")
+                Ctl(unit, "CmbxEvapNo_Evap").SelectedItem = "1"
+                Click(Ctl(unit, "BtnEvap_Evap"))
+                Dim results As Form = If(inEnglish, CType(App.FrmJavabEN, Form), App.FrmJavab)
+                Assert.Equal({"HCF-435", "HCF-527", "", ""}, Rows(results, "TxtMdl"))
+            End Sub)
+    End Sub
+
     <Fact>
     Public Sub BlastFreezerGivesTheFixedListOfItsCompressorCount()
         Run(Sub()
@@ -97,6 +113,9 @@ Public Class CompressorTests
                 Invoke(unit.CmbxRef, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
                 Assert.Equal({"انتخاب کندانسور آبی تنها با مبرد R-22 امکان پذیر می باشد."}, Said)
                 Assert.Equal("R-22", unit.CmbxRef.SelectedItem)
+                unit.CmbxRef.SelectedIndex = 1
+                Assert.Equal(2, Said.Count)
+                Assert.Equal("R-22", unit.CmbxRef.SelectedItem)
                 unit.RbtnWBitz.Checked = True : unit.RbtnWPain.Checked = True
                 unit.AbRud.Checked = True : unit.RbtnSteel.Checked = True
                 Choose(unit.CmbxWComp, "4G-20.2")
@@ -124,11 +143,26 @@ Public Class CompressorTests
     End Sub
 
     <Fact>
+    Public Sub AClickOnAZoneLeavesThatZoneAloneTicked()
+        Run(Sub()
+                Dim unit = Persian("BtnWCondC")
+                ' As a click does: the zone is selected and ticked, then Click is raised.
+                unit.LBHava.SelectedIndex = 4 : unit.LBHava.SetItemChecked(4, True)
+                Click(unit.LBHava)
+                Assert.Equal({4}, unit.LBHava.CheckedIndices.Cast(Of Integer)())
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub NoCompressorIsToldAndOpensNoResults()
         Run(Sub()
                 Dim unit = Persian("BtnEvapC")
                 Click(unit.BtnEvap_Evap)
                 Assert.Equal({"لطفاً ابتدا کمپرسور مورد نظر را انتخاب نمایید"}, Said)
+                Choose(unit.CmbxCmpMdl_Evap, "DLL-401")
+                unit.CmbxEvapNo_Evap.SelectedIndex = -1
+                Click(unit.BtnEvap_Evap)
+                Assert.Equal("لطفاً تعداد اواپراتور را انتخاب نمایید", Said.Last())
                 Assert.False(App.FrmJavab.Visible)
             End Sub)
     End Sub
