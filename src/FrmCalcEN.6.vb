@@ -4,7 +4,7 @@ Partial Public Class FrmCalcEN
     Private Sub BtnWCond_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnWCond.Click
         ' Val of an empty box is 0, so a blank temperature is rejected here as well.
         If Val(TxtTAb.Text) < 23 Or Val(TxtTAb.Text) > 36 Then
-            MsgBox("Enterance Water Temperatur emust be in the range of 25 to 36.", 0, "Water Temperature Out of Range")
+            MsgBox("Enterance Water Temperatur emust be in the range of 25 to 36.", MsgBoxStyle.OkOnly, "Water Temperature Out of Range")
             TxtTAb.Text = ""
             TxtTAb.Focus()
             Exit Sub
@@ -12,12 +12,12 @@ Partial Public Class FrmCalcEN
         ' Only an empty box is caught here; text that Val cannot read passes and later yields a
         ' capacity of 0.
         If TxtWCap.Text = "" Then
-            MsgBox("Pleae Enter the Required Capacity.", 0, "Error in Capacity")
+            MsgBox("Pleae Enter the Required Capacity.", MsgBoxStyle.OkOnly, "Error in Capacity")
             TxtWCap.Focus()
             Exit Sub
         End If
         If CmbxRef.SelectedItem Is Nothing Then
-            MsgBox("Please Select the Refrigerant", 0, "Error in Refrigerant")
+            MsgBox("Please Select the Refrigerant", MsgBoxStyle.OkOnly, "Error in Refrigerant")
             CmbxRef.Focus()
             Exit Sub
         End If
@@ -648,8 +648,8 @@ Partial Public Class FrmCalcEN
     End Sub
 
     Private Sub BtnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCancel.Click
-        ' Style 1 shows OK and Cancel; only OK closes the forms.
-        If MsgBox("Do you want to exit?", 1, "Exit Confirmation") = MsgBoxResult.Ok Then
+        ' Only OK closes the forms.
+        If MsgBox("Do you want to exit?", MsgBoxStyle.OkCancel, "Exit Confirmation") = MsgBoxResult.Ok Then
             FrmP1.Close()
             Me.Close()
             FrmJavabEN.Close()
@@ -659,7 +659,7 @@ Partial Public Class FrmCalcEN
     End Sub
 
     Private Sub CloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripMenuItem.Click
-        If MsgBox("Do you want to exit?", 1, "Exit Confirmation") = MsgBoxResult.Ok Then
+        If MsgBox("Do you want to exit?", MsgBoxStyle.OkCancel, "Exit Confirmation") = MsgBoxResult.Ok Then
             FrmP1.Close()
             Me.Close()
             FrmJavabEN.Close()
@@ -725,10 +725,9 @@ Partial Public Class FrmCalcEN
 
     Private Sub CmbxRef_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbxRef.Click
         ' The refrigerant is forced back to the first entry only on the water-cooled panel.
-        ' 1048576 is MsgBoxStyle.MsgBoxRtlReading.
         If SplitContainer1.Panel2.BackColor = Color.AliceBlue Then
             CmbxRef.SelectedIndex = 0
-            MsgBox("Selection is Possible only with R-22", 1048576, "Refrigerant")
+            MsgBox("Selection is Possible only with R-22", MsgBoxStyle.MsgBoxRtlReading, "Refrigerant")
             CmbxRef.SelectedIndex = 0
         End If
     End Sub
@@ -737,7 +736,7 @@ Partial Public Class FrmCalcEN
         ' A refrigerant picked from the list or with the keys after the click is checked here.
         If SplitContainer1.Panel2.BackColor = Color.AliceBlue And CmbxRef.SelectedIndex > 0 Then
             CmbxRef.SelectedIndex = 0
-            MsgBox("Selection is Possible only with R-22", 1048576, "Refrigerant")
+            MsgBox("Selection is Possible only with R-22", MsgBoxStyle.MsgBoxRtlReading, "Refrigerant")
         End If
     End Sub
 

@@ -77,9 +77,8 @@ Partial Public Class FrmJavabEN
 
     Private Sub CloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripMenuItem.Click
         Dim answer As Integer
-        ' Style 1 shows OK and Cancel, and OK returns 1.
-        answer = MsgBox("Do you want to exit?", 1, "Exit Confirmation")
-        If answer = 1 Then
+        answer = MsgBox("Do you want to exit?", MsgBoxStyle.OkCancel, "Exit Confirmation")
+        If answer = MsgBoxResult.Ok Then
             FrmP1.Close()
         Else
             Exit Sub
