@@ -74,7 +74,7 @@ Partial Public Class FrmCalc
             FrmJavab.TxtNo1.Text = "1"
             ' The catalogue capacity is scaled by FRef and truncated to two decimals, so 5.678 ×
             ' 1.1 = 6.2458 shows as 6.24.
-            FrmJavab.TxtCap1.Text = Int(Val(Str(Val(Val(TxtEvap(a, b, c, 1)) * FRef))) * 100) / 100
+            FrmJavab.TxtCap1.Text = Int(Val(Str(Val(TxtEvap(a, b, c, 1)) * FRef)) * 100) / 100
             FrmJavab.TxtSath1.Text = TxtEvap(a, b, c, 2)
             FrmJavab.TxtFanDia1.Text = TxtEvap(a, b, c, 3)
             FrmJavab.TxtFanNo1.Text = TxtEvap(a, b, c, 4)
@@ -83,7 +83,7 @@ Partial Public Class FrmCalc
         ElseIf FrmJavab.TxtMdl2.Text = "" Then
             FrmJavab.TxtMdl2.Text = TxtEvap(a, b, c, 0)
             FrmJavab.TxtNo2.Text = "1"
-            FrmJavab.TxtCap2.Text = Int(Val(Str(Val(Val(TxtEvap(a, b, c, 1)) * FRef))) * 100) / 100
+            FrmJavab.TxtCap2.Text = Int(Val(Str(Val(TxtEvap(a, b, c, 1)) * FRef)) * 100) / 100
             FrmJavab.TxtSath2.Text = TxtEvap(a, b, c, 2)
             FrmJavab.TxtFanDia2.Text = TxtEvap(a, b, c, 3)
             FrmJavab.TxtFanNo2.Text = TxtEvap(a, b, c, 4)
@@ -92,7 +92,7 @@ Partial Public Class FrmCalc
         ElseIf FrmJavab.TxtMdl3.Text = "" Then
             FrmJavab.TxtMdl3.Text = TxtEvap(a, b, c, 0)
             FrmJavab.TxtNo3.Text = "1"
-            FrmJavab.TxtCap3.Text = Int(Val(Str(Val(Val(TxtEvap(a, b, c, 1)) * FRef))) * 100) / 100
+            FrmJavab.TxtCap3.Text = Int(Val(Str(Val(TxtEvap(a, b, c, 1)) * FRef)) * 100) / 100
             FrmJavab.TxtSath3.Text = TxtEvap(a, b, c, 2)
             FrmJavab.TxtFanDia3.Text = TxtEvap(a, b, c, 3)
             FrmJavab.TxtFanNo3.Text = TxtEvap(a, b, c, 4)
@@ -101,7 +101,7 @@ Partial Public Class FrmCalc
         ElseIf FrmJavab.TxtMdl4.Text = "" Then
             FrmJavab.TxtMdl4.Text = TxtEvap(a, b, c, 0)
             FrmJavab.TxtNo4.Text = "1"
-            FrmJavab.TxtCap4.Text = Int(Val(Str(Val(Val(TxtEvap(a, b, c, 1)) * FRef))) * 100) / 100
+            FrmJavab.TxtCap4.Text = Int(Val(Str(Val(TxtEvap(a, b, c, 1)) * FRef)) * 100) / 100
             FrmJavab.TxtSath4.Text = TxtEvap(a, b, c, 2)
             FrmJavab.TxtFanDia4.Text = TxtEvap(a, b, c, 3)
             FrmJavab.TxtFanNo4.Text = TxtEvap(a, b, c, 4)
@@ -133,7 +133,7 @@ Partial Public Class FrmCalc
             FrmJavab.TxtMdl1.Text = Model
             ' The capacity is scaled by Zarib and truncated to two decimals, the same way as the
             ' evaporator.
-            FrmJavab.TxtCap1.Text = Int(Val(Str(Val(Val(TxtCond(b, c, 1)) * Zarib))) * 100) / 100
+            FrmJavab.TxtCap1.Text = Int(Val(Str(Val(TxtCond(b, c, 1)) * Zarib)) * 100) / 100
             FrmJavab.TxtSath1.Text = TxtCond(b, c, 2)
             FrmJavab.TxtFanDia1.Text = TxtCond(b, c, 3)
             FrmJavab.TxtFanNo1.Text = TxtCond(b, c, 4)
@@ -141,7 +141,7 @@ Partial Public Class FrmCalc
             FrmJavab.TxtF1.Text = CStr(Tedad)
         ElseIf FrmJavab.TxtMdl2.Text = "" Then
             FrmJavab.TxtMdl2.Text = Model
-            FrmJavab.TxtCap2.Text = Int(Val(Str(Val(Val(TxtCond(b, c, 1)) * Zarib))) * 100) / 100
+            FrmJavab.TxtCap2.Text = Int(Val(Str(Val(TxtCond(b, c, 1)) * Zarib)) * 100) / 100
             FrmJavab.TxtSath2.Text = TxtCond(b, c, 2)
             FrmJavab.TxtFanDia2.Text = TxtCond(b, c, 3)
             FrmJavab.TxtFanNo2.Text = TxtCond(b, c, 4)
@@ -149,7 +149,7 @@ Partial Public Class FrmCalc
             FrmJavab.TxtF2.Text = CStr(Tedad)
         ElseIf FrmJavab.TxtMdl3.Text = "" Then
             FrmJavab.TxtMdl3.Text = Model
-            FrmJavab.TxtCap3.Text = Int(Val(Str(Val(Val(TxtCond(b, c, 1)) * Zarib))) * 100) / 100
+            FrmJavab.TxtCap3.Text = Int(Val(Str(Val(TxtCond(b, c, 1)) * Zarib)) * 100) / 100
             FrmJavab.TxtSath3.Text = TxtCond(b, c, 2)
             FrmJavab.TxtFanDia3.Text = TxtCond(b, c, 3)
             FrmJavab.TxtFanNo3.Text = TxtCond(b, c, 4)
@@ -157,7 +157,7 @@ Partial Public Class FrmCalc
             FrmJavab.TxtF3.Text = CStr(Tedad)
         ElseIf FrmJavab.TxtMdl4.Text = "" Then
             FrmJavab.TxtMdl4.Text = Model
-            FrmJavab.TxtCap4.Text = Int(Val(Str(Val(Val(TxtCond(b, c, 1)) * Zarib))) * 100) / 100
+            FrmJavab.TxtCap4.Text = Int(Val(Str(Val(TxtCond(b, c, 1)) * Zarib)) * 100) / 100
             FrmJavab.TxtSath4.Text = TxtCond(b, c, 2)
             FrmJavab.TxtFanDia4.Text = TxtCond(b, c, 3)
             FrmJavab.TxtFanNo4.Text = TxtCond(b, c, 4)

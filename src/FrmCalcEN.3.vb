@@ -17,7 +17,7 @@ Partial Public Class FrmCalcEN
             FrmJavabEN.TxtNo1.Text = "1"
             ' The catalogue capacity is multiplied by the correction factor and also cut to two
             ' places: 10.5 * 0.93 = 9.765 shows as 9.76.
-            FrmJavabEN.TxtCap1.Text = Int(Val(Str(Val(Val(TxtEvap(a, b, c, 1)) * FRef))) * 100) / 100
+            FrmJavabEN.TxtCap1.Text = Int(Val(Str(Val(TxtEvap(a, b, c, 1)) * FRef)) * 100) / 100
             FrmJavabEN.TxtSath1.Text = TxtEvap(a, b, c, 2)
             FrmJavabEN.TxtFanDia1.Text = TxtEvap(a, b, c, 3)
 
@@ -27,7 +27,7 @@ Partial Public Class FrmCalcEN
         ElseIf FrmJavabEN.TxtMdl2.Text = "" Then
             FrmJavabEN.TxtMdl2.Text = TxtEvap(a, b, c, 0)
             FrmJavabEN.TxtNo2.Text = "1"
-            FrmJavabEN.TxtCap2.Text = Int(Val(Str(Val(Val(TxtEvap(a, b, c, 1)) * FRef))) * 100) / 100
+            FrmJavabEN.TxtCap2.Text = Int(Val(Str(Val(TxtEvap(a, b, c, 1)) * FRef)) * 100) / 100
             FrmJavabEN.TxtSath2.Text = TxtEvap(a, b, c, 2)
             FrmJavabEN.TxtFanDia2.Text = TxtEvap(a, b, c, 3)
 
@@ -37,7 +37,7 @@ Partial Public Class FrmCalcEN
         ElseIf FrmJavabEN.TxtMdl3.Text = "" Then
             FrmJavabEN.TxtMdl3.Text = TxtEvap(a, b, c, 0)
             FrmJavabEN.TxtNo3.Text = "1"
-            FrmJavabEN.TxtCap3.Text = Int(Val(Str(Val(Val(TxtEvap(a, b, c, 1)) * FRef))) * 100) / 100
+            FrmJavabEN.TxtCap3.Text = Int(Val(Str(Val(TxtEvap(a, b, c, 1)) * FRef)) * 100) / 100
             FrmJavabEN.TxtSath3.Text = TxtEvap(a, b, c, 2)
             FrmJavabEN.TxtFanDia3.Text = TxtEvap(a, b, c, 3)
 
@@ -47,7 +47,7 @@ Partial Public Class FrmCalcEN
         ElseIf FrmJavabEN.TxtMdl4.Text = "" Then
             FrmJavabEN.TxtMdl4.Text = TxtEvap(a, b, c, 0)
             FrmJavabEN.TxtNo4.Text = "1"
-            FrmJavabEN.TxtCap4.Text = Int(Val(Str(Val(Val(TxtEvap(a, b, c, 1)) * FRef))) * 100) / 100
+            FrmJavabEN.TxtCap4.Text = Int(Val(Str(Val(TxtEvap(a, b, c, 1)) * FRef)) * 100) / 100
             FrmJavabEN.TxtSath4.Text = TxtEvap(a, b, c, 2)
             FrmJavabEN.TxtFanDia4.Text = TxtEvap(a, b, c, 3)
 
@@ -89,7 +89,7 @@ Partial Public Class FrmCalcEN
 
         If FrmJavabEN.TxtMdl1.Text = "" Then
             FrmJavabEN.TxtMdl1.Text = Len
-            FrmJavabEN.TxtCap1.Text = Int(Val(Str(Val(Val(TxtCond(b, c, 1)) * Zarib))) * 100) / 100
+            FrmJavabEN.TxtCap1.Text = Int(Val(Str(Val(TxtCond(b, c, 1)) * Zarib)) * 100) / 100
             FrmJavabEN.TxtSath1.Text = TxtCond(b, c, 2)
             FrmJavabEN.TxtFanDia1.Text = TxtCond(b, c, 3)
             FrmJavabEN.TxtFanNo1.Text = TxtCond(b, c, 4)
@@ -97,7 +97,7 @@ Partial Public Class FrmCalcEN
             FrmJavabEN.TxtF1.Text = F
         ElseIf FrmJavabEN.TxtMdl2.Text = "" Then
             FrmJavabEN.TxtMdl2.Text = Len
-            FrmJavabEN.TxtCap2.Text = Int(Val(Str(Val(Val(TxtCond(b, c, 1)) * Zarib))) * 100) / 100
+            FrmJavabEN.TxtCap2.Text = Int(Val(Str(Val(TxtCond(b, c, 1)) * Zarib)) * 100) / 100
             FrmJavabEN.TxtSath2.Text = TxtCond(b, c, 2)
             FrmJavabEN.TxtFanDia2.Text = TxtCond(b, c, 3)
             FrmJavabEN.TxtFanNo2.Text = TxtCond(b, c, 4)
@@ -105,7 +105,7 @@ Partial Public Class FrmCalcEN
             FrmJavabEN.TxtF2.Text = F
         ElseIf FrmJavabEN.TxtMdl3.Text = "" Then
             FrmJavabEN.TxtMdl3.Text = Len
-            FrmJavabEN.TxtCap3.Text = Int(Val(Str(Val(Val(TxtCond(b, c, 1)) * Zarib))) * 100) / 100
+            FrmJavabEN.TxtCap3.Text = Int(Val(Str(Val(TxtCond(b, c, 1)) * Zarib)) * 100) / 100
             FrmJavabEN.TxtSath3.Text = TxtCond(b, c, 2)
             FrmJavabEN.TxtFanDia3.Text = TxtCond(b, c, 3)
             FrmJavabEN.TxtFanNo3.Text = TxtCond(b, c, 4)
@@ -113,7 +113,7 @@ Partial Public Class FrmCalcEN
             FrmJavabEN.TxtF3.Text = F
         ElseIf FrmJavabEN.TxtMdl4.Text = "" Then
             FrmJavabEN.TxtMdl4.Text = Len
-            FrmJavabEN.TxtCap4.Text = Int(Val(Str(Val(Val(TxtCond(b, c, 1)) * Zarib))) * 100) / 100
+            FrmJavabEN.TxtCap4.Text = Int(Val(Str(Val(TxtCond(b, c, 1)) * Zarib)) * 100) / 100
             FrmJavabEN.TxtSath4.Text = TxtCond(b, c, 2)
             FrmJavabEN.TxtFanDia4.Text = TxtCond(b, c, 3)
             FrmJavabEN.TxtFanNo4.Text = TxtCond(b, c, 4)
