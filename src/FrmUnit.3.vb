@@ -9,7 +9,7 @@ Partial Public Class FrmUnit
     Private Sub Por()
         ' The ratio is truncated, not rounded, to two decimals: 2.479 becomes 2.47. CompCap must
         ' be nonzero, because Double division gives Infinity or NaN rather than an error.
-        Dim a As Double = Int(EvapCap / CompCap * 100) / 100
+        Dim PorTah As Double = Int(EvapCap / CompCap * 100) / 100
         If FrmJavab.TxtMdl1.Text = "" Then
             FrmJavab.TxtMdl1.Text = TxtEvap(Me.a, Me.b, Me.c, 0)
             FrmJavab.TxtNo1.Text = CmbxEvapNo_Evap.Text
@@ -20,7 +20,7 @@ Partial Public Class FrmUnit
             FrmJavab.TxtFanDia1.Text = TxtEvap(Me.a, Me.b, Me.c, 3)
             FrmJavab.TxtFanNo1.Text = TxtEvap(Me.a, Me.b, Me.c, 4)
             FrmJavab.TxtHava1.Text = TxtEvap(Me.a, Me.b, Me.c, 5)
-            FrmJavab.TxtF1.Text = a
+            FrmJavab.TxtF1.Text = PorTah
         ElseIf FrmJavab.TxtMdl2.Text = "" Then
             FrmJavab.TxtMdl2.Text = TxtEvap(Me.a, Me.b, Me.c, 0)
             FrmJavab.TxtNo2.Text = CmbxEvapNo_Evap.Text
@@ -29,7 +29,7 @@ Partial Public Class FrmUnit
             FrmJavab.TxtFanDia2.Text = TxtEvap(Me.a, Me.b, Me.c, 3)
             FrmJavab.TxtFanNo2.Text = TxtEvap(Me.a, Me.b, Me.c, 4)
             FrmJavab.TxtHava2.Text = TxtEvap(Me.a, Me.b, Me.c, 5)
-            FrmJavab.TxtF2.Text = a
+            FrmJavab.TxtF2.Text = PorTah
         ElseIf FrmJavab.TxtMdl3.Text = "" Then
             FrmJavab.TxtMdl3.Text = TxtEvap(Me.a, Me.b, Me.c, 0)
             FrmJavab.TxtNo3.Text = CmbxEvapNo_Evap.Text
@@ -38,7 +38,7 @@ Partial Public Class FrmUnit
             FrmJavab.TxtFanDia3.Text = TxtEvap(Me.a, Me.b, Me.c, 3)
             FrmJavab.TxtFanNo3.Text = TxtEvap(Me.a, Me.b, Me.c, 4)
             FrmJavab.TxtHava3.Text = TxtEvap(Me.a, Me.b, Me.c, 5)
-            FrmJavab.TxtF3.Text = a
+            FrmJavab.TxtF3.Text = PorTah
         ElseIf FrmJavab.TxtMdl4.Text = "" Then
             FrmJavab.TxtMdl4.Text = TxtEvap(Me.a, Me.b, Me.c, 0)
             FrmJavab.TxtNo4.Text = CmbxEvapNo_Evap.Text
@@ -47,7 +47,7 @@ Partial Public Class FrmUnit
             FrmJavab.TxtFanDia4.Text = TxtEvap(Me.a, Me.b, Me.c, 3)
             FrmJavab.TxtFanNo4.Text = TxtEvap(Me.a, Me.b, Me.c, 4)
             FrmJavab.TxtHava4.Text = TxtEvap(Me.a, Me.b, Me.c, 5)
-            FrmJavab.TxtF4.Text = a
+            FrmJavab.TxtF4.Text = PorTah
         End If
         FontF = FrmJavab.Txt1.Font
         FontE = FrmJavab.TxtMdl1.Font
@@ -56,58 +56,58 @@ Partial Public Class FrmUnit
     ''' Uses the same row-filling rule as Por, with the model name built from the H and S selection.
     ''' </summary>
     Private Sub PorCond()
-        Dim a As Double
+        Dim Por As Double
         ' HeatRej must be nonzero. A ratio of 1.239 truncates to 1.23.
-        a = Int(CondCap / HeatRej * 100) / 100
-        Dim c As String = TxtCond(Me.b, Me.c, 0)
-        Dim d As String = Nothing
+        Por = Int(CondCap / HeatRej * 100) / 100
+        Dim Tmp As String = TxtCond(Me.b, Me.c, 0)
+        Dim doTmp As String = Nothing
 
         If RbtnH.Checked = False And RbtnS.Checked = True Then
-            d = c
+            doTmp = Tmp
         ElseIf RbtnS.Checked = False And RbtnH.Checked = True Then
             ' Replaces every S in the model name, not only the first.
-            d = Replace(c, "S", "H")
+            doTmp = Replace(Tmp, "S", "H")
         ElseIf RbtnH.Checked = True And RbtnS.Checked = True Then
             ' With both checked, this appends the last four characters of the name: "XY1234" gives
             ' "XY1234, HCH-1234". A name shorter than four characters is left-padded with spaces.
-            d = c & ", HCH-" & StrReverse(LSet(StrReverse(c), 4))
+            doTmp = Tmp & ", HCH-" & StrReverse(LSet(StrReverse(Tmp), 4))
         End If
 
-        ' With neither button checked, d stays Nothing, so the model cell reads empty and the next
+        ' With neither button checked, doTmp stays Nothing, so the model cell reads empty and the next
         ' call fills the same row again.
         If FrmJavab.TxtMdl1.Text = "" Then
-            FrmJavab.TxtMdl1.Text = d
+            FrmJavab.TxtMdl1.Text = doTmp
             ' Val reads the cell, so non-numeric text becomes 0, as it does in Por.
             FrmJavab.TxtCap1.Text = Int(Val(Str(Val(TxtCond(Me.b, Me.c, 1)) * Zarib)) * 100) / 100
             FrmJavab.TxtSath1.Text = TxtCond(Me.b, Me.c, 2)
             FrmJavab.TxtFanDia1.Text = TxtCond(Me.b, Me.c, 3)
             FrmJavab.TxtFanNo1.Text = TxtCond(Me.b, Me.c, 4)
             FrmJavab.TxtHava1.Text = TxtCond(Me.b, Me.c, 5)
-            FrmJavab.TxtF1.Text = a
+            FrmJavab.TxtF1.Text = Por
         ElseIf FrmJavab.TxtMdl2.Text = "" Then
-            FrmJavab.TxtMdl2.Text = d
+            FrmJavab.TxtMdl2.Text = doTmp
             FrmJavab.TxtCap2.Text = Int(Val(Str(Val(TxtCond(Me.b, Me.c, 1)) * Zarib)) * 100) / 100
             FrmJavab.TxtSath2.Text = TxtCond(Me.b, Me.c, 2)
             FrmJavab.TxtFanDia2.Text = TxtCond(Me.b, Me.c, 3)
             FrmJavab.TxtFanNo2.Text = TxtCond(Me.b, Me.c, 4)
             FrmJavab.TxtHava2.Text = TxtCond(Me.b, Me.c, 5)
-            FrmJavab.TxtF2.Text = a
+            FrmJavab.TxtF2.Text = Por
         ElseIf FrmJavab.TxtMdl3.Text = "" Then
-            FrmJavab.TxtMdl3.Text = d
+            FrmJavab.TxtMdl3.Text = doTmp
             FrmJavab.TxtCap3.Text = Int(Val(Str(Val(TxtCond(Me.b, Me.c, 1)) * Zarib)) * 100) / 100
             FrmJavab.TxtSath3.Text = TxtCond(Me.b, Me.c, 2)
             FrmJavab.TxtFanDia3.Text = TxtCond(Me.b, Me.c, 3)
             FrmJavab.TxtFanNo3.Text = TxtCond(Me.b, Me.c, 4)
             FrmJavab.TxtHava3.Text = TxtCond(Me.b, Me.c, 5)
-            FrmJavab.TxtF3.Text = a
+            FrmJavab.TxtF3.Text = Por
         ElseIf FrmJavab.TxtMdl4.Text = "" Then
-            FrmJavab.TxtMdl4.Text = d
+            FrmJavab.TxtMdl4.Text = doTmp
             FrmJavab.TxtCap4.Text = Int(Val(Str(Val(TxtCond(Me.b, Me.c, 1)) * Zarib)) * 100) / 100
             FrmJavab.TxtSath4.Text = TxtCond(Me.b, Me.c, 2)
             FrmJavab.TxtFanDia4.Text = TxtCond(Me.b, Me.c, 3)
             FrmJavab.TxtFanNo4.Text = TxtCond(Me.b, Me.c, 4)
             FrmJavab.TxtHava4.Text = TxtCond(Me.b, Me.c, 5)
-            FrmJavab.TxtF4.Text = a
+            FrmJavab.TxtF4.Text = Por
         End If
         FontF = FrmJavab.Txt1.Font
         FontE = FrmJavab.TxtMdl1.Font
@@ -117,7 +117,7 @@ Partial Public Class FrmUnit
     ''' capacity is copied without scaling.
     ''' </summary>
     Private Sub PorWCond()
-        Dim a As Double = Int(WCondCap / HeatW * 100) / 100
+        Dim Por As Double = Int(WCondCap / HeatW * 100) / 100
         If FrmJavab.TxtMdl1.Text = "" Then
             FrmJavab.TxtMdl1.Text = TxtWCond(Me.b, Me.c, 0)
             FrmJavab.TxtCap1.Text = TxtWCond(Me.b, Me.c, 1)
@@ -125,7 +125,7 @@ Partial Public Class FrmUnit
             FrmJavab.TxtFanDia1.Text = TxtWCond(Me.b, Me.c, 3)
             FrmJavab.TxtFanNo1.Text = TxtWCond(Me.b, Me.c, 4)
             FrmJavab.TxtHava1.Text = TxtWCond(Me.b, Me.c, 5)
-            FrmJavab.TxtF1.Text = a
+            FrmJavab.TxtF1.Text = Por
             FrmJavab.TxtNo1.Text = TxtWCond(Me.b, Me.c, 6)
         ElseIf FrmJavab.TxtMdl2.Text = "" Then
             FrmJavab.TxtMdl2.Text = TxtWCond(Me.b, Me.c, 0)
@@ -134,7 +134,7 @@ Partial Public Class FrmUnit
             FrmJavab.TxtFanDia2.Text = TxtWCond(Me.b, Me.c, 3)
             FrmJavab.TxtFanNo2.Text = TxtWCond(Me.b, Me.c, 4)
             FrmJavab.TxtHava2.Text = TxtWCond(Me.b, Me.c, 5)
-            FrmJavab.TxtF2.Text = a
+            FrmJavab.TxtF2.Text = Por
             FrmJavab.TxtNo2.Text = TxtWCond(Me.b, Me.c, 6)
         ElseIf FrmJavab.TxtMdl3.Text = "" Then
             FrmJavab.TxtMdl3.Text = TxtWCond(Me.b, Me.c, 0)
@@ -143,7 +143,7 @@ Partial Public Class FrmUnit
             FrmJavab.TxtFanDia3.Text = TxtWCond(Me.b, Me.c, 3)
             FrmJavab.TxtFanNo3.Text = TxtWCond(Me.b, Me.c, 4)
             FrmJavab.TxtHava3.Text = TxtWCond(Me.b, Me.c, 5)
-            FrmJavab.TxtF3.Text = a
+            FrmJavab.TxtF3.Text = Por
             FrmJavab.TxtNo3.Text = TxtWCond(Me.b, Me.c, 6)
         ElseIf FrmJavab.TxtMdl4.Text = "" Then
             FrmJavab.TxtMdl4.Text = TxtWCond(Me.b, Me.c, 0)
@@ -152,7 +152,7 @@ Partial Public Class FrmUnit
             FrmJavab.TxtFanDia4.Text = TxtWCond(Me.b, Me.c, 3)
             FrmJavab.TxtFanNo4.Text = TxtWCond(Me.b, Me.c, 4)
             FrmJavab.TxtHava4.Text = TxtWCond(Me.b, Me.c, 5)
-            FrmJavab.TxtF4.Text = a
+            FrmJavab.TxtF4.Text = Por
             FrmJavab.TxtNo4.Text = TxtWCond(Me.b, Me.c, 6)
         End If
         FontF = FrmJavab.Txt1.Font
