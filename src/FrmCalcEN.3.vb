@@ -65,30 +65,30 @@ Partial Public Class FrmCalcEN
 
         Dim F As Double = Int(CondCap / Capacity * 100) / 100
         Dim CondMdl As String = TxtCond(b, c, 0)
-        Dim Len As String
+        Dim Model As String
 
-        ' If neither button is checked, Len stays Nothing. A TextBox then shows an empty string,
+        ' If neither button is checked, Model stays Nothing. A TextBox then shows an empty string,
         ' so the row written below still counts as free on the next call.
         If RbtnH.Checked = False And RbtnS.Checked = True Then
 
-            Len = CondMdl
+            Model = CondMdl
 
         ElseIf RbtnS.Checked = False And RbtnH.Checked = True Then
 
             ' Every "S" in the model text is replaced, not only the first.
-            Len = Replace(CondMdl, "S", "H")
+            Model = Replace(CondMdl, "S", "H")
 
         ElseIf RbtnH.Checked = True And RbtnS.Checked = True Then
 
             ' Reversing, cutting to four characters with LSet and reversing back keeps the last
             ' four characters of the model, left-padded with spaces when it is shorter. For
             ' "XYZ-0012" this gives "XYZ-0012, HCH-0012".
-            Len = CondMdl + ", HCH-" + StrReverse(LSet(StrReverse(CondMdl), 4))
+            Model = CondMdl + ", HCH-" + StrReverse(LSet(StrReverse(CondMdl), 4))
 
         End If
 
         If FrmJavabEN.TxtMdl1.Text = "" Then
-            FrmJavabEN.TxtMdl1.Text = Len
+            FrmJavabEN.TxtMdl1.Text = Model
             FrmJavabEN.TxtCap1.Text = Int(Val(Str(Val(TxtCond(b, c, 1)) * Zarib)) * 100) / 100
             FrmJavabEN.TxtSath1.Text = TxtCond(b, c, 2)
             FrmJavabEN.TxtFanDia1.Text = TxtCond(b, c, 3)
@@ -96,7 +96,7 @@ Partial Public Class FrmCalcEN
             FrmJavabEN.TxtHava1.Text = TxtCond(b, c, 5)
             FrmJavabEN.TxtF1.Text = F
         ElseIf FrmJavabEN.TxtMdl2.Text = "" Then
-            FrmJavabEN.TxtMdl2.Text = Len
+            FrmJavabEN.TxtMdl2.Text = Model
             FrmJavabEN.TxtCap2.Text = Int(Val(Str(Val(TxtCond(b, c, 1)) * Zarib)) * 100) / 100
             FrmJavabEN.TxtSath2.Text = TxtCond(b, c, 2)
             FrmJavabEN.TxtFanDia2.Text = TxtCond(b, c, 3)
@@ -104,7 +104,7 @@ Partial Public Class FrmCalcEN
             FrmJavabEN.TxtHava2.Text = TxtCond(b, c, 5)
             FrmJavabEN.TxtF2.Text = F
         ElseIf FrmJavabEN.TxtMdl3.Text = "" Then
-            FrmJavabEN.TxtMdl3.Text = Len
+            FrmJavabEN.TxtMdl3.Text = Model
             FrmJavabEN.TxtCap3.Text = Int(Val(Str(Val(TxtCond(b, c, 1)) * Zarib)) * 100) / 100
             FrmJavabEN.TxtSath3.Text = TxtCond(b, c, 2)
             FrmJavabEN.TxtFanDia3.Text = TxtCond(b, c, 3)
@@ -112,7 +112,7 @@ Partial Public Class FrmCalcEN
             FrmJavabEN.TxtHava3.Text = TxtCond(b, c, 5)
             FrmJavabEN.TxtF3.Text = F
         ElseIf FrmJavabEN.TxtMdl4.Text = "" Then
-            FrmJavabEN.TxtMdl4.Text = Len
+            FrmJavabEN.TxtMdl4.Text = Model
             FrmJavabEN.TxtCap4.Text = Int(Val(Str(Val(TxtCond(b, c, 1)) * Zarib)) * 100) / 100
             FrmJavabEN.TxtSath4.Text = TxtCond(b, c, 2)
             FrmJavabEN.TxtFanDia4.Text = TxtCond(b, c, 3)
