@@ -76,9 +76,7 @@ Partial Public Class FrmJavabEN
     End Sub
 
     Private Sub CloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripMenuItem.Click
-        Dim answer As Integer
-        answer = MsgBox("Do you want to exit?", MsgBoxStyle.OkCancel, "Exit Confirmation")
-        If answer = MsgBoxResult.Ok Then
+        If MsgBox("Do you want to exit?", MsgBoxStyle.OkCancel, "Exit Confirmation") = MsgBoxResult.Ok Then
             FrmP1.Close()
         Else
             Exit Sub
