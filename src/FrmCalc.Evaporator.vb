@@ -870,10 +870,10 @@ Partial Public Class FrmCalc
                         f = 2.759 * (10 ^ -8) * (ET ^ 5) + 3.573 * (10 ^ -6) * (ET ^ 4) + 0.0001765 * (ET ^ 3) + (4.363 * 1000 * (10 ^ -6)) * (ET ^ 2) + 0.06317 * ET + 1.604
                 End Select
             Else
-                ' For a fractional ΔT, Low and Heigh are the whole values around it. For example,
+                ' For a fractional ΔT, Low and High are the whole values around it. For example,
                 ' 7.4 gives 7 and 8.
                 Dim Low As Double = Int(DT)
-                Dim Heigh As Double = Int(DT) + 1
+                Dim High As Double = Int(DT) + 1
 
                 Select Case Low
                     Case Is = 5
@@ -890,7 +890,7 @@ Partial Public Class FrmCalc
                         g = 2.759 * (10 ^ -8) * (ET ^ 5) + 3.573 * (10 ^ -6) * (ET ^ 4) + 0.0001765 * (ET ^ 3) + (4.363 * 1000 * (10 ^ -6)) * (ET ^ 2) + 0.06317 * ET + 1.604
                 End Select
 
-                Select Case Heigh
+                Select Case High
                     Case Is = 5
                         h = 9.84 * (10 ^ -9) * (ET ^ 5) + 1.257 * (10 ^ -6) * (ET ^ 4) + 6.344 * (10 ^ -5) * (ET ^ 3) + (1.67 * 1000 * (10 ^ -6)) * (ET ^ 2) + 0.02698 * ET + 0.7119
                     Case Is = 6

@@ -194,10 +194,10 @@ Partial Public Class FrmCalcEN
                 a = 3
             End If
 
-            ' i and j hold the correction factors for the whole ΔT below and above a fractional
-            ' one; d and e1 are those two ΔT values.
-            Dim FEt, i, j As Double
-            Dim d, e1 As Double
+            ' g and h hold the correction factors for the whole ΔT below and above a fractional
+            ' one; Low and High are those two ΔT values.
+            Dim FEt, g, h As Double
+            Dim Low, High As Double
 
 
             If DT = Int(DT) Then
@@ -222,47 +222,47 @@ Partial Public Class FrmCalcEN
                     Case Else
                 End Select
             Else
-                ' For a fractional ΔT, d and e1 are the whole values on either side; for example,
+                ' For a fractional ΔT, Low and High are the whole values on either side; for example,
                 ' 6.3 gives 6 and 7.
-                d = Int(DT)
-                e1 = Int(DT) + 1
-                Select Case d
+                Low = Int(DT)
+                High = Int(DT) + 1
+                Select Case Low
 
                     Case 5
-                        i = 0.00000000984 * (ET ^ 5) + 0.000001257 * (ET ^ 4) + 0.00006344 * (ET ^ 3) + 0.00167 * (ET ^ 2) + 0.02698 * ET + 0.7119
+                        g = 0.00000000984 * (ET ^ 5) + 0.000001257 * (ET ^ 4) + 0.00006344 * (ET ^ 3) + 0.00167 * (ET ^ 2) + 0.02698 * ET + 0.7119
                     Case 6
-                        i = 0.00000001682 * (ET ^ 5) + 0.000002171 * (ET ^ 4) + 0.0001064 * (ET ^ 3) + 0.002555 * (ET ^ 2) + 0.03532 * ET + 0.8708
+                        g = 0.00000001682 * (ET ^ 5) + 0.000002171 * (ET ^ 4) + 0.0001064 * (ET ^ 3) + 0.002555 * (ET ^ 2) + 0.03532 * ET + 0.8708
                     Case 7
-                        i = 0.00000003189 * (ET ^ 5) + 0.000003838 * (ET ^ 4) + 0.0001737 * (ET ^ 3) + 0.003854 * (ET ^ 2) + 0.04987 * ET + 1.093
+                        g = 0.00000003189 * (ET ^ 5) + 0.000003838 * (ET ^ 4) + 0.0001737 * (ET ^ 3) + 0.003854 * (ET ^ 2) + 0.04987 * ET + 1.093
                     Case 8
-                        i = 0.00000001538 * (ET ^ 5) + 0.00000214 * (ET ^ 4) + 0.0001145 * (ET ^ 3) + 0.003072 * (ET ^ 2) + 0.0481 * ET + 1.245
+                        g = 0.00000001538 * (ET ^ 5) + 0.00000214 * (ET ^ 4) + 0.0001145 * (ET ^ 3) + 0.003072 * (ET ^ 2) + 0.0481 * ET + 1.245
                     Case 9
-                        i = 0.00000002164 * (ET ^ 5) + 0.000002877 * (ET ^ 4) + 0.0001468 * (ET ^ 3) + 0.003746 * (ET ^ 2) + 0.05549 * ET + 1.416
+                        g = 0.00000002164 * (ET ^ 5) + 0.000002877 * (ET ^ 4) + 0.0001468 * (ET ^ 3) + 0.003746 * (ET ^ 2) + 0.05549 * ET + 1.416
                     Case 10
-                        i = 0.00000002759 * (ET ^ 5) + 0.000003573 * (ET ^ 4) + 0.0001765 * (ET ^ 3) + 0.004363 * (ET ^ 2) + 0.06317 * ET + 1.604
+                        g = 0.00000002759 * (ET ^ 5) + 0.000003573 * (ET ^ 4) + 0.0001765 * (ET ^ 3) + 0.004363 * (ET ^ 2) + 0.06317 * ET + 1.604
                     Case Else
                 End Select
 
-                Select Case e1
+                Select Case High
 
                     Case 5
-                        j = 0.00000000984 * (ET ^ 5) + 0.000001257 * (ET ^ 4) + 0.00006344 * (ET ^ 3) + 0.00167 * (ET ^ 2) + 0.02698 * ET + 0.7119
+                        h = 0.00000000984 * (ET ^ 5) + 0.000001257 * (ET ^ 4) + 0.00006344 * (ET ^ 3) + 0.00167 * (ET ^ 2) + 0.02698 * ET + 0.7119
                     Case 6
-                        j = 0.00000001682 * (ET ^ 5) + 0.000002171 * (ET ^ 4) + 0.0001064 * (ET ^ 3) + 0.002555 * (ET ^ 2) + 0.03532 * ET + 0.8708
+                        h = 0.00000001682 * (ET ^ 5) + 0.000002171 * (ET ^ 4) + 0.0001064 * (ET ^ 3) + 0.002555 * (ET ^ 2) + 0.03532 * ET + 0.8708
                     Case 7
-                        j = 0.00000003189 * (ET ^ 5) + 0.000003838 * (ET ^ 4) + 0.0001737 * (ET ^ 3) + 0.003854 * (ET ^ 2) + 0.04987 * ET + 1.093
+                        h = 0.00000003189 * (ET ^ 5) + 0.000003838 * (ET ^ 4) + 0.0001737 * (ET ^ 3) + 0.003854 * (ET ^ 2) + 0.04987 * ET + 1.093
                     Case 8
-                        j = 0.00000001538 * (ET ^ 5) + 0.00000214 * (ET ^ 4) + 0.0001145 * (ET ^ 3) + 0.003072 * (ET ^ 2) + 0.0481 * ET + 1.245
+                        h = 0.00000001538 * (ET ^ 5) + 0.00000214 * (ET ^ 4) + 0.0001145 * (ET ^ 3) + 0.003072 * (ET ^ 2) + 0.0481 * ET + 1.245
                     Case 9
-                        j = 0.00000002164 * (ET ^ 5) + 0.000002877 * (ET ^ 4) + 0.0001468 * (ET ^ 3) + 0.003746 * (ET ^ 2) + 0.05549 * ET + 1.416
+                        h = 0.00000002164 * (ET ^ 5) + 0.000002877 * (ET ^ 4) + 0.0001468 * (ET ^ 3) + 0.003746 * (ET ^ 2) + 0.05549 * ET + 1.416
                     Case 10
-                        j = 0.00000002759 * (ET ^ 5) + 0.000003573 * (ET ^ 4) + 0.0001765 * (ET ^ 3) + 0.004363 * (ET ^ 2) + 0.06317 * ET + 1.604
+                        h = 0.00000002759 * (ET ^ 5) + 0.000003573 * (ET ^ 4) + 0.0001765 * (ET ^ 3) + 0.004363 * (ET ^ 2) + 0.06317 * ET + 1.604
                     Case Else
                 End Select
 
                 ' This is a plain midpoint that ignores the fraction, so 6.1 and 6.9 both give the
                 ' average of the ΔT 6 and ΔT 7 curves.
-                FEt = (i + j) / 2
+                FEt = (g + h) / 2
             End If
 
 
