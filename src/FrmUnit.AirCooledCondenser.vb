@@ -424,7 +424,7 @@ Partial Public Class FrmUnit
         ' 19), or matched row 18, this loop body never runs.
         For z = i + 1 To 18
             CondCap = ArrCond(Bargee, 1, z) / Zarib
-            If CondCap > HeatRej * 0.97 And CondCap < HeatRej * 1.5 Then
+            If CondCap > HeatRej * d And CondCap < HeatRej * 1.5 Then
                 b = 1 : Me.c = z : Exit For
             End If
         Next

@@ -1733,9 +1733,7 @@ Partial Public Class FrmUnitEN
             ' search resumes after the family 1 pick. It is skipped entirely when EvaNo is 19.
             For EvaNo2 = EvaNo + 1 To 18 Step 1
                 CondCap = ArrCond(S, 1, EvaNo2) / Zarib
-                ' The lower bound here is fixed at 0.97 of HeatRej whatever application is chosen,
-                ' while the other three searches use poi.
-                If CondCap > HeatRej * 0.97 And CondCap < HeatRej * 1.5 Then
+                If CondCap > HeatRej * poi And CondCap < HeatRej * 1.5 Then
                     b = 1
                     c = EvaNo2
                     Exit For

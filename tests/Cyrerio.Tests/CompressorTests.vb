@@ -91,6 +91,12 @@ Public Class CompressorTests
                 Choose(unit.CmbxCompMdl_Cond, "DKSJ-150")
                 Click(unit.BtnCond)
                 Assert.Equal({"HCS-4135", "HCS-4140", "", ""}, Rows(App.FrmJavab, "TxtMdl"))
+                ' Below zero a condenser needs 3% above the heat rejection (63.1) in every search:
+                ' HCS-5460's 64.5 falls short.
+                unit.RBtnPain.Checked = True
+                Choose(unit.CmbxCompMdl_Cond, "D6DH-3500")
+                Click(unit.BtnCond)
+                Assert.Equal({"HCS-5370", "HCS-5465", "", ""}, Rows(App.FrmJavab, "TxtMdl"))
             End Sub)
     End Sub
 
@@ -102,6 +108,10 @@ Public Class CompressorTests
                 Choose(unit.CmbxCompMdl_Cond, "DLL-30X")
                 Click(unit.BtnCond)
                 Assert.Equal({"HCS-4145", "HCS-4235", "HCS-5155", ""}, Rows(App.FrmJavabEN, "TxtMdl"))
+                unit.CmbxRef.SelectedIndex = 0 : unit.RBtnPain.Checked = True : unit.RBtnSard_Cond.Checked = True
+                Choose(unit.CmbxCompMdl_Cond, "D6DH-3500")
+                Click(unit.BtnCond)
+                Assert.Equal({"HCS-5370", "HCS-5465", "", ""}, Rows(App.FrmJavabEN, "TxtMdl"))
             End Sub)
     End Sub
 
